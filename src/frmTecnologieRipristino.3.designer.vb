@@ -1,0 +1,4 @@
+Partial Class frmTecnologieRipristino
+    Inherits System.Windows.Forms.Form
+
+End Class
