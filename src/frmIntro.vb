@@ -22,6 +22,10 @@ Public Class frmIntro
         End Try
 
         frmPrincipale.ShowDialog()
+        ' The main window has closed: the program ends with this window. frmPrincipale's
+        ' FormClosing closes it too, but Mono ignores that Close while this window is disabled
+        ' under the dialog.
+        Me.Close()
 
     End Sub
 

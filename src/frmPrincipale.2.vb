@@ -53,7 +53,7 @@ Partial Public Class frmPrincipale
         DimensioniOriginarieForm(29) = DimensioneInizialeForm(frmDominiMNLimitiAssi)
         DimensioniOriginarieForm(30) = DimensioneInizialeForm(frmDominiMNGriglia)
         DimensioniOriginarieForm(31) = DimensioneInizialeForm(frmMomentoCurvaturaValoriLimite)
-        DimensioniOriginarieForm(32) = DimensioneInizialeForm(frmMomentoCurvaturaCalcola)
+        DimensioniOriginarieForm(32) = DimensioneInizialeForm(frmCalcolaMomentoCurvatura)
         DimensioniOriginarieForm(33) = DimensioneInizialeForm(frmMomentoCurvaturaLimitiAssi)
         DimensioniOriginarieForm(34) = DimensioneInizialeForm(frmMomentoCurvaturaGriglia)
 

@@ -1,0 +1,3 @@
+Public Class frmAcciaio
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmAttivazione
+
+End Class

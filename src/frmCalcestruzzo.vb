@@ -1,0 +1,3 @@
+Public Class frmCalcestruzzo
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmDiscretizzazione
+
+End Class

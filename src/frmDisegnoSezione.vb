@@ -1,0 +1,3 @@
+Public Class frmDisegnoSezione
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmDominiMN
+
+End Class

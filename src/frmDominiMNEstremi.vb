@@ -1,0 +1,3 @@
+Public Class frmDominiMNEstremi
+
+End Class

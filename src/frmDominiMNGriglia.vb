@@ -1,0 +1,3 @@
+Public Class frmDominiMNGriglia
+
+End Class

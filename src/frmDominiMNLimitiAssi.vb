@@ -1,0 +1,3 @@
+Public Class frmDominiMNLimitiAssi
+
+End Class

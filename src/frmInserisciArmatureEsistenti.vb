@@ -1,0 +1,3 @@
+Public Class frmInserisciArmatureEsistenti
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmInserisciArmatureIntegrative
+
+End Class

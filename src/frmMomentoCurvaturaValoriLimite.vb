@@ -1,0 +1,3 @@
+Public Class frmMomentoCurvaturaValoriLimite
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmRichiediCodiceAttivazione
+
+End Class

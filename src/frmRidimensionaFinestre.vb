@@ -1,0 +1,3 @@
+Public Class frmRidimensionaFinestre
+
+End Class

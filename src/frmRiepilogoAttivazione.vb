@@ -1,0 +1,3 @@
+Public Class frmRiepilogoAttivazione
+
+End Class

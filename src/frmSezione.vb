@@ -1,0 +1,3 @@
+Public Class frmSezione
+
+End Class

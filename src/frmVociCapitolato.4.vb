@@ -1,0 +1,4 @@
+Partial Public Class frmVociCapitolato
+    Private Sub SalvaWord()
+    End Sub
+End Class

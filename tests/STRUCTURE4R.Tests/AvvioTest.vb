@@ -1,0 +1,47 @@
+Imports System.IO
+
+Public Class AvvioTest
+
+    <Fact>
+    Public Sub AvviaSenzaAttivazioneBloccaIMenu()
+        Dim Stato As String = Nothing
+        Ui.RispostaMessaggi = DialogResult.No
+        Ui.Esegui(Sub()
+                      Assert.False(File.Exists("c4R.S4R"))
+                      Dim Avvio As New Timer With {.Interval = 50}
+                      AddHandler Avvio.Tick, Sub()
+                                                 Avvio.Stop()
+                                                 Finestre.frmIntro.btnAvanti.PerformClick()
+                                             End Sub
+                      Avvio.Start()
+                      STRUCTURE4R.My.MyProject.Application.Run({})
+                  End Sub,
+                  Sub(finestra)
+                      With Finestre.frmPrincipale
+                          Stato = String.Join(",", SoftwareAttivo, .Text, .MnuApri.Enabled, .MnuCalcestruzzo.Enabled, .GeometriaSezioneToolStripMenuItem.Enabled,
+                                              .AnalizzaSezioneToolStripMenuItem.Enabled, .STRUCTURE4RToolStripMenuItem.Enabled, .LicenzaToolStripMenuItem.Enabled, .ChiudiToolStripMenuItem1.Enabled)
+                      End With
+                      finestra.Close()
+                  End Sub)
+        Assert.Equal("False,STRUCTURE.4R - File senza nome,False,False,False,False,True,True,True", Stato)
+        Assert.StartsWith("Copia software non attivata", Ui.Messaggi(0))
+        Assert.Equal("Vuoi salvare il progetto prima di uscire?", Ui.Messaggi(1))
+        Assert.False(File.Exists("c4R.S4R"))
+    End Sub
+
+    <Fact>
+    Public Sub AttivaMenuStepInizialeApreSoloLInput()
+        Ui.NuovoProgetto()
+        Ui.Esegui(Sub()
+                      With Finestre.frmPrincipale
+                          Assert.True(.MnuApri.Enabled And .MnuSalva.Enabled And .MnuCalcestruzzo.Enabled And .MnuProdotto.Enabled)
+                          Assert.True(.GeometriaSezioneToolStripMenuItem.Enabled And .SollecitazioniNMToolStripMenuItem.Enabled)
+                          Assert.True(.AnalizzaSezioneToolStripMenuItem.Enabled And .LicenzaToolStripMenuItem.Enabled)
+                          Assert.False(.DominiDiResistenzaToolStripMenuItem.Enabled Or .DiagrammiMomentoCurvaturaToolStripMenuItem1.Enabled)
+                          Assert.False(.SezioneToolStripMenuItem.Enabled Or .DominiMNToolStripMenuItem.Enabled Or .DiagrammiMomentoCurvaturaToolStripMenuItem.Enabled)
+                          Assert.False(.RelazioneWORDToolStripMenuItem.Enabled Or .RelazioneExcelToolStripMenuItem.Enabled Or .VociDiCapitolatoToolStripMenuItem.Enabled)
+                      End With
+                  End Sub)
+    End Sub
+
+End Class

@@ -1,0 +1,100 @@
+Imports System.Collections.Concurrent
+Imports System.IO
+Imports System.Reflection
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+''' <summary>
+''' Runs the program's code on one UI thread (the default form instances belong to the thread that
+''' makes them) and answers the modal windows it opens, so that no test leaves one waiting.
+''' </summary>
+Public Module Ui
+
+    ''' <summary>The texts of the message boxes shown during the last Esegui.</summary>
+    Public ReadOnly Messaggi As New List(Of String)
+    ''' <summary>The answer each message box gets; OK answers a box that has only OK.</summary>
+    Public RispostaMessaggi As DialogResult = DialogResult.OK
+
+    ''' <summary>The program's default form instances (frmPrincipale, frmSezione, ...).</summary>
+    Friend ReadOnly Property Finestre As STRUCTURE4R.My.MyProject.MyForms
+        Get
+            Return STRUCTURE4R.My.MyProject.Forms
+        End Get
+    End Property
+
+    Private ReadOnly Coda As New BlockingCollection(Of Action)
+    Private ReadOnly CampoTesto As FieldInfo = GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic).GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+    Private Gestore As Action(Of Form)
+    Private ReadOnly Viste As New HashSet(Of Form)
+
+    Sub New()
+        ' The program reads c4R.S4R from the working directory: the tests run in an empty one.
+        Dim Cartella As String = Path.Combine(Path.GetTempPath(), "s4r-test-" & Process.GetCurrentProcess().Id)
+        Directory.CreateDirectory(Cartella)
+        Directory.SetCurrentDirectory(Cartella)
+        Dim Filo As New Thread(Sub()
+                                   For Each Lavoro As Action In Coda.GetConsumingEnumerable()
+                                       Lavoro()
+                                   Next
+                               End Sub)
+        Filo.IsBackground = True
+        Filo.SetApartmentState(ApartmentState.STA)
+        Filo.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Runs azione on the UI thread. Every modal window that opens meanwhile goes to finestra (which
+    ''' must close it), or is closed; message boxes are recorded in Messaggi and answered.
+    ''' </summary>
+    Public Sub Esegui(ByVal azione As Action, Optional ByVal finestra As Action(Of Form) = Nothing)
+        Dim Errore As Exception = Nothing
+        Using Fatto As New ManualResetEventSlim
+            Coda.Add(Sub()
+                         Messaggi.Clear()
+                         Gestore = finestra
+                         Using Controllo As New Windows.Forms.Timer With {.Interval = 20}
+                             AddHandler Controllo.Tick, AddressOf Rispondi
+                             Controllo.Start()
+                             Try
+                                 azione()
+                             Catch ex As Exception
+                                 Errore = ex
+                             End Try
+                             Controllo.Stop()
+                         End Using
+                         RispostaMessaggi = DialogResult.OK
+                         Fatto.Set()
+                     End Sub)
+            Fatto.Wait()
+        End Using
+        If Errore IsNot Nothing Then ExceptionDispatchInfo.Capture(Errore).Throw()
+    End Sub
+
+    Private Sub Rispondi(sender As Object, e As EventArgs)
+        For Each Aperta As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not Aperta.Visible OrElse Not Aperta.Modal OrElse Viste.Contains(Aperta) Then Continue For
+            Viste.Add(Aperta)
+            If CampoTesto.DeclaringType.IsInstanceOfType(Aperta) Then
+                Messaggi.Add(CStr(CampoTesto.GetValue(Aperta)))
+                Aperta.DialogResult = RispostaMessaggi
+            Else
+                ' Posted, so that this tick ends before the window's own modal windows open.
+                Aperta.BeginInvoke(If(Gestore, Sub(f As Form) f.Close()), Aperta)
+            End If
+        Next
+        Viste.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)
+    End Sub
+
+    ''' <summary>
+    ''' A fresh main window behind the licence check, as after activation: Load sets the program's
+    ''' defaults, then AttivaMenuStepIniziale opens the input step.
+    ''' </summary>
+    Public Sub NuovoProgetto()
+        Esegui(Sub()
+                   Finestre.frmPrincipale.Dispose()
+                   Finestre.frmPrincipale.Show()
+                   AttivaMenuStepIniziale()
+               End Sub)
+    End Sub
+
+End Module
