@@ -8,6 +8,8 @@ Public Class AvvioTest
         Ui.RispostaMessaggi = DialogResult.No
         Ui.Esegui(Sub()
                       Assert.False(File.Exists("c4R.S4R"))
+                      ' A real start has no main window yet: drop the one that other tests left.
+                      Finestre.frmPrincipale.Dispose()
                       Dim Avvio As New Timer With {.Interval = 50}
                       AddHandler Avvio.Tick, Sub()
                                                  Avvio.Stop()

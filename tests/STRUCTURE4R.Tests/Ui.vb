@@ -14,6 +14,8 @@ Public Module Ui
     Public ReadOnly Messaggi As New List(Of String)
     ''' <summary>The answer each message box gets; OK answers a box that has only OK.</summary>
     Public RispostaMessaggi As DialogResult = DialogResult.OK
+    ''' <summary>The path a file or folder dialog is answered with; Nothing cancels it.</summary>
+    Public RispostaFile As String
 
     ''' <summary>The program's default form instances (frmPrincipale, frmSezione, ...).</summary>
     Friend ReadOnly Property Finestre As STRUCTURE4R.My.MyProject.MyForms
@@ -23,6 +25,7 @@ Public Module Ui
     End Property
 
     Private ReadOnly Coda As New BlockingCollection(Of Action)
+    Private ReadOnly CampoDialogo As FieldInfo = GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic).GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance)
     Private ReadOnly CampoTesto As FieldInfo = GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic).GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
     Private Gestore As Action(Of Form)
     Private ReadOnly Viste As New HashSet(Of Form)
@@ -51,6 +54,7 @@ Public Module Ui
         Using Fatto As New ManualResetEventSlim
             Coda.Add(Sub()
                          Messaggi.Clear()
+                         Viste.Clear()
                          Gestore = finestra
                          Using Controllo As New Windows.Forms.Timer With {.Interval = 20}
                              AddHandler Controllo.Tick, AddressOf Rispondi
@@ -63,12 +67,35 @@ Public Module Ui
                              Controllo.Stop()
                          End Using
                          RispostaMessaggi = DialogResult.OK
+                         RispostaFile = Nothing
                          Fatto.Set()
                      End Sub)
             Fatto.Wait()
         End Using
         If Errore IsNot Nothing Then ExceptionDispatchInfo.Capture(Errore).Throw()
     End Sub
+
+    Private Sub Gestisci(ByVal Aperta As Form)
+        If Not CampoDialogo.DeclaringType.IsInstanceOfType(Aperta) Then
+            If Gestore Is Nothing Then Aperta.Close() Else Gestore(Aperta)
+            Exit Sub
+        End If
+        Dim Dialogo As Object = CampoDialogo.GetValue(Aperta)
+        If RispostaFile Is Nothing Then
+            Aperta.Close()
+        ElseIf TypeOf Dialogo Is FileDialog Then
+            ' As a user would: the name typed in its box, then Open or Save.
+            Campo(Of ComboBox)(Dialogo, "fileNameComboBox").Text = RispostaFile
+            Campo(Of Button)(Dialogo, "openSaveButton").PerformClick()
+        Else
+            Dialogo.SelectedPath = RispostaFile
+            Aperta.AcceptButton.PerformClick()
+        End If
+    End Sub
+
+    Private Function Campo(Of T)(ByVal Dialogo As Object, ByVal Nome As String) As T
+        Return CType(GetType(FileDialog).GetField(Nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialogo), T)
+    End Function
 
     Private Sub Rispondi(sender As Object, e As EventArgs)
         For Each Aperta As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -79,7 +106,7 @@ Public Module Ui
                 Aperta.DialogResult = RispostaMessaggi
             Else
                 ' Posted, so that this tick ends before the window's own modal windows open.
-                Aperta.BeginInvoke(If(Gestore, Sub(f As Form) f.Close()), Aperta)
+                Aperta.BeginInvoke(New Action(Of Form)(AddressOf Gestisci), Aperta)
             End If
         Next
         Viste.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)

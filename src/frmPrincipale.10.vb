@@ -1,0 +1,4 @@
+Partial Public Class frmPrincipale
+    Private Sub SalvaWord()
+    End Sub
+End Class
