@@ -181,10 +181,10 @@ Partial Public Class frmPrincipale
         NumeroSollecitazioni = LineInput(NumeroFile)
         'dimensiona vettore sollecitazioni
         If NumeroSollecitazioni > 0 Then
-            ' ReDim to N gives indices 0..N, and loads are stored from index 1. For example, 3
-            ' loads make 4 slots and slot 0 is left unused. ReDim without Preserve also drops the
-            ' loads of the previously open project.
-            ReDim SollecitazioniProgetto(NumeroSollecitazioni)
+            ' ReDim to MaxSollecitazioni leaves the free slots that Input > Sollecitazioni adds
+            ' to, and loads are stored from index 1. ReDim without Preserve also drops the loads
+            ' of the previously open project.
+            ReDim SollecitazioniProgetto(MaxSollecitazioni)
 
             'read_Sollecitazione
             For i As Integer = 1 To NumeroSollecitazioni
@@ -256,19 +256,19 @@ Partial Public Class frmPrincipale
         SezioneBaseInput.AcciaioEsistente.UtilizzoFC = LineInput(NumeroFile)
         SezioneBaseInput.AcciaioEsistente.UtilizzoGammaS = LineInput(NumeroFile)
 
-        'read_AcciaioEsistenteIntervento
-        SezioneInterventoInput.AcciaioEsistente.E = LineInput(NumeroFile)
-        SezioneInterventoInput.AcciaioEsistente.eu = LineInput(NumeroFile)
-        SezioneInterventoInput.AcciaioEsistente.eyd = LineInput(NumeroFile)
-        SezioneInterventoInput.AcciaioEsistente.FC = LineInput(NumeroFile)
-        SezioneInterventoInput.AcciaioEsistente.fyd = LineInput(NumeroFile)
-        SezioneInterventoInput.AcciaioEsistente.fyk = LineInput(NumeroFile)
-        SezioneInterventoInput.AcciaioEsistente.fym = LineInput(NumeroFile)
-        SezioneInterventoInput.AcciaioEsistente.GammaS = LineInput(NumeroFile)
-        SezioneInterventoInput.AcciaioEsistente.LivelloConoscenza = LineInput(NumeroFile)
-        SezioneInterventoInput.AcciaioEsistente.Sigla = LineInput(NumeroFile)
-        SezioneInterventoInput.AcciaioEsistente.UtilizzoFC = LineInput(NumeroFile)
-        SezioneInterventoInput.AcciaioEsistente.UtilizzoGammaS = LineInput(NumeroFile)
+        'read_AcciaioIntegrativoBase
+        SezioneBaseInput.AcciaioIntegrativo.E = LineInput(NumeroFile)
+        SezioneBaseInput.AcciaioIntegrativo.eu = LineInput(NumeroFile)
+        SezioneBaseInput.AcciaioIntegrativo.eyd = LineInput(NumeroFile)
+        SezioneBaseInput.AcciaioIntegrativo.FC = LineInput(NumeroFile)
+        SezioneBaseInput.AcciaioIntegrativo.fyd = LineInput(NumeroFile)
+        SezioneBaseInput.AcciaioIntegrativo.fyk = LineInput(NumeroFile)
+        SezioneBaseInput.AcciaioIntegrativo.fym = LineInput(NumeroFile)
+        SezioneBaseInput.AcciaioIntegrativo.GammaS = LineInput(NumeroFile)
+        SezioneBaseInput.AcciaioIntegrativo.LivelloConoscenza = LineInput(NumeroFile)
+        SezioneBaseInput.AcciaioIntegrativo.Sigla = LineInput(NumeroFile)
+        SezioneBaseInput.AcciaioIntegrativo.UtilizzoFC = LineInput(NumeroFile)
+        SezioneBaseInput.AcciaioIntegrativo.UtilizzoGammaS = LineInput(NumeroFile)
         'read_CalcestruzzoIntervento
         SezioneInterventoInput.Calcestruzzo.Alfa = LineInput(NumeroFile)
         SezioneInterventoInput.Calcestruzzo.E = LineInput(NumeroFile)
