@@ -1,0 +1,225 @@
+Imports System.IO
+
+''' <summary>
+''' File menu: Salva and Apri (the project file), Ridimensiona finestre and Chiudi.
+''' </summary>
+Public Class FileTest
+
+    ' Un progetto con sezione a T, armature, degrado, ripristino, armature integrative, tre
+    ' sollecitazioni e materiali diversi da quelli iniziali, come lo lasciano le finestre di input.
+    Private Shared Sub PreparaProgetto()
+        With SezioneBaseInput
+            .Tipo = "T" : .B1 = 200 : .B2 = 300 : .B3 = 200 : .H1 = 450 : .H2 = 150 : .H3 = 0
+            .NumeroArmatureEsistenti = 4
+            Dim Barre(,) As Double = {{240, 40, 16}, {460, 40, 20}, {40, 560, 14}, {660, 560, 14}}
+            For i As Integer = 1 To 4
+                .X_ArmatureEsistenti(i) = Barre(i - 1, 0)
+                .Y_ArmatureEsistenti(i) = Barre(i - 1, 1)
+                .Diametro_ArmatureEsistenti(i) = Barre(i - 1, 2)
+                .Area_ArmatureEsistenti(i) = Math.Round(Math.PI * Barre(i - 1, 2) ^ 2 / 4, 2)
+                .DiametroDegradato_ArmatureEsistenti(i) = Barre(i - 1, 2)
+            Next
+            .DiametroDegradato_ArmatureEsistenti(1) = 12
+            .Degrado1 = 20 : .Degrado2 = 15 : .Degrado5 = 10 : .Degrado8 = 15
+            .Ripristino1 = 30 : .Ripristino2 = 25 : .Ripristino8 = 25
+            .NumeroArmatureIntegrative = 2
+            For i As Integer = 1 To 2
+                .X_ArmatureIntegrative(i) = 200 + 100 * i
+                .Y_ArmatureIntegrative(i) = 5
+                .Diametro_ArmatureIntegrative(i) = 12
+                .Area_ArmatureIntegrative(i) = 113.1
+            Next
+            .Nx = 40 : .Ny = 35
+            .Calcestruzzo.fck = 20 : .Calcestruzzo.fcm = 18.5 : .Calcestruzzo.Utilizzo_FC = True : .Calcestruzzo.FC = 1.2
+            .Calcestruzzo.LivelloConoscenza = "LC2" : .Calcestruzzo.Calcola_fcd()
+            .AcciaioEsistente.Sigla = "FeB38k" : .AcciaioEsistente.fyk = 375 : .AcciaioEsistente.Calcola_fyd() : .AcciaioEsistente.Calcola_eyd()
+            .AcciaioIntegrativo.E = 210000 : .AcciaioIntegrativo.Calcola_eyd()
+            .ProdottoRipristino.Nome = "MALTA R4" : .ProdottoRipristino.fck = 55 : .ProdottoRipristino.Calcola_fcd()
+        End With
+        SezioneInterventoInput.InizializzaCome(SezioneBaseInput)
+        With SezioneInterventoInput
+            .Ripristinata = True
+            .Nx = 45 : .Ny = 50
+        End With
+        N1 = 25 : N2 = 30 : N_Chi = 60
+        Dim Carichi(,) As Double = {{500, 120, 30}, {1000, -80, 50}, {200, 60, -40}}
+        NumeroSollecitazioni = 3
+        For i As Integer = 1 To 3
+            SollecitazioniProgetto(i) = New Sollecitazione With {.N = Carichi(i - 1, 0), .MX = Carichi(i - 1, 1), .MY = Carichi(i - 1, 2)}
+        Next
+    End Sub
+
+    ' Ogni proprietà dei materiali delle due sezioni di input.
+    Private Shared Function Materiali() As String
+        Dim Righe As New List(Of String)
+        For Each Sez As Sezione In {SezioneBaseInput, SezioneInterventoInput}
+            For Each Materiale As Object In {Sez.Calcestruzzo, Sez.ProdottoRipristino, Sez.AcciaioEsistente, Sez.AcciaioIntegrativo}
+                For Each Proprieta In Materiale.GetType().GetProperties()
+                    Righe.Add(Proprieta.Name & "=" & CStr(Proprieta.GetValue(Materiale)))
+                Next
+            Next
+        Next
+        Return String.Join(";", Righe)
+    End Function
+
+    Private Shared Sub Salva(ByVal Percorso As String)
+        Ui.RispostaFile = Percorso
+        Ui.Esegui(Sub() Finestre.frmPrincipale.MnuSalva.PerformClick())
+    End Sub
+
+    Private Shared Function Titolo() As String
+        Dim Testo As String = Nothing
+        Ui.Esegui(Sub() Testo = Finestre.frmPrincipale.Text)
+        Return Testo
+    End Function
+
+    Private Shared Sub Apri(ByVal Percorso As String)
+        Ui.RispostaFile = Percorso
+        Ui.Esegui(Sub() Finestre.frmPrincipale.MnuApri.PerformClick())
+    End Sub
+
+    <Fact>
+    Public Sub SalvaEApriRestituisconoOgniDato()
+        Dim Primo As String = Path.GetFullPath("Trave.S4R"), Secondo As String = Path.GetFullPath("Trave2.S4R")
+        Ui.NuovoProgetto()
+        Ui.Esegui(AddressOf PreparaProgetto)
+        Dim MaterialiSalvati As String = Materiali()
+        Salva(Primo)
+        Assert.Equal("STRUCTURE.4R - " & Primo, Titolo())
+
+        ' Programma riavviato: i valori di partenza, e nessuno di quelli salvati in memoria.
+        Ui.NuovoProgetto()
+        Ui.Esegui(Sub()
+                      SezioneInterventoInput.Ripristinata = False
+                      N1 = 20 : N2 = 20 : N_Chi = 50
+                  End Sub)
+        Assert.Equal("STRUCTURE.4R - File senza nome", Titolo())
+        Apri(Primo)
+        Assert.Empty(Ui.Messaggi)
+        Assert.Equal("STRUCTURE.4R - " & Primo, Titolo())
+        Assert.Equal("T", SezioneBaseInput.Tipo)
+        Assert.Equal(12.0, SezioneBaseInput.DiametroDegradato_ArmatureEsistenti(1))
+        Assert.Equal(-80.0, SollecitazioniProgetto(2).MX)
+        Assert.Equal(MaterialiSalvati, Materiali())
+
+        ' Salvato di nuovo, il progetto aperto dà lo stesso file, riga per riga.
+        Salva(Secondo)
+        Assert.Equal(File.ReadAllLines(Primo), File.ReadAllLines(Secondo))
+    End Sub
+
+    <Fact>
+    Public Sub ApriRifiutaUnFileSenzaIntestazioneELasciaIlProgetto()
+        Dim Estraneo As String = Path.GetFullPath("Estraneo.S4R")
+        File.WriteAllLines(Estraneo, {"Structure.4R-GA-2019", "T", "100"})
+        Ui.NuovoProgetto()
+        Ui.Esegui(AddressOf PreparaProgetto)
+        Dim Prima As String = Materiali()
+        Apri(Estraneo)
+        Assert.Equal({"File non valido"}, Ui.Messaggi)
+        Assert.Equal("STRUCTURE.4R - File senza nome", Titolo())
+        Assert.Equal("T", SezioneBaseInput.Tipo)
+        Assert.Equal(450.0, SezioneBaseInput.H1)
+        Assert.Equal(3, NumeroSollecitazioni)
+        Assert.Equal(Prima, Materiali())
+    End Sub
+
+    <Fact>
+    Public Sub DopoApriSiAggiungeUnaSollecitazione()
+        Dim Progetto As String = Path.GetFullPath("Carichi.S4R")
+        Ui.NuovoProgetto()
+        Ui.Esegui(AddressOf PreparaProgetto)
+        Salva(Progetto)
+        Ui.NuovoProgetto()
+        Apri(Progetto)
+        Ui.Esegui(Sub()
+                      Finestre.frmPrincipale.SollecitazioniNMToolStripMenuItem.PerformClick()
+                      With Finestre.frmSollecitazioni
+                          .txtNsd.Text = "300" : .txtMsdX.Text = "40" : .txtMsdY.Text = "-20"
+                          .btnAggiungi.PerformClick()
+                          Assert.Equal(4, .dgvSollecitazioni.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                          Assert.Equal(CStr(MaxSollecitazioni - 4), .lblDisponibili.Text)
+                          .Close()
+                      End With
+                  End Sub)
+        Assert.Empty(Ui.Messaggi)
+        Assert.Equal(4, NumeroSollecitazioni)
+        Assert.Equal(-20.0, SollecitazioniProgetto(4).MY)
+        Assert.Equal(1000.0, SollecitazioniProgetto(2).N)
+    End Sub
+
+    ' File > Ridimensiona finestre con il valore scritto; la finestra resta aperta se lo rifiuta.
+    Private Shared Sub Ridimensiona(ByVal Valore As String)
+        Ui.Esegui(Sub() Finestre.frmPrincipale.RidimensionaFinestreToolStripMenuItem.PerformClick(),
+                  Sub(finestra)
+                      Finestre.frmRidimensionaFinestre.txtFattoreScala.Text = Valore
+                      Finestre.frmRidimensionaFinestre.btnConferma.PerformClick()
+                      If finestra.Visible Then finestra.Close()
+                  End Sub)
+    End Sub
+
+    ' Dimensioni, minime e massime della finestra principale e dimensioni di frmDegrado.
+    Private Shared Function Dimensioni() As Size()
+        Dim Lette As Size() = Nothing
+        Ui.Esegui(Sub()
+                      With Finestre.frmPrincipale
+                          Lette = {.Size, .MinimumSize, .MaximumSize, Finestre.frmDegrado.Size}
+                      End With
+                  End Sub)
+        Return Lette
+    End Function
+
+    <Fact>
+    Public Sub RidimensionaFinestreScalaEPoiRipristina()
+        Ui.NuovoProgetto()
+        Dim Principale As Size = DimensioniOriginarieForm(18), Degrado As Size = DimensioniOriginarieForm(7)
+        Dim Ridotta As New Size(CInt(Principale.Width * 0.8), CInt(Principale.Height * 0.8))
+        Try
+            Ridimensiona("80")
+            Assert.Empty(Ui.Messaggi)
+            Assert.Equal(80, FattoreScalaPercentuale)
+            Assert.Equal({Ridotta, Ridotta, Ridotta, New Size(CInt(Degrado.Width * 0.8), CInt(Degrado.Height * 0.8))}, Dimensioni())
+
+            ' Vuoto o fuori misura: rifiutato, e le finestre restano come sono.
+            For Each Valore As String In {"", "30", "400"}
+                Ridimensiona(Valore)
+                Assert.Single(Ui.Messaggi)
+                Assert.StartsWith("Valore del fattore di scala non valido", Ui.Messaggi(0))
+                Assert.Equal(80, FattoreScalaPercentuale)
+                Assert.Equal(Ridotta, Dimensioni()(0))
+            Next
+        Finally
+            Ridimensiona("100")
+        End Try
+        Assert.Equal(100, FattoreScalaPercentuale)
+        Assert.Equal({Principale, Principale, Principale, Degrado}, Dimensioni())
+    End Sub
+
+    ' File > Chiudi con la risposta data; dice se la finestra principale è rimasta aperta.
+    Private Shared Function Chiudi(ByVal Risposta As DialogResult, ByVal Percorso As String) As Boolean
+        Dim Aperta As Boolean
+        Ui.RispostaMessaggi = Risposta
+        Ui.RispostaFile = Percorso
+        Ui.Esegui(Sub()
+                      Dim Principale As Form = Finestre.frmPrincipale
+                      Finestre.frmPrincipale.ChiudiToolStripMenuItem1.PerformClick()
+                      Aperta = Principale.Visible And Not Principale.IsDisposed
+                  End Sub)
+        Assert.Equal({"Vuoi salvare il progetto prima di uscire?"}, Ui.Messaggi)
+        Return Aperta
+    End Function
+
+    <Fact>
+    Public Sub ChiudiChiedeDiSalvare()
+        Dim Progetto As String = Path.GetFullPath("Chiuso.S4R")
+        Ui.NuovoProgetto()
+        ' Annulla: la finestra resta aperta; No: si chiude senza salvare.
+        Assert.True(Chiudi(DialogResult.Cancel, Progetto))
+        Assert.False(Chiudi(DialogResult.No, Progetto))
+        Assert.False(File.Exists(Progetto))
+        ' Sì: salva, poi si chiude.
+        Ui.NuovoProgetto()
+        Assert.False(Chiudi(DialogResult.Yes, Progetto))
+        Assert.Equal("Structure.4R-GA-2020", File.ReadLines(Progetto).First())
+    End Sub
+
+End Class
