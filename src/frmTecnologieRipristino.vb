@@ -1,11 +1,17 @@
 Partial Public Class frmTecnologieRipristino
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmTecnologieRipristino_Load(sender As Object, e As EventArgs)
+    Private Sub frmTecnologieRipristino_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Running on load makes the preselection match the intervention's stored product every
         ' time the form opens, not the designer's defaults.
         AggiornaListaProdotti()
+
+        ' The designer writes the factors with a comma; they take the culture's separator, as the
+        ' other values on this form do, or CDbl reads "0,85" as 85 where the separator is a point.
+        txtAlfaCC.Text = Replace(txtAlfaCC.Text, ",", Chr(Sep))
+        txtGammaC.Text = Replace(txtGammaC.Text, ",", Chr(Sep))
+        txtGammaT.Text = Replace(txtGammaT.Text, ",", Chr(Sep))
 
     End Sub
 
@@ -187,10 +193,10 @@ Partial Public Class frmTecnologieRipristino
     End Sub
 
     ''' <summary>
-    ''' Re-enables the main window, which is expected to be disabled while this one is open. No
-    ''' other line here re-enables it, so any other way of leaving this form must do the same.
+    ''' Re-enables the main window, which is expected to be disabled while this one is open. It
+    ''' runs on every close, the confirm and the close box alike.
     ''' </summary>
-    Private Sub frmTecnologieRipristino_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub frmTecnologieRipristino_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         frmPrincipale.Enabled = True
     End Sub
 
