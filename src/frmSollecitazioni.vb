@@ -233,7 +233,7 @@ Public Class frmSollecitazioni
         End If
         If e.KeyChar = "," Or e.KeyChar = "." Then
             ' Comma and period both become Sep, so either key types the same separator.
-            Code = Asc(Sep)
+            Code = Sep
         End If
         ' A separator cannot be the first character.
         If txtNsd.TextLength = 0 And (Code = 46 Or Code = 44) Then Code = 0
@@ -259,7 +259,7 @@ Public Class frmSollecitazioni
             Code = 0
         End If
         If e.KeyChar = "," Or e.KeyChar = "." Then
-            Code = Asc(Sep)
+            Code = Sep
         End If
         If txtMsdX.TextLength = 0 And (Code = 46 Or Code = 44) Then Code = 0
         If txtMsdX.TextLength = 1 Then
@@ -281,7 +281,7 @@ Public Class frmSollecitazioni
             Code = 0
         End If
         If e.KeyChar = "," Or e.KeyChar = "." Then
-            Code = Asc(Sep)
+            Code = Sep
         End If
         If txtMsdY.TextLength = 0 And (Code = 46 Or Code = 44) Then Code = 0
         If txtMsdY.TextLength = 1 Then
