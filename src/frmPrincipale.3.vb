@@ -310,7 +310,7 @@ Partial Public Class frmPrincipale
         SezioneIntervento_90.DefinisciCoordinate()
         SezioneIntervento_90.Calcola_GeometriaSezione()
         SezioneIntervento_90.ModificaRiferimento()
-        SezioneIntervento_90.RuotaSezione(0.0)
+        SezioneIntervento_90.RuotaSezione(90.0)
 
         If SezioneIntervento_90.NumeroArmatureEsistenti > 0 Then
             For i As Integer = 1 To SezioneIntervento_90.NumeroArmatureEsistenti
