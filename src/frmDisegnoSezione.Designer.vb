@@ -200,7 +200,7 @@ Partial Class frmDisegnoSezione
         Me.lblLegendaIntervento.Location = New System.Drawing.Point(42, 132)
         Me.lblLegendaIntervento.Name = "lblLegendaIntervento"
         Me.lblLegendaIntervento.TabIndex = 0
-        Me.lblLegendaIntervento.Text = "Contorno di intervento"
+        Me.lblLegendaIntervento.Text = "Contorno ripristinato"
         '
         'lblColoreEsistenti
         '
