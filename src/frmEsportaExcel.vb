@@ -4,6 +4,28 @@ Partial Public Class frmEsportaExcel
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' Saves the forces-and-checks sheet as an EXCEL workbook where the user picks: Excel gets a new
+    ''' workbook, its sheet becomes scheda6 and SchedaSollecitazioni fills it.
+    ''' </summary>
+    Private Sub btnEsporta_Click(sender As Object, e As EventArgs) Handles btnEsporta.Click
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Try
+            Dim programma As Excel.Application = CreateObject("Excel.Application")
+            Dim cartella As Excel.Workbook = programma.Workbooks.Add()
+            scheda6 = cartella.ActiveSheet
+            SchedaSollecitazioni()
+            cartella.SaveAs(SaveFileDialog1.FileName)
+            cartella.Close()
+            programma.Quit()
+        Catch ex As Exception
+            MsgBox("Errore nell'esportazione dei dati EXCEL", MsgBoxStyle.Critical, "STRUCTURE.4R")
+            Exit Sub
+        End Try
+        MsgBox("Dati salvati in " & SaveFileDialog1.FileName, MsgBoxStyle.Information, "STRUCTURE.4R")
+        Me.Close()
+    End Sub
+
+    ''' <summary>
     ''' Writes the forces-and-checks sheet into scheda6: a heading, then three tables (original,
     ''' degraded and repaired section) with one row per load case. Each table holds a bold title
     ''' row, a label row, a unit row, then rows 1 to NumeroSollecitazioni. The arrays are read from
@@ -138,10 +160,10 @@ Partial Public Class frmEsportaExcel
             scheda6.Cells(RigaAttuale + i, 2).value = SollecitazioniProgetto(i).N
             scheda6.Cells(RigaAttuale + i, 3).value = SollecitazioniProgetto(i).MX
             scheda6.Cells(RigaAttuale + i, 4).value = ORI_MXrdS(i)
-            scheda6.Cells(RigaAttuale + i, 5).value = ORI_MXrdS(i)
+            scheda6.Cells(RigaAttuale + i, 5).value = ORI_MXrdI(i)
             scheda6.Cells(RigaAttuale + i, 6).value = SollecitazioniProgetto(i).MY
             scheda6.Cells(RigaAttuale + i, 7).value = ORI_MYrdS(i)
-            scheda6.Cells(RigaAttuale + i, 8).value = ORI_MYrdS(i)
+            scheda6.Cells(RigaAttuale + i, 8).value = ORI_MYrdI(i)
             scheda6.Cells(RigaAttuale + i, 9).value = Alfa_ORI(i)
             ' A check value above 1 fails. It is shown as the text "> 1" on salmon, not as a
             ' number. A value of exactly 1 passes and is written as a number on green.
@@ -252,10 +274,10 @@ Partial Public Class frmEsportaExcel
             scheda6.Cells(RigaAttuale + i, 2).value = SollecitazioniProgetto(i).N
             scheda6.Cells(RigaAttuale + i, 3).value = SollecitazioniProgetto(i).MX
             scheda6.Cells(RigaAttuale + i, 4).value = DEG_MXrdS(i)
-            scheda6.Cells(RigaAttuale + i, 5).value = DEG_MXrdS(i)
+            scheda6.Cells(RigaAttuale + i, 5).value = DEG_MXrdI(i)
             scheda6.Cells(RigaAttuale + i, 6).value = SollecitazioniProgetto(i).MY
             scheda6.Cells(RigaAttuale + i, 7).value = DEG_MYrdS(i)
-            scheda6.Cells(RigaAttuale + i, 8).value = DEG_MYrdS(i)
+            scheda6.Cells(RigaAttuale + i, 8).value = DEG_MYrdI(i)
             scheda6.Cells(RigaAttuale + i, 9).value = Alfa_DEG(i)
             scheda6.Cells(RigaAttuale + i, 10).value = DEG_Verifica(i)
             ' The same check threshold and colours as the original section apply here.
@@ -361,10 +383,10 @@ Partial Public Class frmEsportaExcel
             scheda6.Cells(RigaAttuale + i, 2).value = SollecitazioniProgetto(i).N
             scheda6.Cells(RigaAttuale + i, 3).value = SollecitazioniProgetto(i).MX
             scheda6.Cells(RigaAttuale + i, 4).value = INT_MXrdS(i)
-            scheda6.Cells(RigaAttuale + i, 5).value = INT_MXrdS(i)
+            scheda6.Cells(RigaAttuale + i, 5).value = INT_MXrdI(i)
             scheda6.Cells(RigaAttuale + i, 6).value = SollecitazioniProgetto(i).MY
             scheda6.Cells(RigaAttuale + i, 7).value = INT_MYrdS(i)
-            scheda6.Cells(RigaAttuale + i, 8).value = INT_MYrdS(i)
+            scheda6.Cells(RigaAttuale + i, 8).value = INT_MYrdI(i)
             scheda6.Cells(RigaAttuale + i, 9).value = Alfa_INT(i)
             scheda6.Cells(RigaAttuale + i, 10).value = INT_Verifica(i)
             ' The same check threshold and colours as the other two tables apply to the repaired
