@@ -55,7 +55,7 @@ Public Class frmGeometriaSezione
             g.DrawString("H1", carattere, Brushes.Black, 78, 250)
             ' Each view family writes its own file suffix, so geometry, degraded and strengthened
             ' images sit side by side. Each save replaces the earlier image of the same family.
-            bm.Save(PercorsoDirectory & "\" & SoloNomeFile & "_GeometriaSezione.jpg")
+            bm.Save(PercorsoDirectory & IO.Path.DirectorySeparatorChar & SoloNomeFile & "_GeometriaSezione.jpg")
         ElseIf chkRettangolareCava.Checked Then
             poligono = New Point(3) {}
             poligono(0) = New Point(120, 100)
@@ -98,7 +98,7 @@ Public Class frmGeometriaSezione
             g.DrawString("H1", carattere, Brushes.Black, 28, 245)
             g.DrawString("H2", carattere, Brushes.Black, 78, 348)
             g.DrawString("H3", carattere, Brushes.Black, 78, 245)
-            bm.Save(PercorsoDirectory & "\" & SoloNomeFile & "_GeometriaSezione.jpg")
+            bm.Save(PercorsoDirectory & IO.Path.DirectorySeparatorChar & SoloNomeFile & "_GeometriaSezione.jpg")
         ElseIf chkCircolarePiena.Checked Then
             g.FillEllipse(pennelloGrigio, 100, 100, 300, 300)
             g.DrawEllipse(NeraGrossa, 100, 100, 300, 300)
@@ -109,7 +109,7 @@ Public Class frmGeometriaSezione
             g.DrawString("x", carattereAssi, Brushes.Red, 430, 220)
             g.DrawString("y", carattereAssi, Brushes.Red, 260, 50)
 
-            bm.Save(PercorsoDirectory & "\" & SoloNomeFile & "_GeometriaSezione.jpg")
+            bm.Save(PercorsoDirectory & IO.Path.DirectorySeparatorChar & SoloNomeFile & "_GeometriaSezione.jpg")
         ElseIf chkCircolareCava.Checked Then
             g.FillEllipse(pennelloGrigio, 100, 100, 300, 300)
             g.DrawEllipse(NeraGrossa, 100, 100, 300, 300)
@@ -120,7 +120,7 @@ Public Class frmGeometriaSezione
             g.DrawString("x", carattereAssi, Brushes.Red, 430, 220)
             g.DrawString("y", carattereAssi, Brushes.Red, 260, 50)
 
-            bm.Save(PercorsoDirectory & "\" & SoloNomeFile & "_GeometriaSezione.jpg")
+            bm.Save(PercorsoDirectory & IO.Path.DirectorySeparatorChar & SoloNomeFile & "_GeometriaSezione.jpg")
         ElseIf chkT.Checked Then
             ' T section: flange 100..400 by 50..200, web 180..320 down to y=400. The axes meet at
             ' the bottom-left corner of the flange's bounding box (100,400).
@@ -158,7 +158,7 @@ Public Class frmGeometriaSezione
             g.DrawString("H1", carattere, Brushes.Black, 25, 290)
             g.DrawString("H2", carattere, Brushes.Black, 25, 120)
 
-            bm.Save(PercorsoDirectory & "\" & SoloNomeFile & "_GeometriaSezione.jpg")
+            bm.Save(PercorsoDirectory & IO.Path.DirectorySeparatorChar & SoloNomeFile & "_GeometriaSezione.jpg")
         ElseIf chkDegrado1.Checked Then
             poligono = New Point(3) {}
             poligono(0) = New Point(120, 100)
@@ -181,7 +181,7 @@ Public Class frmGeometriaSezione
             g.DrawString("T2", carattere, Brushes.Black, 390, 240)
             g.DrawString("T3", carattere, Brushes.Black, 240, 70)
             g.DrawString("T4", carattere, Brushes.Black, 80, 240)
-            bm.Save(PercorsoDirectory & "\" & SoloNomeFile & "_DegradoSezione.jpg")
+            bm.Save(PercorsoDirectory & IO.Path.DirectorySeparatorChar & SoloNomeFile & "_DegradoSezione.jpg")
         ElseIf chkDegrado2.Checked Then
             poligono = New Point(3) {}
             poligono(0) = New Point(120, 100)
@@ -206,7 +206,7 @@ Public Class frmGeometriaSezione
             g.DrawString("T2", carattere, Brushes.Black, 390, 240)
             g.DrawString("T3", carattere, Brushes.Black, 240, 70)
             g.DrawString("T4", carattere, Brushes.Black, 80, 240)
-            bm.Save(PercorsoDirectory & "\" & SoloNomeFile & "_DegradoSezione.jpg")
+            bm.Save(PercorsoDirectory & IO.Path.DirectorySeparatorChar & SoloNomeFile & "_DegradoSezione.jpg")
         ElseIf chkDegrado3.Checked Then
             g.FillEllipse(pennelloGrigio, 120, 120, 260, 260)
             g.DrawEllipse(NeraGrossa, 120, 120, 260, 260)
@@ -214,7 +214,7 @@ Public Class frmGeometriaSezione
             ' remainder, 20 px in on every side.
             g.DrawEllipse(NeraTratteggio, 100, 100, 300, 300)
             g.DrawString("T1", carattere, Brushes.Black, 240, 410)
-            bm.Save(PercorsoDirectory & "\" & SoloNomeFile & "_DegradoSezione.jpg")
+            bm.Save(PercorsoDirectory & IO.Path.DirectorySeparatorChar & SoloNomeFile & "_DegradoSezione.jpg")
         ElseIf chkDegrado4.Checked Then
             g.FillEllipse(pennelloGrigio, 120, 120, 260, 260)
             g.DrawEllipse(NeraGrossa, 120, 120, 260, 260)
@@ -222,7 +222,7 @@ Public Class frmGeometriaSezione
             g.FillEllipse(pennelloBianco, 200, 200, 100, 100)
             g.DrawEllipse(NeraGrossa, 200, 200, 100, 100)
             g.DrawString("T1", carattere, Brushes.Black, 240, 410)
-            bm.Save(PercorsoDirectory & "\" & SoloNomeFile & "_DegradoSezione.jpg")
+            bm.Save(PercorsoDirectory & IO.Path.DirectorySeparatorChar & SoloNomeFile & "_DegradoSezione.jpg")
         ElseIf chkDegrado5.Checked Then
             ' The ninth point repeats the first. DrawPolygon closes the shape anyway, so the
             ' repeat adds no edge.
@@ -262,7 +262,7 @@ Public Class frmGeometriaSezione
             g.DrawString("T6", carattere, Brushes.Black, 55, 120)
             g.DrawString("T7", carattere, Brushes.Black, 120, 210)
             g.DrawString("T8", carattere, Brushes.Black, 135, 300)
-            bm.Save(PercorsoDirectory & "\" & SoloNomeFile & "_DegradoSezione.jpg")
+            bm.Save(PercorsoDirectory & IO.Path.DirectorySeparatorChar & SoloNomeFile & "_DegradoSezione.jpg")
         ElseIf chkIntervento1.Checked Then
             poligono = New Point(3) {}
             poligono(0) = New Point(120, 100)
@@ -289,7 +289,7 @@ Public Class frmGeometriaSezione
             g.DrawString("R2", carattere, Brushes.Black, 390, 240)
             g.DrawString("R3", carattere, Brushes.Black, 240, 70)
             g.DrawString("R4", carattere, Brushes.Black, 80, 240)
-            bm.Save(PercorsoDirectory & "\" & SoloNomeFile & "_InterventoSezione.jpg")
+            bm.Save(PercorsoDirectory & IO.Path.DirectorySeparatorChar & SoloNomeFile & "_InterventoSezione.jpg")
         ElseIf chkIntervento2.Checked Then
             poligono = New Point(3) {}
             poligono(0) = New Point(120, 100)
@@ -319,7 +319,7 @@ Public Class frmGeometriaSezione
             g.DrawString("R2", carattere, Brushes.Black, 390, 240)
             g.DrawString("R3", carattere, Brushes.Black, 240, 70)
             g.DrawString("R4", carattere, Brushes.Black, 80, 240)
-            bm.Save(PercorsoDirectory & "\" & SoloNomeFile & "_InterventoSezione.jpg")
+            bm.Save(PercorsoDirectory & IO.Path.DirectorySeparatorChar & SoloNomeFile & "_InterventoSezione.jpg")
         ElseIf chkIntervento3.Checked Then
             ' Same layering as the rectangle: a maroon 300 px disc, then a grey 260 px disc,
             ' leaving a 20 px ring.
@@ -332,7 +332,7 @@ Public Class frmGeometriaSezione
             g.DrawLine(RossaSottile, 250, 50, 250, 420)
             g.DrawString("x", carattereAssi, Brushes.Red, 430, 220)
             g.DrawString("y", carattereAssi, Brushes.Red, 260, 50)
-            bm.Save(PercorsoDirectory & "\" & SoloNomeFile & "_InterventoSezione.jpg")
+            bm.Save(PercorsoDirectory & IO.Path.DirectorySeparatorChar & SoloNomeFile & "_InterventoSezione.jpg")
         ElseIf chkIntervento4.Checked Then
             g.FillEllipse(pennelloBordeau, 100, 100, 300, 300)
             g.FillEllipse(pennelloGrigio, 120, 120, 260, 260)
@@ -345,7 +345,7 @@ Public Class frmGeometriaSezione
             g.DrawLine(RossaSottile, 250, 50, 250, 420)
             g.DrawString("x", carattereAssi, Brushes.Red, 430, 220)
             g.DrawString("y", carattereAssi, Brushes.Red, 260, 50)
-            bm.Save(PercorsoDirectory & "\" & SoloNomeFile & "_InterventoSezione.jpg")
+            bm.Save(PercorsoDirectory & IO.Path.DirectorySeparatorChar & SoloNomeFile & "_InterventoSezione.jpg")
         ElseIf chkIntervento5.Checked Then
             poligono = New Point(8) {}
             poligono(0) = New Point(100, 50)
@@ -383,7 +383,7 @@ Public Class frmGeometriaSezione
             g.DrawString("R6", carattere, Brushes.Black, 55, 120)
             g.DrawString("R7", carattere, Brushes.Black, 120, 210)
             g.DrawString("R8", carattere, Brushes.Black, 135, 300)
-            bm.Save(PercorsoDirectory & "\" & SoloNomeFile & "_InterventoSezione.jpg")
+            bm.Save(PercorsoDirectory & IO.Path.DirectorySeparatorChar & SoloNomeFile & "_InterventoSezione.jpg")
 
         End If
 

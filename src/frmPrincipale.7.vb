@@ -73,9 +73,9 @@ Partial Public Class frmPrincipale
                     Try
                         Dim h As Integer
                         ' With "C:\Lavori\Trave.v2.S4R" this keeps "Trave": the text after the
-                        ' last backslash, cut at its first dot. A name without a dot makes
+                        ' last path separator, cut at its first dot. A name without a dot makes
                         ' Substring throw, so the fallback name is used.
-                        h = PercorsoFile.LastIndexOf(CType("\", Char))
+                        h = PercorsoFile.LastIndexOf(Path.DirectorySeparatorChar)
                         SoloNomeFile = PercorsoFile.Substring(h + 1)
                         h = SoloNomeFile.IndexOf(".")
                         SoloNomeFile = SoloNomeFile.Substring(0, h)
@@ -83,7 +83,7 @@ Partial Public Class frmPrincipale
                         SoloNomeFile = "Progetto4R"
                     End Try
                     ' The picked folder plus the bare project name, e.g. "D:\Rel\Trave".
-                    PercorsoFileWord = PercorsoFileWord & "\" & SoloNomeFile
+                    PercorsoFileWord = PercorsoFileWord & Path.DirectorySeparatorChar & SoloNomeFile
 
                     Try
                         ' SalvaWord errors get their own message instead of the outer generic one.
