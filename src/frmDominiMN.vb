@@ -113,9 +113,11 @@ Public Class frmDominiMN
         'Domini e legenda, poi i punti di progetto numerati
         Dim Nomi As String() = {"Originaria", "Degrado", "Intervento"}
         Dim Colori As Color() = {Color.Blue, Color.Red, Color.Green}
+        'Spessori decrescenti, così le curve che coincidono restano visibili tutte e tre
+        Dim Spessori As Single() = {4.5!, 3.0!, 1.5!}
         g.SetClip(Grafico)
         For k As Integer = 0 To 2
-            Using Penna As New Pen(Colori(k), 2 * Scala)
+            Using Penna As New Pen(Colori(k), Spessori(k) * Scala)
                 If Domini(k).Elementi > 1 Then
                     Dim Punti(Domini(k).Elementi - 1) As PointF
                     For j As Integer = 1 To Domini(k).Elementi
