@@ -29,6 +29,7 @@ Public Module Ui
     Private ReadOnly CampoTesto As FieldInfo = GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic).GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
     Private Gestore As Action(Of Form)
     Private ReadOnly Viste As New HashSet(Of Form)
+    Private ReadOnly Risposte As New List(Of Form)
 
     Sub New()
         ' The program reads c4R.S4R from the working directory: the tests run in an empty one.
@@ -66,6 +67,12 @@ Public Module Ui
                              End Try
                              Controllo.Stop()
                          End Using
+                         ' Mono leaves an answered message box undisposed and owned by its window; if
+                         ' the finalizer disposes it at exit, that window's fonts may already be gone.
+                         For Each Risposta As Form In Risposte
+                             Risposta.Dispose()
+                         Next
+                         Risposte.Clear()
                          RispostaMessaggi = DialogResult.OK
                          RispostaFile = Nothing
                          Fatto.Set()
@@ -103,6 +110,7 @@ Public Module Ui
             Viste.Add(Aperta)
             If CampoTesto.DeclaringType.IsInstanceOfType(Aperta) Then
                 Messaggi.Add(CStr(CampoTesto.GetValue(Aperta)))
+                Risposte.Add(Aperta)
                 Aperta.DialogResult = RispostaMessaggi
             Else
                 ' Posted, so that this tick ends before the window's own modal windows open.
