@@ -43,7 +43,7 @@ Partial Public Class frmPrincipale
             If Dom.M(j) > Dom.Mmax Then Dom.Mmax = Dom.M(j)
         Next
         Dom.Nmin = Dom.N(1)
-        Dom.Nmax = Dom.N(Dom.Elementi / 2)
+        Dom.Nmax = Dom.N(Dom.Elementi \ 2)
     End Sub
 
     ''' <summary>
