@@ -171,7 +171,7 @@ Partial Class frmDiscretizzazione
         Me.lblDescrizioneN1.Location = New System.Drawing.Point(141, 28)
         Me.lblDescrizioneN1.Name = "lblDescrizioneN1"
         Me.lblDescrizioneN1.TabIndex = 0
-        Me.lblDescrizioneN1.Text = "piani del dominio M-N, tratto 1"
+        Me.lblDescrizioneN1.Text = "piani del dominio attorno a etu"
         '
         'lblN2
         '
@@ -195,7 +195,7 @@ Partial Class frmDiscretizzazione
         Me.lblDescrizioneN2.Location = New System.Drawing.Point(141, 58)
         Me.lblDescrizioneN2.Name = "lblDescrizioneN2"
         Me.lblDescrizioneN2.TabIndex = 0
-        Me.lblDescrizioneN2.Text = "piani del dominio M-N, tratto 2"
+        Me.lblDescrizioneN2.Text = "piani attorno a ecu e a ec2"
         '
         'lblN_Chi
         '

@@ -58,12 +58,20 @@ Public Class frmDiscretizzazione
 
         ' The fibre arrays of every Sezione are sized by NumeroMassimoFibreX/Y, and a diagram holds
         ' at most NumeroMassimoPuntiMomentoCurvatura points. N_Chi = 1 would leave only the
-        ' ultimate point.
+        ' ultimate point; N1 and N2 divide the domain's ranges of strain.
         If Not Converti(txtNx, "Nx", 1, NumeroMassimoFibreX, Nx) Then Exit Sub
         If Not Converti(txtNy, "Ny", 1, NumeroMassimoFibreY, Ny) Then Exit Sub
-        If Not Converti(txtN1, "N1", 1, NumeroMassimoPuntiDominio, Passi1) Then Exit Sub
-        If Not Converti(txtN2, "N2", 1, NumeroMassimoPuntiDominio, Passi2) Then Exit Sub
+        If Not Converti(txtN1, "N1", 1, NumeroMassimoPuntiDominio \ 2 - 1, Passi1) Then Exit Sub
+        If Not Converti(txtN2, "N2", 1, NumeroMassimoPuntiDominio \ 2 - 1, Passi2) Then Exit Sub
         If Not Converti(txtN_Chi, "N_Chi", 2, NumeroMassimoPuntiMomentoCurvatura, PassiChi) Then Exit Sub
+
+        ' Each branch of a domain takes up to N1 + 2 * N2 + 1 planes (CalcolaDominioRetto) and the
+        ' domain twice that, within the NumeroMassimoPuntiDominio points of a DominioRetto.
+        If 2 * (Passi1 + 2 * Passi2 + 1) > NumeroMassimoPuntiDominio Then
+            MsgBox("Valori di N1 e N2 non validi: N1 + 2 x N2 deve essere al massimo " & (NumeroMassimoPuntiDominio \ 2 - 1))
+            txtN2.Text = ""
+            Exit Sub
+        End If
 
         SezioneBaseInput.Nx = Nx
         SezioneBaseInput.Ny = Ny

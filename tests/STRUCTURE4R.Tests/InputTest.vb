@@ -112,11 +112,15 @@ Public Class InputTest
                           .txtN_Chi.Text = "1"
                           .btnConferma.PerformClick()
                           .txtN_Chi.Text = "60"
+                          .txtN2.Text = "240"
+                          .btnConferma.PerformClick()
+                          .txtN2.Text = "15"
                           .btnConferma.PerformClick()
                       End With
                   End Sub)
         Assert.Equal("30,30", Letti)
-        Assert.Equal({"Valore di Nx non valido (da 1 a 100)", "Valore di N_Chi non valido (da 2 a 200)"}, Ui.Messaggi)
+        Assert.Equal({"Valore di Nx non valido (da 1 a 100)", "Valore di N_Chi non valido (da 2 a 200)",
+                      "Valori di N1 e N2 non validi: N1 + 2 x N2 deve essere al massimo 499"}, Ui.Messaggi)
         Assert.Equal("40,40,40,40,25,15,60", String.Join(",", SezioneBaseInput.Nx, SezioneBaseInput.Ny, SezioneInterventoInput.Nx, SezioneInterventoInput.Ny, N1, N2, N_Chi))
     End Sub
 
