@@ -41,7 +41,13 @@ Public Class MaterialiTest
                       Assert.Equal({"30", "0.0001"}, {Finestre.frmCalcestruzzo.txtfck.Text, Finestre.frmCalcestruzzo.txtetU.Text})
                       Finestre.frmCalcestruzzo.Close()
                       Assert.True(Finestre.frmPrincipale.Enabled)
+                      ' Elabora builds its sections with it.
+                      Finestre.frmPrincipale.AnalizzaSezioneToolStripMenuItem.PerformClick()
+                      For Each Sezione In {SezioneOriginaria_0, SezioneDegrado_90, SezioneIntervento_0}
+                          Assert.Equal(17, Sezione.Calcestruzzo.fcd)
+                      Next
                   End Sub)
+        Assert.Equal({"Geometria elaborata correttamente"}, Ui.Messaggi)
     End Sub
 
     <Fact>
