@@ -82,6 +82,14 @@ Public Module Ui
         If Errore IsNot Nothing Then ExceptionDispatchInfo.Capture(Errore).Throw()
     End Sub
 
+    ' A window that closes may open again within the same Esegui: it is answered anew then.
+    Private Sub Nascosta(sender As Object, e As EventArgs)
+        Dim Finestra As Form = DirectCast(sender, Form)
+        If Finestra.Visible Then Exit Sub
+        RemoveHandler Finestra.VisibleChanged, AddressOf Nascosta
+        Viste.Remove(Finestra)
+    End Sub
+
     Private Sub Gestisci(ByVal Aperta As Form)
         If Not CampoDialogo.DeclaringType.IsInstanceOfType(Aperta) Then
             If Gestore Is Nothing Then Aperta.Close() Else Gestore(Aperta)
@@ -108,6 +116,7 @@ Public Module Ui
         For Each Aperta As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not Aperta.Visible OrElse Not Aperta.Modal OrElse Viste.Contains(Aperta) Then Continue For
             Viste.Add(Aperta)
+            AddHandler Aperta.VisibleChanged, AddressOf Nascosta
             If CampoTesto.DeclaringType.IsInstanceOfType(Aperta) Then
                 Messaggi.Add(CStr(CampoTesto.GetValue(Aperta)))
                 Risposte.Add(Aperta)
