@@ -720,7 +720,9 @@ Public Class frmCalcolaMomentoCurvatura
 
                             End If
 
-                        ElseIf ValoreN3 < Nsd Then
+                        ElseIf (ValoreN3 < Nsd) = (ValoreN1 < Nsd) Then
+                            ' The midpoint replaces the end on its own side of Nsd: Epsilon1 is
+                            ' the side of ValoreN1, also when the stepping went down from above.
 
                             Epsilon1 = Epsilon3
                             Epsilon2 = Epsilon2
