@@ -3,10 +3,12 @@ Public Class MomentoCurvaturaTest
     ''' <summary>
     ''' The default 300 x 300 section with four bars Ø16 at 40 from the faces, decay of 20 on the
     ''' top entered in frmDegrado and a repair layer of 30 on the top entered in frmIntervento,
-    ''' then Analisi > Elabora and Analisi > Domini di Resistenza. No diagram is left from other tests.
+    ''' then Analisi > Elabora and Analisi > Domini di Resistenza, with the starting discretisation
+    ''' (20 + 20 domain planes, 50 curvature steps). No diagram is left from other tests.
     ''' </summary>
     Private Sub SezioneConDomini()
         Ui.NuovoProgetto()
+        N1 = 20 : N2 = 20 : N_Chi = 50
         For Each D As MomentoCurvatura In {MomentoCurvaturaOriginaria_X_0, MomentoCurvaturaDegrado_X_0, MomentoCurvaturaIntervento_X_0,
                                            MomentoCurvaturaOriginaria_X_90, MomentoCurvaturaDegrado_X_90, MomentoCurvaturaIntervento_X_90}
             D.Elementi = 0
