@@ -14,9 +14,9 @@ Public Class frmMomentoCurvaturaGriglia
         Tasto = Asc(e.KeyChar)
         If Tasto < 48 And Tasto <> 24 And Tasto <> 8 And e.KeyChar <> "." And e.KeyChar <> "," Then Tasto = 0
         If Tasto > 57 Then Tasto = 0
-        ' Comma and period are both replaced by the first character of Sep, so whichever key is
+        ' Comma and period are both replaced by the decimal separator Sep, so whichever key is
         ' pressed, the curvature step keeps one separator style.
-        If e.KeyChar = "," Or e.KeyChar = "." Then Tasto = Asc(Sep)
+        If e.KeyChar = "," Or e.KeyChar = "." Then Tasto = Sep
         If Me.txtXgrid.TextLength = 0 And (Tasto = 46 Or Tasto = 44) Then Tasto = 0
         If Me.txtXgrid.TextLength = 1 Then If Tasto = 48 Then If Me.txtXgrid.Text.Substring(0, 1) = "0" Then Tasto = 0
         If (Tasto = 46 Or Tasto = 44) And Me.txtXgrid.Text.IndexOf(".") > 0 Then Tasto = 0

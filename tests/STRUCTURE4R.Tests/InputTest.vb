@@ -1,17 +1,8 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The Input menu: each window opened from its menu item, given values as a user types them, and
 ''' the sections read back; then the values each window refuses.
 ''' </summary>
 Public Class InputTest
-
-    ''' <summary>A key typed in a box, as its KeyPress handlers see it; returns the key they let in.</summary>
-    Private Shared Function Tasto(ByVal Casella As TextBox, ByVal Carattere As Char) As Char
-        Dim Evento As New KeyPressEventArgs(Carattere)
-        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Casella, {Evento})
-        Return Evento.KeyChar
-    End Function
 
     <Fact>
     Public Sub GeometriaSezioneScriveLaSezioneATERiabilitaLaFinestraPrincipale()

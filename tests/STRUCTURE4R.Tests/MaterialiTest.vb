@@ -1,5 +1,4 @@
 Imports System.Net.NetworkInformation
-Imports System.Reflection
 
 ''' <summary>
 ''' Materiali menu: concrete, existing steel, added steel and repair products, each window opened
@@ -79,19 +78,13 @@ Public Class MaterialiTest
 
     <Fact>
     Public Sub UnaLetteraAlPostoDiUnNumeroVieneRifiutata()
-        Dim Tasto As MethodInfo = GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance)
-        Dim Digita = Function(Casella As TextBox, c As Char)
-                         Dim Evento As New KeyPressEventArgs(c)
-                         Tasto.Invoke(Casella, {Evento})
-                         Return Evento.KeyChar
-                     End Function
         Ui.NuovoProgetto()
         Ui.Esegui(Sub()
                       Dim fck As Double = SezioneBaseInput.Calcestruzzo.fck
                       Finestre.frmPrincipale.MnuCalcestruzzo.PerformClick()
                       With Finestre.frmCalcestruzzo
                           ' Typed: the letter is dropped, a comma becomes the separator.
-                          Assert.Equal({Chr(0), "5"c, "."c}, {Digita(.txtfck, "x"c), Digita(.txtfck, "5"c), Digita(.txtfck, ","c)})
+                          Assert.Equal({Chr(0), "5"c, "."c}, {Ui.Tasto(.txtfck, "x"c), Ui.Tasto(.txtfck, "5"c), Ui.Tasto(.txtfck, ","c)})
                           ' Pasted: Conferma refuses it, writes nothing and stays open.
                           .txtfck.Text = "3O"
                           .btnConferma.PerformClick()
@@ -103,7 +96,7 @@ Public Class MaterialiTest
                       Assert.True(Finestre.frmPrincipale.Enabled)
                       Finestre.frmPrincipale.MnuAcciaioEsistente.PerformClick()
                       With Finestre.frmAcciaio
-                          Assert.Equal(Chr(0), Digita(.txtGammaS, "x"c))
+                          Assert.Equal(Chr(0), Ui.Tasto(.txtGammaS, "x"c))
                           .txtGammaS.Text = "1,l5"
                           .btnConferma.PerformClick()
                           Assert.True(.Visible)

@@ -186,6 +186,8 @@ Public Class MomentoCurvaturaTest
                               Finestre.frmMomentoCurvaturaGriglia.txtXgrid.Text = ""
                               Finestre.frmMomentoCurvaturaGriglia.btnOK.PerformClick()
                               Aperte.Add(CStr(Finestra.Visible))
+                              Finestre.frmMomentoCurvaturaGriglia.txtXgrid.Text = "1"
+                              Aperte.Add(Ui.Tasto(Finestre.frmMomentoCurvaturaGriglia.txtXgrid, "."c))
                               Finestre.frmMomentoCurvaturaGriglia.txtXgrid.Text = "100"
                               Finestre.frmMomentoCurvaturaGriglia.btnOK.PerformClick()
                           Case "frmMomentoCurvaturaValoriLimite"
@@ -195,7 +197,7 @@ Public Class MomentoCurvaturaTest
                       End Select
                       If Finestra.Visible Then Finestra.Close()
                   End Sub)
-        Assert.Equal({"frmMomentoCurvatura", "frmMomentoCurvaturaLimitiAssi", "frmMomentoCurvaturaGriglia", "True", "False", "frmMomentoCurvaturaValoriLimite"}, Aperte)
+        Assert.Equal({"frmMomentoCurvatura", "frmMomentoCurvaturaLimitiAssi", "frmMomentoCurvaturaGriglia", "True", ChrW(Sep), "False", "frmMomentoCurvaturaValoriLimite"}, Aperte)
         Assert.Equal({"Limiti degli assi o intervalli della griglia non validi"}, Ui.Messaggi)
         ' Le tre curve: blu l'originaria, rossa la degradata, verde quella di intervento
         Assert.All({0, 1, 2}, Sub(Canale) Assert.True(Pixel(Automatico, Canale) > 300))

@@ -108,6 +108,13 @@ Public Module Ui
         End If
     End Sub
 
+    ''' <summary>A key typed in a box, as its KeyPress handlers see it; returns the key they let in.</summary>
+    Public Function Tasto(ByVal Casella As TextBox, ByVal Carattere As Char) As Char
+        Dim Evento As New KeyPressEventArgs(Carattere)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Casella, {Evento})
+        Return Evento.KeyChar
+    End Function
+
     Private Function Campo(Of T)(ByVal Dialogo As Object, ByVal Nome As String) As T
         Return CType(GetType(FileDialog).GetField(Nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialogo), T)
     End Function
