@@ -29,6 +29,7 @@ Public Module Ui
     Private ReadOnly CampoTesto As FieldInfo = GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic).GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
     Private Gestore As Action(Of Form)
     Private ReadOnly Viste As New HashSet(Of Form)
+    Private ReadOnly Risposte As New List(Of Form)
 
     Sub New()
         ' The program reads c4R.S4R from the working directory: the tests run in an empty one.
@@ -66,6 +67,12 @@ Public Module Ui
                              End Try
                              Controllo.Stop()
                          End Using
+                         ' Mono leaves an answered message box undisposed and owned by its window; if
+                         ' the finalizer disposes it at exit, that window's fonts may already be gone.
+                         For Each Risposta As Form In Risposte
+                             Risposta.Dispose()
+                         Next
+                         Risposte.Clear()
                          RispostaMessaggi = DialogResult.OK
                          RispostaFile = Nothing
                          Fatto.Set()
@@ -73,6 +80,14 @@ Public Module Ui
             Fatto.Wait()
         End Using
         If Errore IsNot Nothing Then ExceptionDispatchInfo.Capture(Errore).Throw()
+    End Sub
+
+    ' A window that closes may open again within the same Esegui: it is answered anew then.
+    Private Sub Nascosta(sender As Object, e As EventArgs)
+        Dim Finestra As Form = DirectCast(sender, Form)
+        If Finestra.Visible Then Exit Sub
+        RemoveHandler Finestra.VisibleChanged, AddressOf Nascosta
+        Viste.Remove(Finestra)
     End Sub
 
     Private Sub Gestisci(ByVal Aperta As Form)
@@ -93,6 +108,13 @@ Public Module Ui
         End If
     End Sub
 
+    ''' <summary>A key typed in a box, as its KeyPress handlers see it; returns the key they let in.</summary>
+    Public Function Tasto(ByVal Casella As TextBox, ByVal Carattere As Char) As Char
+        Dim Evento As New KeyPressEventArgs(Carattere)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Casella, {Evento})
+        Return Evento.KeyChar
+    End Function
+
     Private Function Campo(Of T)(ByVal Dialogo As Object, ByVal Nome As String) As T
         Return CType(GetType(FileDialog).GetField(Nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialogo), T)
     End Function
@@ -101,8 +123,10 @@ Public Module Ui
         For Each Aperta As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not Aperta.Visible OrElse Not Aperta.Modal OrElse Viste.Contains(Aperta) Then Continue For
             Viste.Add(Aperta)
+            AddHandler Aperta.VisibleChanged, AddressOf Nascosta
             If CampoTesto.DeclaringType.IsInstanceOfType(Aperta) Then
                 Messaggi.Add(CStr(CampoTesto.GetValue(Aperta)))
+                Risposte.Add(Aperta)
                 Aperta.DialogResult = RispostaMessaggi
             Else
                 ' Posted, so that this tick ends before the window's own modal windows open.
