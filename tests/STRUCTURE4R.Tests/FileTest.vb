@@ -6,7 +6,8 @@ Imports System.IO
 Public Class FileTest
 
     ' Un progetto con sezione a T, armature, degrado, ripristino, armature integrative, tre
-    ' sollecitazioni e materiali diversi da quelli iniziali, come lo lasciano le finestre di input.
+    ' sollecitazioni e materiali diversi da quelli iniziali: geometria, armature e materiali come
+    ' li scrivono le loro finestre, il resto dalle finestre del menu Input.
     Private Shared Sub PreparaProgetto()
         With SezioneBaseInput
             .Tipo = "T" : .B1 = 200 : .B2 = 300 : .B3 = 200 : .H1 = 450 : .H2 = 150 : .H3 = 0
@@ -19,35 +20,63 @@ Public Class FileTest
                 .Area_ArmatureEsistenti(i) = Math.Round(Math.PI * Barre(i - 1, 2) ^ 2 / 4, 2)
                 .DiametroDegradato_ArmatureEsistenti(i) = Barre(i - 1, 2)
             Next
-            .DiametroDegradato_ArmatureEsistenti(1) = 12
-            .Degrado1 = 20 : .Degrado2 = 15 : .Degrado5 = 10 : .Degrado8 = 15
-            .Ripristino1 = 30 : .Ripristino2 = 25 : .Ripristino8 = 25
-            .NumeroArmatureIntegrative = 2
-            For i As Integer = 1 To 2
-                .X_ArmatureIntegrative(i) = 200 + 100 * i
-                .Y_ArmatureIntegrative(i) = 5
-                .Diametro_ArmatureIntegrative(i) = 12
-                .Area_ArmatureIntegrative(i) = 113.1
-            Next
-            .Nx = 40 : .Ny = 35
+            .DiametroDegradato_ArmatureEsistenti(2) = 16
             .Calcestruzzo.fck = 20 : .Calcestruzzo.fcm = 18.5 : .Calcestruzzo.Utilizzo_FC = True : .Calcestruzzo.FC = 1.2
             .Calcestruzzo.LivelloConoscenza = "LC2" : .Calcestruzzo.Calcola_fcd()
             .AcciaioEsistente.Sigla = "FeB38k" : .AcciaioEsistente.fyk = 375 : .AcciaioEsistente.Calcola_fyd() : .AcciaioEsistente.Calcola_eyd()
             .AcciaioIntegrativo.E = 210000 : .AcciaioIntegrativo.Calcola_eyd()
             .ProdottoRipristino.Nome = "MALTA R4" : .ProdottoRipristino.fck = 55 : .ProdottoRipristino.Calcola_fcd()
+            .DefinisciCoordinate()
         End With
         SezioneInterventoInput.InizializzaCome(SezioneBaseInput)
-        With SezioneInterventoInput
-            .Ripristinata = True
-            .Nx = 45 : .Ny = 50
-        End With
+        SezioneInterventoInput.DefinisciCoordinate()
+        SezioneInterventoInput.ModificaRiferimento()
+        SezioneBaseInput.Nx = 40 : SezioneBaseInput.Ny = 35 : SezioneInterventoInput.Nx = 45 : SezioneInterventoInput.Ny = 50
         N1 = 25 : N2 = 30 : N_Chi = 60
-        Dim Carichi(,) As Double = {{500, 120, 30}, {1000, -80, 50}, {200, 60, -40}}
-        NumeroSollecitazioni = 3
-        For i As Integer = 1 To 3
-            SollecitazioniProgetto(i) = New Sollecitazione With {.N = Carichi(i - 1, 0), .MX = Carichi(i - 1, 1), .MY = Carichi(i - 1, 2)}
+        With Finestre.frmPrincipale
+            .DegradoToolStripMenuItem.PerformClick()
+            Scrivi({Finestre.frmDegrado.txtT1, Finestre.frmDegrado.txtT2, Finestre.frmDegrado.txtT3, Finestre.frmDegrado.txtT4,
+                    Finestre.frmDegrado.txtT5, Finestre.frmDegrado.txtT6, Finestre.frmDegrado.txtT7, Finestre.frmDegrado.txtT8}, "20,15,0,0,10,0,0,15")
+            Finestre.frmDegrado.btnConferma.PerformClick()
+            .RipristinoToolStripMenuItem.PerformClick()
+            Scrivi({Finestre.frmIntervento.txtR1, Finestre.frmIntervento.txtR2, Finestre.frmIntervento.txtR3, Finestre.frmIntervento.txtR4,
+                    Finestre.frmIntervento.txtR5, Finestre.frmIntervento.txtR6, Finestre.frmIntervento.txtR7, Finestre.frmIntervento.txtR8}, "30,25,0,0,0,0,0,25")
+            Finestre.frmIntervento.btnConferma.PerformClick()
+            .ArmatureIntegrativeToolStripMenuItem.PerformClick()
+            With Finestre.frmInserisciArmatureIntegrative
+                For Each X As String In {"300", "400"}
+                    Scrivi({ .txtX, .txtY, .txtDiametro}, X & ",5,12")
+                    .btnAggiungi.PerformClick()
+                Next
+                .Close()
+            End With
+            .SollecitazioniNMToolStripMenuItem.PerformClick()
+            With Finestre.frmSollecitazioni
+                For Each Carico As String In {"500,120,30", "1000,-80,50", "200,60,-40"}
+                    Scrivi({ .txtNsd, .txtMsdX, .txtMsdY}, Carico)
+                    .btnAggiungi.PerformClick()
+                Next
+                .Close()
+            End With
+        End With
+    End Sub
+
+    Private Shared Sub Scrivi(ByVal Caselle As TextBox(), ByVal Valori As String)
+        For i As Integer = 0 To Caselle.Length - 1
+            Caselle(i).Text = Valori.Split(","c)(i)
         Next
     End Sub
+
+    ' Analisi > Elabora e Domini di Resistenza; le verifiche delle tre sollecitazioni.
+    Private Shared Function Verifiche() As String
+        Ui.Esegui(Sub()
+                      Finestre.frmPrincipale.AnalizzaSezioneToolStripMenuItem.PerformClick()
+                      Finestre.frmPrincipale.DominiDiResistenzaToolStripMenuItem.PerformClick()
+                  End Sub)
+        Assert.Equal({"Geometria elaborata correttamente", "Elaborazione dei domini completata"}, Ui.Messaggi)
+        Return String.Join(";", Enumerable.Range(1, 3).Select(Function(i) String.Join(",", ORI_Verifica(i), DEG_Verifica(i), INT_Verifica(i),
+                           ORI_MXrdS(i), DEG_MYrdI(i), INT_MXrdI(i), INT_MYrdS(i)))) & ";" & String.Join(",", Nrd_ORI, Nrd_DEG, Nrd_INT)
+    End Function
 
     ' Ogni proprietà dei materiali delle due sezioni di input.
     Private Shared Function Materiali() As String
@@ -80,10 +109,10 @@ Public Class FileTest
 
     <Fact>
     Public Sub SalvaEApriRestituisconoOgniDato()
-        Dim Primo As String = Path.GetFullPath("Trave.S4R"), Secondo As String = Path.GetFullPath("Trave2.S4R")
         Ui.NuovoProgetto()
+        Dim Primo As String = Path.GetFullPath("Trave.S4R"), Secondo As String = Path.GetFullPath("Trave2.S4R")
         Ui.Esegui(AddressOf PreparaProgetto)
-        Dim MaterialiSalvati As String = Materiali()
+        Dim MaterialiSalvati As String = Materiali(), VerificheSalvate As String = Verifiche()
         Salva(Primo)
         Assert.Equal("STRUCTURE.4R - " & Primo, Titolo())
 
@@ -98,9 +127,10 @@ Public Class FileTest
         Assert.Empty(Ui.Messaggi)
         Assert.Equal("STRUCTURE.4R - " & Primo, Titolo())
         Assert.Equal("T", SezioneBaseInput.Tipo)
-        Assert.Equal(12.0, SezioneBaseInput.DiametroDegradato_ArmatureEsistenti(1))
+        Assert.Equal(16.0, SezioneBaseInput.DiametroDegradato_ArmatureEsistenti(2))
         Assert.Equal(-80.0, SollecitazioniProgetto(2).MX)
         Assert.Equal(MaterialiSalvati, Materiali())
+        Assert.Equal(VerificheSalvate, Verifiche())
 
         ' Salvato di nuovo, il progetto aperto dà lo stesso file, riga per riga.
         Salva(Secondo)
@@ -109,9 +139,9 @@ Public Class FileTest
 
     <Fact>
     Public Sub ApriRifiutaUnFileSenzaIntestazioneELasciaIlProgetto()
+        Ui.NuovoProgetto()
         Dim Estraneo As String = Path.GetFullPath("Estraneo.S4R")
         File.WriteAllLines(Estraneo, {"Structure.4R-GA-2019", "T", "100"})
-        Ui.NuovoProgetto()
         Ui.Esegui(AddressOf PreparaProgetto)
         Dim Prima As String = Materiali()
         Apri(Estraneo)
@@ -125,8 +155,8 @@ Public Class FileTest
 
     <Fact>
     Public Sub DopoApriSiAggiungeUnaSollecitazione()
-        Dim Progetto As String = Path.GetFullPath("Carichi.S4R")
         Ui.NuovoProgetto()
+        Dim Progetto As String = Path.GetFullPath("Carichi.S4R")
         Ui.Esegui(AddressOf PreparaProgetto)
         Salva(Progetto)
         Ui.NuovoProgetto()
@@ -210,8 +240,8 @@ Public Class FileTest
 
     <Fact>
     Public Sub ChiudiChiedeDiSalvare()
-        Dim Progetto As String = Path.GetFullPath("Chiuso.S4R")
         Ui.NuovoProgetto()
+        Dim Progetto As String = Path.GetFullPath("Chiuso.S4R")
         ' Annulla: la finestra resta aperta; No: si chiude senza salvare.
         Assert.True(Chiudi(DialogResult.Cancel, Progetto))
         Assert.False(Chiudi(DialogResult.No, Progetto))
