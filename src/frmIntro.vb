@@ -63,7 +63,7 @@ Public Class frmIntro
         PW = pwb
     End Function
 
-    Private Function SystemSerialNumber() As String
+    Friend Function SystemSerialNumber() As String
         Dim wmi As Object
         Dim serials As Object
 
