@@ -145,4 +145,35 @@ Public Module ModuloPrincipale
         Return Finestra.Size
     End Function
 
+    ''' <summary>
+    ''' Key filter of the decimal boxes: digits, backspace (8) and Ctrl+X (24) pass; point and comma
+    ''' both type the decimal separator Chr(Sep), once and not as the first character. Any other
+    ''' key is replaced by Chr(0).
+    ''' </summary>
+    Public Sub FiltraTastoDecimale(ByVal Casella As TextBox, ByVal e As KeyPressEventArgs)
+        If e.KeyChar = "." Or e.KeyChar = "," Then
+            e.KeyChar = Chr(Sep)
+            If Casella.TextLength = 0 Or Casella.Text.Contains(Chr(Sep)) Then e.KeyChar = Chr(0)
+        ElseIf Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 24) Then
+            e.KeyChar = Chr(0)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Converts a box to a number. A value that does not convert returns False; with Avvisa it
+    ''' also shows "Valore di Nome non valido" and clears the box.
+    ''' </summary>
+    Public Function ConvertiValore(ByVal Casella As TextBox, ByVal Nome As String, ByRef Valore As Double, ByVal Avvisa As Boolean) As Boolean
+        Try
+            Valore = CDbl(Casella.Text)
+        Catch ex As Exception
+            If Avvisa Then
+                MsgBox("Valore di " & Nome & " non valido")
+                Casella.Text = ""
+            End If
+            Return False
+        End Try
+        Return True
+    End Function
+
 End Module

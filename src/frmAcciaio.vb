@@ -31,9 +31,9 @@ Public Class frmAcciaio
     ''' </summary>
     Private Function LeggiValori(ByVal Materiale As Acciaio, ByVal Avvisa As Boolean) As Boolean
         Dim fyk, fym, E, eu, GammaS, FC As Double
-        If Not (Converti(txtfyk, "fyk", fyk, Avvisa) AndAlso Converti(txtfym, "fym", fym, Avvisa) AndAlso
-                Converti(txtE, "E", E, Avvisa) AndAlso Converti(txteu, "εu", eu, Avvisa) AndAlso
-                Converti(txtGammaS, "γs", GammaS, Avvisa) AndAlso Converti(txtFC, "FC", FC, Avvisa)) Then Return False
+        If Not (ConvertiValore(txtfyk, "fyk", fyk, Avvisa) AndAlso ConvertiValore(txtfym, "fym", fym, Avvisa) AndAlso
+                ConvertiValore(txtE, "E", E, Avvisa) AndAlso ConvertiValore(txteu, "εu", eu, Avvisa) AndAlso
+                ConvertiValore(txtGammaS, "γs", GammaS, Avvisa) AndAlso ConvertiValore(txtFC, "FC", FC, Avvisa)) Then Return False
         With Materiale
             .Sigla = txtSigla.Text
             .fyk = fyk
@@ -52,19 +52,6 @@ Public Class frmAcciaio
             .Calcola_eyd()
             .eu = eu
         End With
-        Return True
-    End Function
-
-    Private Function Converti(ByVal Casella As TextBox, ByVal Nome As String, ByRef Valore As Double, ByVal Avvisa As Boolean) As Boolean
-        Try
-            Valore = CDbl(Casella.Text)
-        Catch ex As Exception
-            If Avvisa Then
-                MsgBox("Valore di " & Nome & " non valido")
-                Casella.Text = ""
-            End If
-            Return False
-        End Try
         Return True
     End Function
 
@@ -102,13 +89,7 @@ Public Class frmAcciaio
     ''' </summary>
     Private Sub Numero_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtfyk.KeyPress, txtfym.KeyPress, txtE.KeyPress, txteu.KeyPress,
             txtGammaS.KeyPress, txtFC.KeyPress
-        Dim Casella As TextBox = sender
-        If e.KeyChar = "." Or e.KeyChar = "," Then
-            e.KeyChar = Chr(Sep)
-            If Casella.TextLength = 0 Or Casella.Text.Contains(Chr(Sep)) Then e.KeyChar = Chr(0)
-        ElseIf Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 24) Then
-            e.KeyChar = Chr(0)
-        End If
+        FiltraTastoDecimale(sender, e)
     End Sub
 
     Private Sub btnConferma_Click(sender As Object, e As EventArgs) Handles btnConferma.Click

@@ -40,12 +40,12 @@ Public Class frmCalcestruzzo
     ''' </summary>
     Private Function LeggiValori(ByVal Materiale As Calcestruzzo, ByVal Avvisa As Boolean) As Boolean
         Dim fck, fcm, ftk, E, Alfa, GammaC, GammaT, FC, ec2, ecU, etU As Double
-        If Not (Converti(txtfck, "fck", fck, Avvisa) AndAlso Converti(txtfcm, "fcm", fcm, Avvisa) AndAlso
-                Converti(txtftk, "ftk", ftk, Avvisa) AndAlso Converti(txtE, "E", E, Avvisa) AndAlso
-                Converti(txtAlfaCC, "αcc", Alfa, Avvisa) AndAlso Converti(txtGammaC, "γc", GammaC, Avvisa) AndAlso
-                Converti(txtGammaT, "γt", GammaT, Avvisa) AndAlso Converti(txtFC, "FC", FC, Avvisa) AndAlso
-                Converti(txtec2, "εc2", ec2, Avvisa) AndAlso Converti(txtecU, "εcU", ecU, Avvisa) AndAlso
-                Converti(txtetU, "εtU", etU, Avvisa)) Then Return False
+        If Not (ConvertiValore(txtfck, "fck", fck, Avvisa) AndAlso ConvertiValore(txtfcm, "fcm", fcm, Avvisa) AndAlso
+                ConvertiValore(txtftk, "ftk", ftk, Avvisa) AndAlso ConvertiValore(txtE, "E", E, Avvisa) AndAlso
+                ConvertiValore(txtAlfaCC, "αcc", Alfa, Avvisa) AndAlso ConvertiValore(txtGammaC, "γc", GammaC, Avvisa) AndAlso
+                ConvertiValore(txtGammaT, "γt", GammaT, Avvisa) AndAlso ConvertiValore(txtFC, "FC", FC, Avvisa) AndAlso
+                ConvertiValore(txtec2, "εc2", ec2, Avvisa) AndAlso ConvertiValore(txtecU, "εcU", ecU, Avvisa) AndAlso
+                ConvertiValore(txtetU, "εtU", etU, Avvisa)) Then Return False
         With Materiale
             .fck = fck
             .fcm = fcm
@@ -71,19 +71,6 @@ Public Class frmCalcestruzzo
             .Calcola_fcd()
             .Calcola_ftd()
         End With
-        Return True
-    End Function
-
-    Private Function Converti(ByVal Casella As TextBox, ByVal Nome As String, ByRef Valore As Double, ByVal Avvisa As Boolean) As Boolean
-        Try
-            Valore = CDbl(Casella.Text)
-        Catch ex As Exception
-            If Avvisa Then
-                MsgBox("Valore di " & Nome & " non valido")
-                Casella.Text = ""
-            End If
-            Return False
-        End Try
         Return True
     End Function
 
@@ -113,7 +100,7 @@ Public Class frmCalcestruzzo
     ''' </summary>
     Private Sub txtfck_TextChanged(sender As Object, e As EventArgs) Handles txtfck.TextChanged
         Dim fck As Double
-        If Converti(txtfck, "fck", fck, False) Then
+        If ConvertiValore(txtfck, "fck", fck, False) Then
             If fck <= 50 Then
                 txtec2.Text = 0.002
                 txtecU.Text = 0.0035
@@ -139,13 +126,7 @@ Public Class frmCalcestruzzo
     ''' </summary>
     Private Sub Numero_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtfck.KeyPress, txtfcm.KeyPress, txtftk.KeyPress, txtE.KeyPress,
             txtAlfaCC.KeyPress, txtGammaC.KeyPress, txtGammaT.KeyPress, txtFC.KeyPress, txtec2.KeyPress, txtecU.KeyPress, txtetU.KeyPress
-        Dim Casella As TextBox = sender
-        If e.KeyChar = "." Or e.KeyChar = "," Then
-            e.KeyChar = Chr(Sep)
-            If Casella.TextLength = 0 Or Casella.Text.Contains(Chr(Sep)) Then e.KeyChar = Chr(0)
-        ElseIf Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 24) Then
-            e.KeyChar = Chr(0)
-        End If
+        FiltraTastoDecimale(sender, e)
     End Sub
 
     Private Sub btnConferma_Click(sender As Object, e As EventArgs) Handles btnConferma.Click

@@ -93,26 +93,11 @@ Public Class frmSezione
     End Sub
 
     ''' <summary>
-    ''' Dimensions in mm: digits, backspace (8) and code 24 pass; '.' and ',' both become Chr(Sep),
-    ''' once and not as the first character. Any other key is replaced by Chr(0).
+    ''' Dimensions in mm take decimal numbers.
     ''' </summary>
     Private Sub txtDimensione_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtB1.KeyPress, txtB2.KeyPress, txtB3.KeyPress,
         txtH1.KeyPress, txtH2.KeyPress, txtH3.KeyPress, txtDiametro1.KeyPress, txtDiametro2.KeyPress
-
-        Dim Casella As TextBox = sender
-        Dim c As Short = Asc(e.KeyChar)
-
-        If e.KeyChar = "." Or e.KeyChar = "," Then
-            c = Sep
-            If Casella.TextLength = 0 Or Casella.Text.Contains(Chr(Sep)) Then c = 0
-        ElseIf c < 48 And Not (c = 24 Or c = 8) Then
-            c = 0
-        ElseIf c > 57 Then
-            c = 0
-        End If
-
-        e.KeyChar = Chr(c)
-
+        FiltraTastoDecimale(sender, e)
     End Sub
 
     ''' <summary>
