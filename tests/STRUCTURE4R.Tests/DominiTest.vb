@@ -15,15 +15,8 @@ Public Class DominiTest
     'Quattro barre da 16 mm FeB44k a 40 mm dai lembi della sezione 300 x 300 di partenza
     Private Shared Sub QuattroBarre()
         Ui.Esegui(Sub()
+                      Ui.BarreEsistenti({{40, 40, 16}, {260, 40, 16}, {260, 260, 16}, {40, 260, 16}})
                       With SezioneBaseInput
-                          .NumeroArmatureEsistenti = 4
-                          For i As Integer = 1 To 4
-                              .X_ArmatureEsistenti(i) = If(i = 1 Or i = 4, 40, 260)
-                              .Y_ArmatureEsistenti(i) = If(i <= 2, 40, 260)
-                              .Diametro_ArmatureEsistenti(i) = 16
-                              .DiametroDegradato_ArmatureEsistenti(i) = 16
-                              .Area_ArmatureEsistenti(i) = 201.06
-                          Next
                           .DefinisciCoordinate()
                       End With
                       SezioneInterventoInput.InizializzaCome(SezioneBaseInput)
@@ -141,22 +134,7 @@ Public Class DominiTest
         QuattroBarre()
         Sollecitazioni({300.0, 30.0, 10.0})
         ' Degrado di 40 mm sul lato inferiore e ripristino di 60 mm: tre domini diversi
-        Ui.Esegui(Sub()
-                      Finestre.frmPrincipale.DegradoToolStripMenuItem.PerformClick()
-                      With Finestre.frmDegrado
-                          For Each Casella As TextBox In {.txtT1, .txtT2, .txtT3, .txtT4, .txtT5, .txtT6, .txtT7, .txtT8}
-                              Casella.Text = If(Casella Is .txtT1, "40", "0")
-                          Next
-                          .btnConferma.PerformClick()
-                      End With
-                      Finestre.frmPrincipale.RipristinoToolStripMenuItem.PerformClick()
-                      With Finestre.frmIntervento
-                          For Each Casella As TextBox In {.txtR1, .txtR2, .txtR3, .txtR4, .txtR5, .txtR6, .txtR7, .txtR8}
-                              Casella.Text = If(Casella Is .txtR1, "60", "0")
-                          Next
-                          .btnConferma.PerformClick()
-                      End With
-                  End Sub)
+        Ui.Esegui(Sub() Ui.DegradoEIntervento("40", "60"))
         ElaboraDomini()
         Dim Aperte As New List(Of String)
         Dim Colori As Integer() = {0, 1, 2}

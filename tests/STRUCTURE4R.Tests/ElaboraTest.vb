@@ -18,34 +18,10 @@ Public Class ElaboraTest
                       With SezioneBaseInput
                           .Tipo = "T"
                           .B1 = 200 : .B2 = 200 : .B3 = 200 : .H1 = 400 : .H2 = 200
-                          .NumeroArmatureEsistenti = 4
-                          Dim Xb() As Double = {0, 230, 370, 30, 570}
-                          Dim Yb() As Double = {0, 30, 30, 570, 570}
-                          For i As Integer = 1 To 4
-                              .X_ArmatureEsistenti(i) = Xb(i)
-                              .Y_ArmatureEsistenti(i) = Yb(i)
-                              .Diametro_ArmatureEsistenti(i) = 16
-                              .DiametroDegradato_ArmatureEsistenti(i) = 16
-                              .Area_ArmatureEsistenti(i) = 201.06
-                          Next
                       End With
+                      Ui.BarreEsistenti({{230, 30, 16}, {370, 30, 16}, {30, 570, 16}, {570, 570, 16}})
+                      Ui.DegradoEIntervento("40,0,0,0,20", "60,0,0,0,20")
                       With Finestre.frmPrincipale
-                          .DegradoToolStripMenuItem.PerformClick()
-                          Dim Degrado = Finestre.frmDegrado
-                          For Each Casella As TextBox In {Degrado.txtT1, Degrado.txtT2, Degrado.txtT3, Degrado.txtT4, Degrado.txtT5, Degrado.txtT6, Degrado.txtT7, Degrado.txtT8}
-                              Casella.Text = "0"
-                          Next
-                          Degrado.txtT1.Text = "40"
-                          Degrado.txtT5.Text = "20"
-                          Degrado.btnConferma.PerformClick()
-                          .RipristinoToolStripMenuItem.PerformClick()
-                          Dim Intervento = Finestre.frmIntervento
-                          For Each Casella As TextBox In {Intervento.txtR1, Intervento.txtR2, Intervento.txtR3, Intervento.txtR4, Intervento.txtR5, Intervento.txtR6, Intervento.txtR7, Intervento.txtR8}
-                              Casella.Text = "0"
-                          Next
-                          Intervento.txtR1.Text = "60"
-                          Intervento.txtR5.Text = "20"
-                          Intervento.btnConferma.PerformClick()
                           .AnalizzaSezioneToolStripMenuItem.PerformClick()
                       End With
                   End Sub)

@@ -28,18 +28,7 @@ Public Class EsportaTest
                               Finestre.frmSollecitazioni.btnAggiungi.PerformClick()
                           Next
                           Finestre.frmSollecitazioni.Close()
-                          .DegradoToolStripMenuItem.PerformClick()
-                          Finestre.frmDegrado.txtT1.Text = "30"
-                          Finestre.frmDegrado.txtT2.Text = "0"
-                          Finestre.frmDegrado.txtT3.Text = "0"
-                          Finestre.frmDegrado.txtT4.Text = "0"
-                          Finestre.frmDegrado.btnConferma.PerformClick()
-                          .RipristinoToolStripMenuItem.PerformClick()
-                          Finestre.frmIntervento.txtR1.Text = "40"
-                          Finestre.frmIntervento.txtR2.Text = "0"
-                          Finestre.frmIntervento.txtR3.Text = "0"
-                          Finestre.frmIntervento.txtR4.Text = "0"
-                          Finestre.frmIntervento.btnConferma.PerformClick()
+                          Ui.DegradoEIntervento("30", "40")
                       End With
                   End Sub)
         Ui.RispostaFile = Path.Combine(Cartella, "Trave.S4R")

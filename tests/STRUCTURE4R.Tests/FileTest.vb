@@ -9,17 +9,9 @@ Public Class FileTest
     ' sollecitazioni e materiali diversi da quelli iniziali: geometria, armature e materiali come
     ' li scrivono le loro finestre, il resto dalle finestre del menu Input.
     Private Shared Sub PreparaProgetto()
+        Ui.BarreEsistenti({{240, 40, 16}, {460, 40, 20}, {40, 560, 14}, {660, 560, 14}})
         With SezioneBaseInput
             .Tipo = "T" : .B1 = 200 : .B2 = 300 : .B3 = 200 : .H1 = 450 : .H2 = 150 : .H3 = 0
-            .NumeroArmatureEsistenti = 4
-            Dim Barre(,) As Double = {{240, 40, 16}, {460, 40, 20}, {40, 560, 14}, {660, 560, 14}}
-            For i As Integer = 1 To 4
-                .X_ArmatureEsistenti(i) = Barre(i - 1, 0)
-                .Y_ArmatureEsistenti(i) = Barre(i - 1, 1)
-                .Diametro_ArmatureEsistenti(i) = Barre(i - 1, 2)
-                .Area_ArmatureEsistenti(i) = Math.Round(Math.PI * Barre(i - 1, 2) ^ 2 / 4, 2)
-                .DiametroDegradato_ArmatureEsistenti(i) = Barre(i - 1, 2)
-            Next
             .DiametroDegradato_ArmatureEsistenti(2) = 16
             .Calcestruzzo.fck = 20 : .Calcestruzzo.fcm = 18.5 : .Calcestruzzo.Utilizzo_FC = True : .Calcestruzzo.FC = 1.2
             .Calcestruzzo.LivelloConoscenza = "LC2" : .Calcestruzzo.Calcola_fcd()
@@ -34,14 +26,7 @@ Public Class FileTest
         SezioneBaseInput.Nx = 40 : SezioneBaseInput.Ny = 35 : SezioneInterventoInput.Nx = 45 : SezioneInterventoInput.Ny = 50
         N1 = 25 : N2 = 30 : N_Chi = 60
         With Finestre.frmPrincipale
-            .DegradoToolStripMenuItem.PerformClick()
-            Scrivi({Finestre.frmDegrado.txtT1, Finestre.frmDegrado.txtT2, Finestre.frmDegrado.txtT3, Finestre.frmDegrado.txtT4,
-                    Finestre.frmDegrado.txtT5, Finestre.frmDegrado.txtT6, Finestre.frmDegrado.txtT7, Finestre.frmDegrado.txtT8}, "20,15,0,0,10,0,0,15")
-            Finestre.frmDegrado.btnConferma.PerformClick()
-            .RipristinoToolStripMenuItem.PerformClick()
-            Scrivi({Finestre.frmIntervento.txtR1, Finestre.frmIntervento.txtR2, Finestre.frmIntervento.txtR3, Finestre.frmIntervento.txtR4,
-                    Finestre.frmIntervento.txtR5, Finestre.frmIntervento.txtR6, Finestre.frmIntervento.txtR7, Finestre.frmIntervento.txtR8}, "30,25,0,0,0,0,0,25")
-            Finestre.frmIntervento.btnConferma.PerformClick()
+            Ui.DegradoEIntervento("20,15,0,0,10,0,0,15", "30,25,0,0,0,0,0,25")
             .ArmatureIntegrativeToolStripMenuItem.PerformClick()
             With Finestre.frmInserisciArmatureIntegrative
                 For Each X As String In {"300", "400"}

@@ -14,33 +14,9 @@ Public Class MomentoCurvaturaTest
             D.Elementi = 0
         Next
         Ui.Esegui(Sub()
-                      With SezioneBaseInput
-                          .NumeroArmatureEsistenti = 4
-                          Dim Xb() As Double = {0, 40, 260, 40, 260}
-                          Dim Yb() As Double = {0, 40, 40, 260, 260}
-                          For i As Integer = 1 To 4
-                              .X_ArmatureEsistenti(i) = Xb(i)
-                              .Y_ArmatureEsistenti(i) = Yb(i)
-                              .Diametro_ArmatureEsistenti(i) = 16
-                              .DiametroDegradato_ArmatureEsistenti(i) = 16
-                              .Area_ArmatureEsistenti(i) = 201.06
-                          Next
-                      End With
+                      Ui.BarreEsistenti({{40, 40, 16}, {260, 40, 16}, {40, 260, 16}, {260, 260, 16}})
+                      Ui.DegradoEIntervento("0,0,20", "0,0,30")
                       With Finestre.frmPrincipale
-                          .DegradoToolStripMenuItem.PerformClick()
-                          Dim Degrado = Finestre.frmDegrado
-                          For Each Casella As TextBox In {Degrado.txtT1, Degrado.txtT2, Degrado.txtT3, Degrado.txtT4, Degrado.txtT5, Degrado.txtT6, Degrado.txtT7, Degrado.txtT8}
-                              Casella.Text = "0"
-                          Next
-                          Degrado.txtT3.Text = "20"
-                          Degrado.btnConferma.PerformClick()
-                          .RipristinoToolStripMenuItem.PerformClick()
-                          Dim Intervento = Finestre.frmIntervento
-                          For Each Casella As TextBox In {Intervento.txtR1, Intervento.txtR2, Intervento.txtR3, Intervento.txtR4, Intervento.txtR5, Intervento.txtR6, Intervento.txtR7, Intervento.txtR8}
-                              Casella.Text = "0"
-                          Next
-                          Intervento.txtR3.Text = "30"
-                          Intervento.btnConferma.PerformClick()
                           .AnalizzaSezioneToolStripMenuItem.PerformClick()
                           .DominiDiResistenzaToolStripMenuItem.PerformClick()
                       End With

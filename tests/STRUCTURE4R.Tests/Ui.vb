@@ -137,6 +137,46 @@ Public Module Ui
     End Sub
 
     ''' <summary>
+    ''' Existing bars as the bar window stores them, in SezioneBaseInput: rows of X, Y, diameter.
+    ''' </summary>
+    Public Sub BarreEsistenti(ByVal Barre(,) As Double)
+        With SezioneBaseInput
+            .NumeroArmatureEsistenti = Barre.GetLength(0)
+            For i As Integer = 1 To .NumeroArmatureEsistenti
+                .X_ArmatureEsistenti(i) = Barre(i - 1, 0)
+                .Y_ArmatureEsistenti(i) = Barre(i - 1, 1)
+                .Diametro_ArmatureEsistenti(i) = Barre(i - 1, 2)
+                .DiametroDegradato_ArmatureEsistenti(i) = Barre(i - 1, 2)
+                .Area_ArmatureEsistenti(i) = Math.Round(Math.PI * Barre(i - 1, 2) ^ 2 / 4, 2)
+            Next
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Input > Degrado calcestruzzo and Input > Soluzione di Intervento as a user fills them: the
+    ''' depths of faces 1 to 8 separated by commas (faces left out are 0), then Conferma in each.
+    ''' </summary>
+    Public Sub DegradoEIntervento(ByVal Degrado As String, ByVal Ripristino As String)
+        Finestre.frmPrincipale.DegradoToolStripMenuItem.PerformClick()
+        With Finestre.frmDegrado
+            Spessori({ .txtT1, .txtT2, .txtT3, .txtT4, .txtT5, .txtT6, .txtT7, .txtT8}, Degrado)
+            .btnConferma.PerformClick()
+        End With
+        Finestre.frmPrincipale.RipristinoToolStripMenuItem.PerformClick()
+        With Finestre.frmIntervento
+            Spessori({ .txtR1, .txtR2, .txtR3, .txtR4, .txtR5, .txtR6, .txtR7, .txtR8}, Ripristino)
+            .btnConferma.PerformClick()
+        End With
+    End Sub
+
+    Private Sub Spessori(ByVal Caselle As TextBox(), ByVal Valori As String)
+        Dim Valore() As String = Valori.Split(","c)
+        For i As Integer = 0 To Caselle.Length - 1
+            Caselle(i).Text = If(i < Valore.Length, Valore(i), "0")
+        Next
+    End Sub
+
+    ''' <summary>
     ''' A fresh main window behind the licence check, as after activation: Load sets the program's
     ''' defaults, then AttivaMenuStepIniziale opens the input step.
     ''' </summary>
