@@ -44,21 +44,8 @@ Public Class frmInserisciArmatureEsistenti
 
         Dim X, Y, Diametro As Double
 
-        Try
-            X = CDbl(txtX.Text)
-        Catch ex As Exception
-            MsgBox("Valore di X non valido")
-            txtX.Text = ""
-            Exit Sub
-        End Try
-
-        Try
-            Y = CDbl(txtY.Text)
-        Catch ex As Exception
-            MsgBox("Valore di Y non valido")
-            txtY.Text = ""
-            Exit Sub
-        End Try
+        If Not ConvertiValore(txtX, "X", X, True) Then Exit Sub
+        If Not ConvertiValore(txtY, "Y", Y, True) Then Exit Sub
 
         Try
             Diametro = CDbl(txtDiametro.Text)
