@@ -49,6 +49,8 @@ Partial Class frmDegradoArmature
         Me.DGVArmatureDegradate.Location = New System.Drawing.Point(187, 46)
         Me.DGVArmatureDegradate.Name = "DGVArmatureDegradate"
         Me.DGVArmatureDegradate.ReadOnly = True
+        ' Mono: after CellClick a click leaves only its cell selected, not the row the buttons read.
+        Me.DGVArmatureDegradate.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DGVArmatureDegradate.Size = New System.Drawing.Size(608, 291)
         Me.DGVArmatureDegradate.TabIndex = 11
         '

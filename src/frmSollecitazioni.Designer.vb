@@ -85,6 +85,8 @@ Partial Class frmSollecitazioni
         DataGridViewCellStyle3.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle3.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.dgvSollecitazioni.RowHeadersDefaultCellStyle = DataGridViewCellStyle3
+        ' Mono: after CellClick a click leaves only its cell selected, not the row the buttons read.
+        Me.dgvSollecitazioni.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.dgvSollecitazioni.Size = New System.Drawing.Size(455, 223)
         Me.dgvSollecitazioni.TabIndex = 0
         '

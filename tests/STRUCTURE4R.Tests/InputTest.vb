@@ -183,12 +183,10 @@ Public Class InputTest
                   Sub(finestra)
                       If TypeOf finestra Is frmDegradoArmature Then
                           With CType(finestra, frmDegradoArmature)
-                              ' The user clicks the second bar; one larger than the bar is refused.
-                              .DGVArmatureDegradate.ClearSelection()
-                              .DGVArmatureDegradate.Rows(1).Selected = True
+                              ' The user clicks a cell of the second bar; one larger than the bar is refused.
+                              Ui.Clic(.DGVArmatureDegradate, 1, 1)
                               .btnInserisci.PerformClick()
-                              .DGVArmatureDegradate.ClearSelection()
-                              .DGVArmatureDegradate.Rows(1).Selected = True
+                              Ui.Clic(.DGVArmatureDegradate, 1, 2)
                               .btnInserisci.PerformClick()
                               .btnOK.PerformClick()
                           End With
@@ -233,8 +231,9 @@ Public Class InputTest
     End Sub
 
     <Fact>
-    Public Sub SollecitazioniAggiungeTreCasiEIlPuntoScriveIlSeparatoreDecimale()
+    Public Sub SollecitazioniAggiungeEliminaTreCasiEIlPuntoScriveIlSeparatoreDecimale()
         Ui.NuovoProgetto()
+        Ui.RispostaMessaggi = DialogResult.Yes
         Ui.Esegui(Sub()
                       Finestre.frmPrincipale.SollecitazioniNMToolStripMenuItem.PerformClick()
                       With Finestre.frmSollecitazioni
@@ -244,12 +243,15 @@ Public Class InputTest
                           Assert.Equal(ChrW(Sep), Tasto(.txtNsd, "."c))
                           Assert.Equal(ChrW(Sep), Tasto(.txtMsdX, ","c))
                           Assert.Equal(ChrW(Sep), Tasto(.txtMsdY, "."c))
-                          For Each Carico As String() In {({"300", "120", "-40"}), ({"500", "200", "80.4"})}
+                          For Each Carico As String() In {({"300", "120", "-40"}), ({"999", "0", "0"}), ({"500", "200", "80.4"})}
                               .txtNsd.Text = Carico(0)
                               .txtMsdX.Text = Carico(1)
                               .txtMsdY.Text = Carico(2)
                               .btnAggiungi.PerformClick()
                           Next
+                          ' The user clicks a cell of the second load and deletes it.
+                          Ui.Clic(.dgvSollecitazioni, 1, 2)
+                          .btnElimina.PerformClick()
                           .txtNsd.Text = "100"
                           .txtMsdX.Text = "-150"
                           .txtMsdY.Text = "0"
@@ -257,7 +259,7 @@ Public Class InputTest
                           Assert.True(.IsDisposed)
                       End With
                   End Sub)
-        Assert.Empty(Ui.Messaggi)
+        Assert.Equal({"Sei sicuro di voler eliminare la sollecitazione selezionata?"}, Ui.Messaggi)
         Assert.Equal("300,120,-40|500,200,80|100,-150,0", String.Join("|", Enumerable.Range(1, NumeroSollecitazioni).Select(
                      Function(i) String.Join(",", SollecitazioniProgetto(i).N, SollecitazioniProgetto(i).MX, SollecitazioniProgetto(i).MY))))
     End Sub

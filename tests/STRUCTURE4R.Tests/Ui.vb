@@ -115,6 +115,15 @@ Public Module Ui
         Return Evento.KeyChar
     End Function
 
+    ''' <summary>A mouse click on a grid's cell, as the grid sees it: down, then up, at its middle.</summary>
+    Public Sub Clic(ByVal Griglia As DataGridView, ByVal Riga As Integer, ByVal Colonna As Integer)
+        Dim Cella As Rectangle = Griglia.GetCellDisplayRectangle(Colonna, Riga, False)
+        Dim Evento As New MouseEventArgs(MouseButtons.Left, 1, Cella.X + Cella.Width \ 2, Cella.Y + Cella.Height \ 2, 0)
+        For Each Metodo As String In {"OnMouseDown", "OnMouseUp"}
+            GetType(DataGridView).GetMethod(Metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Griglia, {Evento})
+        Next
+    End Sub
+
     Private Function Campo(Of T)(ByVal Dialogo As Object, ByVal Nome As String) As T
         Return CType(GetType(FileDialog).GetField(Nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialogo), T)
     End Function
