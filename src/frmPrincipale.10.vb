@@ -94,7 +94,8 @@ Partial Public Class frmPrincipale
         Scrivi("5. Intervento", True, 13)
         Scrivi("Spessori di ripristino: " & String.Join("; ", Enumerable.Range(1, Facce).Select(Function(f) "R" & f & " = " & Valore(Ripristino(f - 1)) & " mm")))
         Righe = New List(Of String())
-        With SezioneInterventoInput
+        ' As the user entered them, in the frame of the existing bars
+        With SezioneBaseInput
             For i As Integer = 1 To .NumeroArmatureIntegrative
                 Righe.Add({CStr(i), Valore(.X_ArmatureIntegrative(i)), Valore(.Y_ArmatureIntegrative(i)), Valore(.Diametro_ArmatureIntegrative(i))})
             Next

@@ -11,8 +11,8 @@ Imports S = DocumentFormat.OpenXml.Spreadsheet
 Public Class EsportaTest
 
     ''' <summary>
-    ''' The default 300 x 300 section with 30 mm of decay and a 40 mm repair on the bottom face and
-    ''' three loads (one that fails, one with a negative MX), saved as Trave.S4R in a new folder,
+    ''' The default 300 x 300 section with 30 mm of decay and a 40 mm repair on the bottom face, an
+    ''' added bar in the repair and three loads (one that fails, one with a negative MX), saved as Trave.S4R in a new folder,
     ''' then Elabora and Domini di Resistenza. Returns the folder.
     ''' </summary>
     Private Shared Function ProgettoVerificato() As String
@@ -29,6 +29,15 @@ Public Class EsportaTest
                           Next
                           Finestre.frmSollecitazioni.Close()
                           Ui.DegradoEIntervento("30", "40")
+                          ' An added bar in the repair layer, below the original face
+                          .ArmatureIntegrativeToolStripMenuItem.PerformClick()
+                          With Finestre.frmInserisciArmatureIntegrative
+                              .txtX.Text = "60"
+                              .txtY.Text = "-5"
+                              .txtDiametro.Text = "12"
+                              .btnAggiungi.PerformClick()
+                              .Close()
+                          End With
                       End With
                   End Sub)
         Ui.RispostaFile = Path.Combine(Cartella, "Trave.S4R")
@@ -82,6 +91,7 @@ Public Class EsportaTest
             Assert.Contains("Spessori di calcestruzzo degradato: T1 = 30 mm; T2 = 0 mm; T3 = 0 mm; T4 = 0 mm", Testo)
             Assert.Contains("Spessori di ripristino: R1 = 40 mm; R2 = 0 mm; R3 = 0 mm; R4 = 0 mm", Testo)
             Assert.Contains("3|300|-20|0", Testo)
+            Assert.Contains("1|60|-5|12", Testo)
             ' Ogni sezione: titolo con Nrd, intestazione, una riga per sollecitazione
             Dim Sezioni = {("Sezione originaria", Nrd_ORI, ORI_MXrdS, ORI_MXrdI, ORI_MYrdS, ORI_MYrdI, Alfa_ORI, ORI_Verifica),
                            ("Sezione degradata", Nrd_DEG, DEG_MXrdS, DEG_MXrdI, DEG_MYrdS, DEG_MYrdI, Alfa_DEG, DEG_Verifica),
