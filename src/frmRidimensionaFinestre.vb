@@ -1,7 +1,7 @@
 ''' <summary>
 ''' File > Ridimensiona finestre: the user picks a percentage (FattoreScalaPercentuale) and every
 ''' window registered in DimensioniOriginarieForm by frmPrincipale_Load is resized from its starting
-''' size by that factor; 100 gives the starting sizes back.
+''' size by that factor, with its content; 100 gives the starting sizes back.
 ''' </summary>
 Public Class frmRidimensionaFinestre
 
@@ -53,18 +53,35 @@ Public Class frmRidimensionaFinestre
         Me.Close()
     End Sub
 
+    ' The designer layout of each control (bounds and font), read the first time its window is scaled
+    Private Shared ReadOnly Disegno As New Runtime.CompilerServices.ConditionalWeakTable(Of Control, Tuple(Of Rectangle, Font))
+
+    Private Shared Function Contenuto(ByVal Contenitore As Control) As IEnumerable(Of Control)
+        Return Contenitore.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Contenuto(c)))
+    End Function
+
     ''' <summary>
-    ''' Sets a window to its starting size times FattoreScalaPercentuale. A window that fixes its
+    ''' Sets a window to its starting size times FattoreScalaPercentuale, and its controls' positions,
+    ''' sizes and fonts to their designer ones times the same factor. A window that fixes its
     ''' MinimumSize or MaximumSize gets them at the new size too, or the size would be refused.
     ''' </summary>
     Private Sub RidimensionaFinestra(ByVal Finestra As Form, ByVal DimensioneIniziale As Size)
-        Dim Dimensione As New Size(CInt(DimensioneIniziale.Width * FattoreScalaPercentuale / 100), CInt(DimensioneIniziale.Height * FattoreScalaPercentuale / 100))
+        Dim Fattore As Single = FattoreScalaPercentuale / 100
+        Dim Dimensione As New Size(CInt(DimensioneIniziale.Width * Fattore), CInt(DimensioneIniziale.Height * Fattore))
+        ' All read before any changes: a resize moves the anchored controls, a font the inherited ones
+        Dim Controlli As List(Of Control) = Contenuto(Finestra).ToList()
+        Dim Originali As List(Of Tuple(Of Rectangle, Font)) = Controlli.Select(Function(c) Disegno.GetValue(c, Function(k) Tuple.Create(k.Bounds, k.Font))).ToList()
         Dim Minima As Boolean = Not Finestra.MinimumSize.IsEmpty
         Dim Massima As Boolean = Not Finestra.MaximumSize.IsEmpty
         ' Si liberano i limiti prima di cambiare la dimensione
         Finestra.MinimumSize = Size.Empty
         Finestra.MaximumSize = Size.Empty
         Finestra.Size = Dimensione
+        For i As Integer = 0 To Controlli.Count - 1
+            Dim Riquadro As Rectangle = Originali(i).Item1, Carattere As Font = Originali(i).Item2
+            Controlli(i).Font = New Font(Carattere.FontFamily, Carattere.Size * Fattore, Carattere.Style, Carattere.Unit)
+            Controlli(i).Bounds = New Rectangle(CInt(Riquadro.X * Fattore), CInt(Riquadro.Y * Fattore), CInt(Riquadro.Width * Fattore), CInt(Riquadro.Height * Fattore))
+        Next
         If Minima Then Finestra.MinimumSize = Dimensione
         If Massima Then Finestra.MaximumSize = Dimensione
     End Sub

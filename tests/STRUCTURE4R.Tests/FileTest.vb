@@ -183,16 +183,35 @@ Public Class FileTest
         Return Lette
     End Function
 
+    ' Input > Discretizzazione: il pulsante Conferma come la finestra lo mostra, e se sta nella finestra.
+    Private Shared Function Conferma() As Tuple(Of Rectangle, Boolean)
+        Dim Letto As Tuple(Of Rectangle, Boolean) = Nothing
+        Ui.Esegui(Sub() Finestre.frmPrincipale.DiscretizzazioneToolStripMenuItem.PerformClick(),
+                  Sub(finestra)
+                      Letto = Tuple.Create(Finestre.frmDiscretizzazione.btnConferma.Bounds, finestra.ClientRectangle.Contains(Finestre.frmDiscretizzazione.btnConferma.Bounds))
+                      finestra.Close()
+                  End Sub)
+        Return Letto
+    End Function
+
     <Fact>
     Public Sub RidimensionaFinestreScalaEPoiRipristina()
         Ui.NuovoProgetto()
         Dim Principale As Size = DimensioniOriginarieForm(18), Degrado As Size = DimensioniOriginarieForm(7)
         Dim Ridotta As New Size(CInt(Principale.Width * 0.8), CInt(Principale.Height * 0.8))
+        Dim Disegnato As Tuple(Of Rectangle, Boolean) = Conferma()
         Try
+            ' Twice: the second 80 scales from the designer layout again, not from the first.
+            Ridimensiona("80")
             Ridimensiona("80")
             Assert.Empty(Ui.Messaggi)
             Assert.Equal(80, FattoreScalaPercentuale)
             Assert.Equal({Ridotta, Ridotta, Ridotta, New Size(CInt(Degrado.Width * 0.8), CInt(Degrado.Height * 0.8))}, Dimensioni())
+            ' The content scales with its window: Conferma stays inside it, at 80 % of its size.
+            Dim Ridotto As Tuple(Of Rectangle, Boolean) = Conferma()
+            Assert.True(Ridotto.Item2)
+            Assert.InRange(Ridotto.Item1.Width, Disegnato.Item1.Width * 0.8 - 1, Disegnato.Item1.Width * 0.8 + 1)
+            Assert.InRange(Ridotto.Item1.Height, Disegnato.Item1.Height * 0.8 - 1, Disegnato.Item1.Height * 0.8 + 1)
 
             ' Vuoto o fuori misura: rifiutato, e le finestre restano come sono.
             For Each Valore As String In {"", "30", "400"}
@@ -207,6 +226,7 @@ Public Class FileTest
         End Try
         Assert.Equal(100, FattoreScalaPercentuale)
         Assert.Equal({Principale, Principale, Principale, Degrado}, Dimensioni())
+        Assert.Equal(Disegnato, Conferma())
     End Sub
 
     ' File > Chiudi con la risposta data; dice se la finestra principale è rimasta aperta.
