@@ -25,6 +25,11 @@ Public Class frmIntro
         ' The main window has closed: the program ends with this window. frmPrincipale's
         ' FormClosing closes it too, but Mono ignores that Close while this window is disabled
         ' under the dialog.
+        ' Mono leaves dialogs opened from dialogs undisposed and owned: disposed here, not by the finalizer after their owners' fonts.
+        For Each Campo As Reflection.FieldInfo In My.Forms.GetType().GetFields()
+            Dim Finestra As Form = TryCast(Campo.GetValue(My.Forms), Form)
+            If Finestra IsNot Nothing AndAlso Finestra IsNot Me Then Finestra.Dispose()
+        Next
         Me.Close()
 
     End Sub

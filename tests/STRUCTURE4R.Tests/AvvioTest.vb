@@ -5,6 +5,7 @@ Public Class AvvioTest
     <Fact>
     Public Sub AvviaSenzaAttivazioneBloccaIMenu()
         Dim Stato As String = Nothing
+        Dim Principale As Form = Nothing
         Ui.RispostaMessaggi = DialogResult.No
         Ui.Esegui(Sub()
                       Assert.False(File.Exists("c4R.S4R"))
@@ -19,6 +20,7 @@ Public Class AvvioTest
                       STRUCTURE4R.My.MyProject.Application.Run({})
                   End Sub,
                   Sub(finestra)
+                      Principale = Finestre.frmPrincipale
                       With Finestre.frmPrincipale
                           Stato = String.Join(",", SoftwareAttivo, .Text, .MnuApri.Enabled, .MnuCalcestruzzo.Enabled, .GeometriaSezioneToolStripMenuItem.Enabled,
                                               .AnalizzaSezioneToolStripMenuItem.Enabled, .STRUCTURE4RToolStripMenuItem.Enabled, .LicenzaToolStripMenuItem.Enabled, .ChiudiToolStripMenuItem1.Enabled)
@@ -29,6 +31,8 @@ Public Class AvvioTest
         Assert.StartsWith("Copia software non attivata", Ui.Messaggi(0))
         Assert.Equal("Vuoi salvare il progetto prima di uscire?", Ui.Messaggi(1))
         Assert.False(File.Exists("c4R.S4R"))
+        ' At its end the program disposes its windows itself, not Mono's finalizer at exit.
+        Assert.True(Principale.IsDisposed)
     End Sub
 
     <Fact>
