@@ -66,8 +66,8 @@ Public Class frmRidimensionaFinestre
     ''' MinimumSize or MaximumSize gets them at the new size too, or the size would be refused.
     ''' </summary>
     Private Sub RidimensionaFinestra(ByVal Finestra As Form, ByVal DimensioneIniziale As Size)
-        Dim Fattore As Single = FattoreScalaPercentuale / 100
-        Dim Dimensione As New Size(CInt(DimensioneIniziale.Width * Fattore), CInt(DimensioneIniziale.Height * Fattore))
+        Dim Scala As Func(Of Integer, Integer) = Function(v) CInt(v * FattoreScalaPercentuale / 100)
+        Dim Dimensione As New Size(Scala(DimensioneIniziale.Width), Scala(DimensioneIniziale.Height))
         ' All read before any changes: a resize moves the anchored controls, a font the inherited ones
         Dim Controlli As List(Of Control) = Contenuto(Finestra).ToList()
         Dim Originali As List(Of Tuple(Of Rectangle, Font)) = Controlli.Select(Function(c) Disegno.GetValue(c, Function(k) Tuple.Create(k.Bounds, k.Font))).ToList()
@@ -79,8 +79,8 @@ Public Class frmRidimensionaFinestre
         Finestra.Size = Dimensione
         For i As Integer = 0 To Controlli.Count - 1
             Dim Riquadro As Rectangle = Originali(i).Item1, Carattere As Font = Originali(i).Item2
-            Controlli(i).Font = New Font(Carattere.FontFamily, Carattere.Size * Fattore, Carattere.Style, Carattere.Unit)
-            Controlli(i).Bounds = New Rectangle(CInt(Riquadro.X * Fattore), CInt(Riquadro.Y * Fattore), CInt(Riquadro.Width * Fattore), CInt(Riquadro.Height * Fattore))
+            Controlli(i).Font = New Font(Carattere.FontFamily, Carattere.Size * FattoreScalaPercentuale / 100, Carattere.Style, Carattere.Unit)
+            Controlli(i).Bounds = New Rectangle(Scala(Riquadro.X), Scala(Riquadro.Y), Scala(Riquadro.Width), Scala(Riquadro.Height))
         Next
         If Minima Then Finestra.MinimumSize = Dimensione
         If Massima Then Finestra.MaximumSize = Dimensione
