@@ -591,6 +591,10 @@ Public Class frmCalcolaMomentoCurvatura
                 End If
 
 
+                ' Epsilon2 now holds a computed N, so the halving can start from it also when this
+                ' first step already crosses Nsd and the stepping loop below does not run.
+                SoluzioneTrovata2 = True
+
                 ' Stepping continues while N at Epsilon1 and N at Epsilon2 lie on the same side of
                 ' Nsd. The step direction stays fixed by ValoreN1, which is not recomputed here.
                 Do While (ValoreN1 < Nsd And ValoreN2 < Nsd) Or (ValoreN1 > Nsd And ValoreN2 > Nsd)

@@ -52,8 +52,10 @@ Public Class frmMomentoCurvaturaLimitiAssi
         ElseIf c > 57 Then
             c = 0
         End If
-        ' Moment boxes accept digits only, with no leading zero.
+        ' Moment boxes accept digits only, with no leading zero; the minimum also takes a minus
+        ' sign in front, as in its default.
         If e.KeyChar = "0" And txtYminimo.TextLength = 0 Then c = 0
+        If e.KeyChar = "-" And txtYminimo.SelectionStart = 0 Then c = 45
         e.KeyChar = Chr(c)
 
 

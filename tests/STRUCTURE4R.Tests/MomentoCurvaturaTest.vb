@@ -1,12 +1,13 @@
 Public Class MomentoCurvaturaTest
 
     ''' <summary>
-    ''' The default 300 x 300 section with four bars Ø16 at 40 from the faces, decay of 20 on the
-    ''' top entered in frmDegrado and a repair layer of 30 on the top entered in frmIntervento,
+    ''' A square section of side Lato (300 is the default one) with four bars Ø16 at 40 from the
+    ''' faces, decay of 20 on the top entered in frmDegrado and a repair layer of 30 on the top
+    ''' entered in frmIntervento,
     ''' then Analisi > Elabora and Analisi > Domini di Resistenza, with the starting discretisation
     ''' (20 + 20 domain planes, 50 curvature steps). No diagram is left from other tests.
     ''' </summary>
-    Private Sub SezioneConDomini()
+    Private Sub SezioneConDomini(Optional ByVal Lato As Integer = 300)
         Ui.NuovoProgetto()
         N1 = 20 : N2 = 20 : N_Chi = 50
         For Each D As MomentoCurvatura In {MomentoCurvaturaOriginaria_X_0, MomentoCurvaturaDegrado_X_0, MomentoCurvaturaIntervento_X_0,
@@ -14,7 +15,8 @@ Public Class MomentoCurvaturaTest
             D.Elementi = 0
         Next
         Ui.Esegui(Sub()
-                      Ui.BarreEsistenti({{40, 40, 16}, {260, 40, 16}, {40, 260, 16}, {260, 260, 16}})
+                      SezioneBaseInput.B1 = Lato : SezioneBaseInput.H1 = Lato
+                      Ui.BarreEsistenti({{40, 40, 16}, {Lato - 40, 40, 16}, {40, Lato - 40, 16}, {Lato - 40, Lato - 40, 16}})
                       Ui.DegradoEIntervento("0,0,20", "0,0,30")
                       With Finestre.frmPrincipale
                           .AnalizzaSezioneToolStripMenuItem.PerformClick()
@@ -79,6 +81,13 @@ Public Class MomentoCurvaturaTest
             Assert.True(D.M(D.Elementi) > D.M(1) + 20)
         Next
         Assert.Equal(MomentoAMano(MomentoCurvaturaOriginaria_X_0.Curvatura(10), 300), MomentoCurvaturaOriginaria_X_0.M(10), 0.5)
+
+        ' 500 x 500 at 1000 kN: at the 15th curvature the first strain step already passes Nsd.
+        SezioneConDomini(500)
+        Calcola("1000", True)
+        For i As Integer = 1 To 20
+            Assert.Equal(i * Math.Round(ORI_X0_ChiUlt / N_Chi, 8), MomentoCurvaturaOriginaria_X_0.Curvatura(i), 12)
+        Next
     End Sub
 
     ''' <summary>
@@ -156,6 +165,9 @@ Public Class MomentoCurvaturaTest
                                   .btnValoriLimite.PerformClick()
                               End With
                           Case "frmMomentoCurvaturaLimitiAssi"
+                              Finestre.frmMomentoCurvaturaLimitiAssi.txtYminimo.Text = ""
+                              Aperte.Add(Ui.Tasto(Finestre.frmMomentoCurvaturaLimitiAssi.txtYminimo, "-"c))
+                              Finestre.frmMomentoCurvaturaLimitiAssi.txtYminimo.Text = "-100"
                               Finestre.frmMomentoCurvaturaLimitiAssi.txtXmassimo.Text = "2000"
                               Finestre.frmMomentoCurvaturaLimitiAssi.btnOK.PerformClick()
                           Case "frmMomentoCurvaturaGriglia"
@@ -173,7 +185,7 @@ Public Class MomentoCurvaturaTest
                       End Select
                       If Finestra.Visible Then Finestra.Close()
                   End Sub)
-        Assert.Equal({"frmMomentoCurvatura", "frmMomentoCurvaturaLimitiAssi", "frmMomentoCurvaturaGriglia", "True", ChrW(Sep), "False", "frmMomentoCurvaturaValoriLimite"}, Aperte)
+        Assert.Equal({"frmMomentoCurvatura", "frmMomentoCurvaturaLimitiAssi", "-", "frmMomentoCurvaturaGriglia", "True", ChrW(Sep), "False", "frmMomentoCurvaturaValoriLimite"}, Aperte)
         Assert.Equal({"Limiti degli assi o intervalli della griglia non validi"}, Ui.Messaggi)
         ' Le tre curve: blu l'originaria, rossa la degradata, verde quella di intervento
         Assert.All({0, 1, 2}, Sub(Canale) Assert.True(Pixel(Automatico, Canale) > 300))
