@@ -136,6 +136,18 @@ Public Class FileTest
         Assert.Equal(450.0, SezioneBaseInput.H1)
         Assert.Equal(3, NumeroSollecitazioni)
         Assert.Equal(Prima, Materiali())
+
+        ' Intestazione giusta, ma il file finisce a metà: il progetto non porta più il nome del file
+        ' di prima, e il file troncato, chiuso, si può salvare di nuovo.
+        Dim Intero As String = Path.GetFullPath("Intero.S4R"), Troncato As String = Path.GetFullPath("Troncato.S4R")
+        Salva(Intero)
+        File.WriteAllLines(Troncato, File.ReadAllLines(Intero).Take(40))
+        Apri(Troncato)
+        Assert.Equal({"File non valido"}, Ui.Messaggi)
+        Assert.Equal("STRUCTURE.4R - File senza nome", Titolo())
+        Salva(Troncato)
+        Assert.DoesNotContain("Impossibile aprire il file indicato", Ui.Messaggi)
+        Assert.Equal(File.ReadAllLines(Intero).Length, File.ReadAllLines(Troncato).Length)
     End Sub
 
     <Fact>
