@@ -17,6 +17,10 @@ Public Class frmDegradoArmature
                 MsgBox("Selezionare una armatura per volta")
                 Exit Sub
             End If
+            If _Selezionate = 0 Then
+                MsgBox("Nessuna riga selezionata")
+                Exit Sub
+            End If
         Catch ex As Exception
             MsgBox("Nessuna riga selezionata")
             Exit Sub
@@ -88,7 +92,7 @@ Public Class frmDegradoArmature
     Private Sub DGVArmatureDegradate_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVArmatureDegradate.CellClick
 
         ' Clicking any cell selects its whole row so the button counts it.
-        DGVArmatureDegradate.Rows(DGVArmatureDegradate.CurrentCell.RowIndex).Selected = True
+        If DGVArmatureDegradate.CurrentCell IsNot Nothing Then DGVArmatureDegradate.Rows(DGVArmatureDegradate.CurrentCell.RowIndex).Selected = True
 
     End Sub
 

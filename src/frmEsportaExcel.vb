@@ -243,14 +243,14 @@ Partial Public Class frmEsportaExcel
         scheda6.Cells(RigaAttuale, 8).Font.Bold = True
         scheda6.Cells(RigaAttuale, 8).value = "MYrd,I"
         scheda6.Cells(RigaAttuale + 1, 8).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 8).Font.Bold = True
+        scheda6.Cells(RigaAttuale + 1, 8).Font.Bold = True
         scheda6.Cells(RigaAttuale + 1, 8).value = "[ kNm ]"
 
         scheda6.Cells(RigaAttuale, 9).HorizontalAlignment = Excel.Constants.xlCenter
         scheda6.Cells(RigaAttuale, 9).Font.Bold = True
         scheda6.Cells(RigaAttuale, 9).value = "Alfa"
-        scheda6.Cells(RigaAttuale, 9).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 9).Font.Bold = True
+        scheda6.Cells(RigaAttuale + 1, 9).HorizontalAlignment = Excel.Constants.xlCenter
+        scheda6.Cells(RigaAttuale + 1, 9).Font.Bold = True
         scheda6.Cells(RigaAttuale + 1, 9).value = "[ - ]"
 
         scheda6.Cells(RigaAttuale, 10).HorizontalAlignment = Excel.Constants.xlCenter
@@ -357,14 +357,14 @@ Partial Public Class frmEsportaExcel
         scheda6.Cells(RigaAttuale, 8).Font.Bold = True
         scheda6.Cells(RigaAttuale, 8).value = "MYrd,I"
         scheda6.Cells(RigaAttuale + 1, 8).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 8).Font.Bold = True
+        scheda6.Cells(RigaAttuale + 1, 8).Font.Bold = True
         scheda6.Cells(RigaAttuale + 1, 8).value = "[ kNm ]"
 
         scheda6.Cells(RigaAttuale, 9).HorizontalAlignment = Excel.Constants.xlCenter
         scheda6.Cells(RigaAttuale, 9).Font.Bold = True
         scheda6.Cells(RigaAttuale, 9).value = "Alfa"
-        scheda6.Cells(RigaAttuale, 9).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 9).Font.Bold = True
+        scheda6.Cells(RigaAttuale + 1, 9).HorizontalAlignment = Excel.Constants.xlCenter
+        scheda6.Cells(RigaAttuale + 1, 9).Font.Bold = True
         scheda6.Cells(RigaAttuale + 1, 9).value = "[ - ]"
 
         scheda6.Cells(RigaAttuale, 10).HorizontalAlignment = Excel.Constants.xlCenter

@@ -386,6 +386,8 @@ Public Class frmGeometriaSezione
             bm.Save(PercorsoDirectory & IO.Path.DirectorySeparatorChar & SoloNomeFile & "_InterventoSezione.jpg")
 
         End If
+        g.Dispose()
+        bm.Dispose()
 
     End Sub
 
