@@ -299,6 +299,6 @@ Public Class frmSollecitazioni
     ''' Selects the whole row of the clicked cell, since Elimina checks Row.Selected.
     ''' </summary>
     Private Sub dgvSollecitazioni_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvSollecitazioni.CellClick
-        dgvSollecitazioni.Rows(dgvSollecitazioni.CurrentCell.RowIndex).Selected = True
+        If dgvSollecitazioni.CurrentCell IsNot Nothing Then dgvSollecitazioni.Rows(dgvSollecitazioni.CurrentCell.RowIndex).Selected = True
     End Sub
 End Class
