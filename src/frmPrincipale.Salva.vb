@@ -304,4 +304,11 @@ Cerca_File:
 
 #End Region
 
+    ''' <summary>
+    ''' Save menu handler; SalvaProgetto does the saving, with no arguments passed.
+    ''' </summary>
+    Private Sub MnuSalva_Click(sender As Object, e As EventArgs) Handles MnuSalva.Click
+        SalvaProgetto()
+    End Sub
+
 End Class

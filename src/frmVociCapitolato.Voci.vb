@@ -2,6 +2,13 @@ Partial Public Class frmVociCapitolato
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' Load fires once before the form is first shown, so initial setup belongs here.
+    ''' </summary>
+    Private Sub frmVociCapitolato_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        InizializzaForm()
+    End Sub
+
+    ''' <summary>
     ''' Saving is handed to SalvaWord with whatever boxes are checked at that moment. Nothing here
     ''' checks for an empty selection or resets the form afterwards.
     ''' </summary>

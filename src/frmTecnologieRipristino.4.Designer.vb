@@ -1,4 +1,0 @@
-Partial Class frmTecnologieRipristino
-    Inherits System.Windows.Forms.Form
-
-End Class
