@@ -1424,34 +1424,34 @@ Public Class Sezione
     'Routine per il calcolo delle coordinate minima e massima del Poligono della Sezione
     Public Sub Calcola_Xmin() 'routine che calcola le coordinate minime della sezione
         ' Scans vertices 0 to NumeroVertici inclusive, so X must be filled up to that index.
-        Dim Y As Integer
+        Dim i As Integer
         Xmin = X(0)
-        For Y = 1 To NumeroVertici
-            If X(Y) < Xmin Then Xmin = X(Y)
+        For i = 1 To NumeroVertici
+            If X(i) < Xmin Then Xmin = X(i)
         Next
     End Sub
 
     Public Sub Calcola_Xmax() 'routine che calcola le coordinate massime della sezione
-        Dim Y As Integer
+        Dim i As Integer
         Xmax = X(0)
-        For Y = 1 To NumeroVertici
-            If X(Y) > Xmax Then Xmax = X(Y)
+        For i = 1 To NumeroVertici
+            If X(i) > Xmax Then Xmax = X(i)
         Next
     End Sub
 
     Public Sub Calcola_Ymin() 'routine che calcola le coordinate minime della sezione
-        Dim Y As Integer
+        Dim i As Integer
         Ymin = Me.Y(0)
-        For Y = 1 To NumeroVertici
-            If Me.Y(Y) < Ymin Then Ymin = Me.Y(Y)
+        For i = 1 To NumeroVertici
+            If Me.Y(i) < Ymin Then Ymin = Me.Y(i)
         Next
     End Sub
 
     Public Sub Calcola_Ymax() 'routine che calcola le coordinate massime della sezione
-        Dim Y As Integer
+        Dim i As Integer
         Ymax = Me.Y(0)
-        For Y = 1 To NumeroVertici
-            If Me.Y(Y) > Ymax Then Ymax = Me.Y(Y)
+        For i = 1 To NumeroVertici
+            If Me.Y(i) > Ymax Then Ymax = Me.Y(i)
         Next
     End Sub
 
