@@ -13,7 +13,7 @@ Public Class Sezione
     Private Int_NumeroVertici As Integer                'Numero  di vertici del poligono 
     Private Int_NumeroVertici_DEG As Integer                'Numero  di vertici del poligono 
     Private Int_NumeroVerticiCirconferenza As Integer   'Numero di vertici utilizzati per definire la circonferenza
-    Private Int_Tipo As String                          'Tipo di sezione "Rettangolo", "Circolare", "Generica"
+    Private Int_Tipo As String
 
     Private Int_X0(), Int_Y0(), Int_X0R(), Int_Y0R() As Double  'Coordinate X,Y (compresa la ripetizione del primo vertice all'ultimo posto)
     ' dei vertici che definiscono il poligono prima 
@@ -1710,7 +1710,7 @@ Public Class Sezione
     End Sub
 
     'Routine che calcola la deformazione nelle barre di Armatura Esistente e Armatura esistente
-    Public Sub Calcola_DeformazioneArmatureEsistenti(ByVal deformata As Deformata) 'routine che calcola le deformazioni in ogni rettangolo
+    Public Sub Calcola_DeformazioneArmatureEsistenti(ByVal deformata As Deformata)
         Dim i As Integer
         For i = 1 To NumeroArmatureEsistenti
             ' Uses the same plane as the fibres, so a bar at the same offsets as a fibre gets the
@@ -1721,7 +1721,7 @@ Public Class Sezione
     End Sub
 
 
-    Public Sub Calcola_DeformazioneArmatureIntegrative(ByVal deformata As Deformata) 'routine che calcola le deformazioni in ogni rettangolo
+    Public Sub Calcola_DeformazioneArmatureIntegrative(ByVal deformata As Deformata)
         Dim i As Integer
         For i = 1 To NumeroArmatureIntegrative
             Deformazione_ArmatureIntegrative(i) = deformata.EpsilonG + deformata.ChiX * YG_ArmatureIntegrative(i) + deformata.ChiY * XG_ArmatureIntegrative(i)
@@ -1859,7 +1859,6 @@ Public Class Sezione
             Next i
         End If
         'Determinazione delle tensioni nelle armature integrative 
-        'Calcola Tensione in esistente base alla deformazione
         '------------------------------------------------------------------
         If NumeroArmatureIntegrative > 0 Then
             For i = 1 To NumeroArmatureIntegrative
@@ -1972,14 +1971,14 @@ Public Class Sezione
             Y0R(i) = Math.Round(Me(i) * Math.Sin(TetaRadianti) + Y0(i) * Math.Cos(TetaRadianti), 2)
         Next
 
-        'Calcolo delle nuove coordinate del contorno del poligono della sezione (senza l'ultimo vertice ripetuto)
+        'Calcolo delle nuove coordinate del contorno del poligono della sezione
         For i = 0 To NumeroVertici
             ' Runs to index NumeroVertici inclusive; InPoly reads only up to NumeroVertici-1.
             XR(i) = Math.Round(X(i) * Math.Cos(TetaRadianti) - Y(i) * Math.Sin(TetaRadianti), 2)
             YR(i) = Math.Round(X(i) * Math.Sin(TetaRadianti) + Y(i) * Math.Cos(TetaRadianti), 2)
         Next
 
-        'Calcolo delle nuove coordinate del contorno del poligono dei degradi della sezione (senza l'ultimo vertice ripetuto)
+        'Calcolo delle nuove coordinate del contorno del poligono dei degradi della sezione
         For i = 0 To NumeroVertici_DEG
             XR_DEG(i) = Math.Round(X_DEG(i) * Math.Cos(TetaRadianti) - Y_DEG(i) * Math.Sin(TetaRadianti), 2)
             YR_DEG(i) = Math.Round(X_DEG(i) * Math.Sin(TetaRadianti) + Y_DEG(i) * Math.Cos(TetaRadianti), 2)
