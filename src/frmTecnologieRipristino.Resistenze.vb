@@ -42,13 +42,13 @@ Partial Public Class frmTecnologieRipristino
     End Function
 
     Private Function CalcolaFtd() As Single
-        Dim sngFtk As Single = CSng(txtftk.Text)
+        Dim sngFtd As Single = CSng(txtftk.Text)
         ' Single division by a zero gamma gives Infinity instead of raising an error.
-        If Chk3.Checked Then sngFtk /= CSng(txtGammaT.Text)
+        If Chk3.Checked Then sngFtd /= CSng(txtGammaT.Text)
         ' The tension exclusion applies only while the class group is enabled. It overrides the
         ' gamma-reduced value.
-        If GrpClasseResistenzaComposite.Enabled And chkEscludiTrazione.Checked Then sngFtk = 0
-        Return Math.Round(sngFtk, 2)
+        If GrpClasseResistenzaComposite.Enabled And chkEscludiTrazione.Checked Then sngFtd = 0
+        Return Math.Round(sngFtd, 2)
     End Function
 
     Private Sub AggiornaResistenze()
