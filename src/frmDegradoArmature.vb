@@ -6,18 +6,17 @@ Public Class frmDegradoArmature
 
     Private Sub btnInserisci_Click(sender As Object, e As EventArgs) Handles btnInserisci.Click
         If SezioneBaseInput.NumeroArmatureEsistenti = 0 Then Exit Sub
-        Dim _Selezionate As Integer = 0
-        Dim _Contatore As Integer = DGVArmatureDegradate.Rows.GetRowCount(DataGridViewElementStates.Selected)
+        Dim Selezionate As Integer = 0
         Try
             Dim I As Integer
             For I = 0 To SezioneBaseInput.NumeroArmatureEsistenti - 1
-                If DGVArmatureDegradate.Rows(I).Selected = True Then _Selezionate += 1
+                If DGVArmatureDegradate.Rows(I).Selected = True Then Selezionate += 1
             Next
-            If _Selezionate > 1 Then
+            If Selezionate > 1 Then
                 MsgBox("Selezionare una armatura per volta")
                 Exit Sub
             End If
-            If _Selezionate = 0 Then
+            If Selezionate = 0 Then
                 MsgBox("Nessuna riga selezionata")
                 Exit Sub
             End If
@@ -26,33 +25,33 @@ Public Class frmDegradoArmature
             Exit Sub
         End Try
         Dim J As Integer
-        Dim _Pos As Integer
+        Dim Riga As Integer
         For J = 0 To SezioneBaseInput.NumeroArmatureEsistenti - 1
-            If DGVArmatureDegradate.Rows(J).Selected = True Then _Pos = J
+            If DGVArmatureDegradate.Rows(J).Selected = True Then Riga = J
 
         Next
-        Dim Diametro As String = InputBox("Diametro residuo dell'armatura n° " & _Pos + 1, "STRUCTURE.4R")
+        Dim Testo As String = InputBox("Diametro residuo dell'armatura n° " & Riga + 1, "STRUCTURE.4R")
         ' InputBox returns an empty string on Cancel, which leaves the bar unchanged.
-        If Diametro = "" Then
+        If Testo = "" Then
             Exit Sub
         End If
         Dim Numero As Single
         Try
             ' Both '.' and ',' become Chr(Sep) so either decimal mark parses.
-            Diametro = Replace(Diametro, ".", Chr(Sep))
-            Diametro = Replace(Diametro, ",", Chr(Sep))
-            Numero = Math.Round(CSng(Diametro), 2)
+            Testo = Replace(Testo, ".", Chr(Sep))
+            Testo = Replace(Testo, ",", Chr(Sep))
+            Numero = Math.Round(CSng(Testo), 2)
         Catch ex As Exception
             MessageBox.Show("Valore non valido")
             Exit Sub
         End Try
         ' The residual diameter must lie between zero and the original diameter; a value equal to
         ' the original counts as undegraded. Arrays are 1-based, grid rows 0-based, hence the +1.
-        If Numero < 0 Or Numero > SezioneBaseInput.Diametro_ArmatureEsistenti(_Pos + 1) Then
+        If Numero < 0 Or Numero > SezioneBaseInput.Diametro_ArmatureEsistenti(Riga + 1) Then
             MsgBox("Valore non valido")
             Exit Sub
         Else
-            SezioneBaseInput.DiametroDegradato_ArmatureEsistenti(_Pos + 1) = Math.Round(Numero, 2)
+            SezioneBaseInput.DiametroDegradato_ArmatureEsistenti(Riga + 1) = Math.Round(Numero, 2)
 
 
             Call Aggiorna()
