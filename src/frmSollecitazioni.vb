@@ -90,9 +90,6 @@ Public Class frmSollecitazioni
             MsgBox("Nessuna sollecitazione presente", MsgBoxStyle.Information, "STRUCTURE.4R")
             Exit Sub
         End If
-        Dim Ind As Integer
-
-        Dim selrowcount As Integer = dgvSollecitazioni.Rows.GetRowCount(DataGridViewElementStates.Selected)
         Dim i, c As Integer
         Dim Risp As Integer
         Try
@@ -116,9 +113,8 @@ Public Class frmSollecitazioni
         End Try
         Risp = MsgBox("Sei sicuro di voler eliminare la sollecitazione selezionata?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Elimina sollecitazione esistente")
         If Risp = vbYes Then
-            Ind = NumeroSollecitazioni - 1
             Try
-                For i = 0 To Ind
+                For i = 0 To NumeroSollecitazioni - 1
                     If dgvSollecitazioni.Rows(i).Selected = True Then
                         Call CancellaSollecitazioneEsistente(i)
                     End If
