@@ -1,5 +1,4 @@
 Imports System.Math
-Imports Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6
 
 ''' <summary>
 ''' Holds a cross-section twice: as entered (X, Y, Xi, ...) and rotated (names ending in R). The
@@ -95,7 +94,6 @@ Public Class Sezione
     'Variabili contenenti Ymin e Ymax del Calcestruzzo e Prodotto di ripristino della sezione
     Private Int_YClsmin, Int_YClsmin_R, Int_YClsmax, Int_YClsmax_R, Int_YPmin, Int_YPmin_R, Int_YPmax, Int_YPmax_R As Double
 
-    'Testiamo strutture VBNET 
     Private Int_e, Int_f, Int_d1, Int_hp As Double
     Private Int_Z1, Int_Z2 As Double
 
@@ -1300,7 +1298,6 @@ Public Class Sezione
         End Set
     End Property
 
-    'NUOVO INSERIMENTO VERSIONE 39 - carattere FIBER
     Public Property etU_Limite As Double
         Get
             etU_Limite = Int_etU_Limite
@@ -1364,7 +1361,6 @@ Public Class Sezione
             Int_Ymax_limite_R = value
         End Set
     End Property
-    'END NUOVO INSERIMENTO VERSIONE 39 - carattere FIBER
 
 
     Public Property e As Double
@@ -1966,9 +1962,8 @@ Public Class Sezione
 
         'Calcolo delle nuove coordinate del contorno vertici del contorno
         For i = 0 To NumeroVertici
-            ' Me(i) reads the default property X0, so this line rotates X0,Y0 into X0R,Y0R.
-            X0R(i) = Math.Round(Me(i) * Math.Cos(TetaRadianti) - Y0(i) * Math.Sin(TetaRadianti), 2)
-            Y0R(i) = Math.Round(Me(i) * Math.Sin(TetaRadianti) + Y0(i) * Math.Cos(TetaRadianti), 2)
+            X0R(i) = Math.Round(X0(i) * Math.Cos(TetaRadianti) - Y0(i) * Math.Sin(TetaRadianti), 2)
+            Y0R(i) = Math.Round(X0(i) * Math.Sin(TetaRadianti) + Y0(i) * Math.Cos(TetaRadianti), 2)
         Next
 
         'Calcolo delle nuove coordinate del contorno del poligono della sezione

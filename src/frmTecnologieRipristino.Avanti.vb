@@ -1238,7 +1238,6 @@ Partial Public Class frmTecnologieRipristino
                 SezioneInterventoInput.ProdottoRipristino.Utilizzo_GammaT = True
                 SezioneInterventoInput.ProdottoRipristino.Utilizzo_FC = False
                 SezioneInterventoInput.ProdottoRipristino.EscludiTrazione = True
-                SezioneInterventoInput.ProdottoRipristino.EscludiTrazione = True
 
                 SezioneBaseInput.ProdottoRipristino = SezioneInterventoInput.ProdottoRipristino
 

@@ -9,8 +9,7 @@ Partial Public Class frmVociCapitolato
     End Sub
 
     ''' <summary>
-    ''' Saving is handed to SalvaWord with whatever boxes are checked at that moment. Nothing here
-    ''' checks for an empty selection or resets the form afterwards.
+    ''' Saving is handed to SalvaWord with whatever boxes are checked at that moment.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Call SalvaWord()
