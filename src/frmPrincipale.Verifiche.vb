@@ -2,7 +2,6 @@ Imports System.Windows.Forms.DataVisualization.Charting
 
 Partial Public Class frmPrincipale
     Inherits System.Windows.Forms.Form
-#Region "Sub"
     ''' <summary>
     ''' For each load case and for the original, deteriorated and strengthened sections, fills the
     ''' resisting moments on both domain branches, the reduced axial capacity, the exponent Alfa and
@@ -270,5 +269,4 @@ Partial Public Class frmPrincipale
 
     End Sub
 
-#End Region
 End Class
