@@ -15,8 +15,6 @@ Partial Public Class frmPrincipale
     'Richiesto da Progettazione Windows Form
     Private components As System.ComponentModel.IContainer
 
-#Region " Windows Form Designer generated Code "
-
     ''' <summary>
     ''' These Word objects live at form level, so one Word instance and one document can be shared
     ''' across methods instead of being passed around.
@@ -38,7 +36,6 @@ Partial Public Class frmPrincipale
 
     Dim NomeFile As String
     Dim NumeroFile As Int32
-#End Region
 
     ''' <summary>
     ''' InitializeComponent creates every WithEvents control. Until it runs, those fields are
