@@ -16,7 +16,7 @@ Public Class frmCalcolaMomentoCurvatura
 
         Cursor.Current = Cursors.WaitCursor
 
-        Dim EpsilonG, EpsilonIniziale, EpsilonFinale, MomentoCalcolato, PassoChi As Double
+        Dim EpsilonG, EpsilonInferiore, EpsilonSuperiore, MomentoCalcolato, PassoChi As Double
         Dim Risposta As Boolean
         Dim N1, N2, Chi1, Chi2, M1, M2 As Double
 
@@ -106,7 +106,7 @@ Public Class frmCalcolaMomentoCurvatura
                     ' neighbouring points need not be one step apart. Counting the final point, up
                     ' to N_Chi entries are written, so the arrays must hold at least N_Chi.
                     For IChi = 1 To N_Chi - 1
-                        Call Curvatura(SezioneOriginaria_0, Nsd, PassoChi * IChi, EpsilonG, EpsilonIniziale, EpsilonFinale, MomentoCalcolato, Risposta)
+                        Call Curvatura(SezioneOriginaria_0, Nsd, PassoChi * IChi, EpsilonG, EpsilonInferiore, EpsilonSuperiore, MomentoCalcolato, Risposta)
 
                         If Risposta = True Then
                             MomentoCurvaturaOriginaria_X_0.Elementi += 1
@@ -171,7 +171,7 @@ Public Class frmCalcolaMomentoCurvatura
                 If PassoChi <> 0 Then
 
                     For IChi = 1 To N_Chi - 1
-                        Call Curvatura(SezioneDegrado_0, Nsd, PassoChi * IChi, EpsilonG, EpsilonIniziale, EpsilonFinale, MomentoCalcolato, Risposta)
+                        Call Curvatura(SezioneDegrado_0, Nsd, PassoChi * IChi, EpsilonG, EpsilonInferiore, EpsilonSuperiore, MomentoCalcolato, Risposta)
 
                         If Risposta = True Then
                             MomentoCurvaturaDegrado_X_0.Elementi += 1
@@ -234,7 +234,7 @@ Public Class frmCalcolaMomentoCurvatura
                 If PassoChi <> 0 Then
 
                     For IChi = 1 To N_Chi - 1
-                        Call Curvatura(SezioneIntervento_0, Nsd, PassoChi * IChi, EpsilonG, EpsilonIniziale, EpsilonFinale, MomentoCalcolato, Risposta)
+                        Call Curvatura(SezioneIntervento_0, Nsd, PassoChi * IChi, EpsilonG, EpsilonInferiore, EpsilonSuperiore, MomentoCalcolato, Risposta)
 
                         If Risposta = True Then
                             MomentoCurvaturaIntervento_X_0.Elementi += 1
@@ -297,7 +297,7 @@ Public Class frmCalcolaMomentoCurvatura
                 If PassoChi <> 0 Then
 
                     For IChi = 1 To N_Chi - 1
-                        Call Curvatura(SezioneOriginaria_90, Nsd, PassoChi * IChi, EpsilonG, EpsilonIniziale, EpsilonFinale, MomentoCalcolato, Risposta)
+                        Call Curvatura(SezioneOriginaria_90, Nsd, PassoChi * IChi, EpsilonG, EpsilonInferiore, EpsilonSuperiore, MomentoCalcolato, Risposta)
 
                         If Risposta = True Then
                             MomentoCurvaturaOriginaria_X_90.Elementi += 1
@@ -359,7 +359,7 @@ Public Class frmCalcolaMomentoCurvatura
                 If PassoChi <> 0 Then
 
                     For IChi = 1 To N_Chi - 1
-                        Call Curvatura(SezioneDegrado_90, Nsd, PassoChi * IChi, EpsilonG, EpsilonIniziale, EpsilonFinale, MomentoCalcolato, Risposta)
+                        Call Curvatura(SezioneDegrado_90, Nsd, PassoChi * IChi, EpsilonG, EpsilonInferiore, EpsilonSuperiore, MomentoCalcolato, Risposta)
 
                         If Risposta = True Then
                             MomentoCurvaturaDegrado_X_90.Elementi += 1
@@ -421,7 +421,7 @@ Public Class frmCalcolaMomentoCurvatura
                 If PassoChi <> 0 Then
 
                     For IChi = 1 To N_Chi - 1
-                        Call Curvatura(SezioneIntervento_90, Nsd, PassoChi * IChi, EpsilonG, EpsilonIniziale, EpsilonFinale, MomentoCalcolato, Risposta)
+                        Call Curvatura(SezioneIntervento_90, Nsd, PassoChi * IChi, EpsilonG, EpsilonInferiore, EpsilonSuperiore, MomentoCalcolato, Risposta)
 
                         If Risposta = True Then
                             MomentoCurvaturaIntervento_X_90.Elementi += 1
