@@ -766,13 +766,13 @@ Public Class frmCalcolaMomentoCurvatura
 
         'Verifico se intervento = originaria
 
-        Dim InterventoDi As Boolean = False
+        Dim ArmatureDegradate As Boolean = False
 
-        ' InterventoDi becomes True when any existing bar has a degraded diameter in
+        ' ArmatureDegradate becomes True when any existing bar has a degraded diameter in
         ' SezioneIntervento that differs from its diameter in SezioneBaseInput.
         If SezioneBaseInput.NumeroArmatureEsistenti > 0 Then
             For i = 1 To SezioneBaseInput.NumeroArmatureEsistenti
-                If SezioneIntervento.DiametroDegradato_ArmatureEsistenti(i) <> SezioneBaseInput.Diametro_ArmatureEsistenti(i) Then InterventoDi = True
+                If SezioneIntervento.DiametroDegradato_ArmatureEsistenti(i) <> SezioneBaseInput.Diametro_ArmatureEsistenti(i) Then ArmatureDegradate = True
             Next
         End If
 
@@ -781,10 +781,10 @@ Public Class frmCalcolaMomentoCurvatura
         ChkDegrado.Enabled = True
 
         ' Degrado stays available if any of the eight Degrado values is non-zero or a bar diameter
-        ' changed. It is disabled only when all eight are zero and InterventoDi is False.
+        ' changed. It is disabled only when all eight are zero and ArmatureDegradate is False.
         If SezioneDegrado.Degrado1 = 0 And SezioneDegrado.Degrado2 = 0 And SezioneDegrado.Degrado3 = 0 And SezioneDegrado.Degrado4 = 0 And
                 SezioneDegrado.Degrado5 = 0 And SezioneDegrado.Degrado6 = 0 And SezioneDegrado.Degrado7 = 0 And SezioneDegrado.Degrado8 = 0 Then
-            If InterventoDi = False Then ChkDegrado.Enabled = False
+            If ArmatureDegradate = False Then ChkDegrado.Enabled = False
         End If
 
         'INTERVENTO
