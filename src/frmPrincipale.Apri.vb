@@ -15,13 +15,11 @@ Partial Public Class frmPrincipale
     ''' field.
     ''' </summary>
     Private Sub MnuApri_Click(sender As Object, e As EventArgs) Handles MnuApri.Click
-        Dim EsitoFile As DialogResult
         Dim Riga As String
         OpenFileDialog1.Filter = "STRUCTURE.4R File|*.S4R"
         OpenFileDialog1.Title = "Importa Progetto STRUCTURE.4R"
         OpenFileDialog1.FileName = ""
-        EsitoFile = OpenFileDialog1.ShowDialog()
-        If EsitoFile = Windows.Forms.DialogResult.OK Then
+        If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Try
                 NomeFile = OpenFileDialog1.FileName
                 ' FreeFile gives a file number not currently in use by the VB file functions.

@@ -20,8 +20,7 @@ Cerca_File:
         SaveFileDialog1.Title = "Esporta Progetto STRUCTURE.4R"
         SaveFileDialog1.FileName = ""
         ' Any result other than OK, such as Cancel, ends the method without writing.
-        Dim ris As DialogResult = SaveFileDialog1.ShowDialog
-        If ris = Windows.Forms.DialogResult.OK Then
+        If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' An empty name stops the save without opening anything.
             If SaveFileDialog1.FileName = "" Then Exit Sub
             Try
