@@ -8,8 +8,8 @@ Partial Public Class frmPrincipale
     Private Sub frmPrincipale_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The values add up: OkCancel (1) plus AbortRetryIgnore (2) gives 3, the YesNoCancel
         ' buttons, which is why only Yes and Cancel are tested below.
-        Dim b As MsgBoxStyle = MsgBoxStyle.OkCancel + MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Critical + MsgBoxStyle.Question
-        Dim risposta As MsgBoxResult = MsgBox("Vuoi salvare il progetto prima di uscire?", b, "Esci da STRUCTURE.4R")
+        Dim Stile As MsgBoxStyle = MsgBoxStyle.OkCancel + MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Critical + MsgBoxStyle.Question
+        Dim risposta As MsgBoxResult = MsgBox("Vuoi salvare il progetto prima di uscire?", Stile, "Esci da STRUCTURE.4R")
         ' Cancel keeps the window open; No closes it without saving.
         If risposta = MsgBoxResult.Cancel Then
             e.Cancel = True
@@ -71,14 +71,14 @@ Partial Public Class frmPrincipale
                     Exit Sub
                 Else
                     Try
-                        Dim h As Integer
+                        Dim Posizione As Integer
                         ' With "C:\Lavori\Trave.v2.S4R" this keeps "Trave": the text after the
                         ' last path separator, cut at its first dot. A name without a dot makes
                         ' Substring throw, so the fallback name is used.
-                        h = PercorsoFile.LastIndexOf(Path.DirectorySeparatorChar)
-                        SoloNomeFile = PercorsoFile.Substring(h + 1)
-                        h = SoloNomeFile.IndexOf(".")
-                        SoloNomeFile = SoloNomeFile.Substring(0, h)
+                        Posizione = PercorsoFile.LastIndexOf(Path.DirectorySeparatorChar)
+                        SoloNomeFile = PercorsoFile.Substring(Posizione + 1)
+                        Posizione = SoloNomeFile.IndexOf(".")
+                        SoloNomeFile = SoloNomeFile.Substring(0, Posizione)
                     Catch ex As Exception
                         SoloNomeFile = "Progetto4R"
                     End Try
