@@ -15,7 +15,7 @@ Public Class frmGeometriaSezione
     Dim pennelloBordeau As SolidBrush = New SolidBrush(Color.Maroon)
     Dim pennelloBianco As SolidBrush = New SolidBrush(Color.White)
 
-    Public Sub stampa()
+    Public Sub SalvaImmagine()
 
         ' The pens are form fields shared by every branch, so their dash styles are set again on
         ' each run before drawing.
@@ -396,6 +396,6 @@ Public Class frmGeometriaSezione
     ''' boxes.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        stampa()
+        SalvaImmagine()
     End Sub
 End Class

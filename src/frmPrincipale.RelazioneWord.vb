@@ -12,7 +12,7 @@ Partial Public Class frmPrincipale
     Private Sub SalvaWord()
         Cursor.Current = Cursors.WaitCursor
 
-        ' Immagini: stampa disegna solo la prima casella spuntata, quindi una figura per volta.
+        ' Immagini: SalvaImmagine disegna solo la prima casella spuntata, quindi una figura per volta.
         ' Le caselle 1..5 di ogni gruppo seguono l'ordine dei tipi di sezione.
         Dim Tipi() As String = {"RettangolarePiena", "RettangolareCava", "CircolarePiena", "CircolareCava", "T"}
         Dim k As Integer = Array.IndexOf(Tipi, SezioneBaseInput.Tipo)
@@ -25,7 +25,7 @@ Partial Public Class frmPrincipale
             Next
             For Fase As Integer = 0 To 2
                 Caselle(5 * Fase + k).Checked = True
-                .stampa()
+                .SalvaImmagine()
                 Caselle(5 * Fase + k).Checked = False
             Next
         End With
@@ -160,7 +160,7 @@ Partial Public Class frmPrincipale
         Next
     End Sub
 
-    ' Una figura che frmGeometriaSezione.stampa ha salvato nella cartella della relazione
+    ' Una figura che frmGeometriaSezione.SalvaImmagine ha salvato nella cartella della relazione
     Private Sub ScriviImmagine(ByVal Suffisso As String)
         paragrafo = report.Paragraphs.Add()
         paragrafo.Range.InlineShapes.AddPicture(PercorsoDirectory & Path.DirectorySeparatorChar & SoloNomeFile & Suffisso & ".jpg")
