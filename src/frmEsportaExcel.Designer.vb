@@ -20,7 +20,7 @@ Partial Class frmEsportaExcel
     ''' <summary>
     ''' The sheet that SchedaSollecitazioni fills: late-bound, as Excel's own sheets are.
     ''' </summary>
-    Private scheda6 As Object
+    Private Scheda As Object
 
     'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
     'Può essere modificata in Progettazione Windows Form.

@@ -5,14 +5,14 @@ Partial Public Class frmEsportaExcel
 
     ''' <summary>
     ''' Saves the forces-and-checks sheet as an EXCEL workbook where the user picks: Excel gets a new
-    ''' workbook, its sheet becomes scheda6 and SchedaSollecitazioni fills it.
+    ''' workbook, its sheet becomes Scheda and SchedaSollecitazioni fills it.
     ''' </summary>
     Private Sub btnEsporta_Click(sender As Object, e As EventArgs) Handles btnEsporta.Click
         If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Try
             Dim programma As Excel.Application = CreateObject("Excel.Application")
             Dim cartella As Excel.Workbook = programma.Workbooks.Add()
-            scheda6 = cartella.ActiveSheet
+            Scheda = cartella.ActiveSheet
             SchedaSollecitazioni()
             cartella.SaveAs(SaveFileDialog1.FileName)
             cartella.Close()
@@ -26,7 +26,7 @@ Partial Public Class frmEsportaExcel
     End Sub
 
     ''' <summary>
-    ''' Writes the forces-and-checks sheet into scheda6: a heading, then three tables (original,
+    ''' Writes the forces-and-checks sheet into Scheda: a heading, then three tables (original,
     ''' degraded and repaired section) with one row per load case. Each table holds a bold title
     ''' row, a label row, a unit row, then rows 1 to NumeroSollecitazioni. The arrays are read from
     ''' index 1, so they must hold at least NumeroSollecitazioni entries. On exit RigaAttuale is the
@@ -37,116 +37,116 @@ Partial Public Class frmEsportaExcel
 #Region "Intestazione"
 
         ' Column A is kept narrow as a margin, so every block starts in column B.
-        scheda6.Columns(1).ColumnWidth = 3
+        Scheda.Columns(1).ColumnWidth = 3
         ' Rows 1 to 3 hold the three heading lines. They share colour and size, set once over the
         ' whole range.
-        scheda6.Range("B1:B3").HorizontalAlignment = Excel.Constants.xlLeft
-        scheda6.Range("B1:B3").font.Color = Color.Brown
-        scheda6.Range("B1:B3").font.Size = 12
-        scheda6.Range("B1").HorizontalAlignment = Excel.Constants.xlLeft
-        scheda6.Range("B1").font.Bold = True
-        scheda6.Range("B1").value = "Esempio Costruzioni S.r.l."
+        Scheda.Range("B1:B3").HorizontalAlignment = Excel.Constants.xlLeft
+        Scheda.Range("B1:B3").font.Color = Color.Brown
+        Scheda.Range("B1:B3").font.Size = 12
+        Scheda.Range("B1").HorizontalAlignment = Excel.Constants.xlLeft
+        Scheda.Range("B1").font.Bold = True
+        Scheda.Range("B1").value = "Esempio Costruzioni S.r.l."
 
-        scheda6.Range("B2").HorizontalAlignment = Excel.Constants.xlLeft
-        scheda6.Range("B2").value = "Via Esempio 1"
-        scheda6.Range("B3").HorizontalAlignment = Excel.Constants.xlLeft
-        scheda6.Range("B3").value = "00000 - Esempio (XX)"
+        Scheda.Range("B2").HorizontalAlignment = Excel.Constants.xlLeft
+        Scheda.Range("B2").value = "Via Esempio 1"
+        Scheda.Range("B3").HorizontalAlignment = Excel.Constants.xlLeft
+        Scheda.Range("B3").value = "00000 - Esempio (XX)"
 
 
 #Region "Creazione Blocco Dettagli"
 
         ' The report title is merged across B:J, the full width of the tables.
-        scheda6.Range(scheda6.Cells(5, 2), scheda6.Cells(5, 10)).Mergecells = True
-        scheda6.Range(scheda6.Cells(5, 2), scheda6.Cells(5, 10)).Font.Color = Color.Black
-        scheda6.Range(scheda6.Cells(5, 2), scheda6.Cells(5, 10)).Font.Bold = True
-        scheda6.Range(scheda6.Cells(5, 2), scheda6.Cells(5, 10)).Font.Size = 10
-        scheda6.Range(scheda6.Cells(5, 2), scheda6.Cells(5, 10)).Interior.Color = Color.LightGreen
-        scheda6.Range(scheda6.Cells(5, 2), scheda6.Cells(5, 10)).value = "RIPRISTINO E RINFORZO DELLE SEZIONI IN CALCESTRUZZO ARMATO"
-        scheda6.Range(scheda6.Cells(5, 2), scheda6.Cells(5, 10)).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Range(Scheda.Cells(5, 2), Scheda.Cells(5, 10)).Mergecells = True
+        Scheda.Range(Scheda.Cells(5, 2), Scheda.Cells(5, 10)).Font.Color = Color.Black
+        Scheda.Range(Scheda.Cells(5, 2), Scheda.Cells(5, 10)).Font.Bold = True
+        Scheda.Range(Scheda.Cells(5, 2), Scheda.Cells(5, 10)).Font.Size = 10
+        Scheda.Range(Scheda.Cells(5, 2), Scheda.Cells(5, 10)).Interior.Color = Color.LightGreen
+        Scheda.Range(Scheda.Cells(5, 2), Scheda.Cells(5, 10)).value = "RIPRISTINO E RINFORZO DELLE SEZIONI IN CALCESTRUZZO ARMATO"
+        Scheda.Range(Scheda.Cells(5, 2), Scheda.Cells(5, 10)).HorizontalAlignment = Excel.Constants.xlCenter
 
         ' The sheet subtitle is merged only across B:I, one column narrower than the title row.
-        scheda6.Range(scheda6.Cells(7, 2), scheda6.Cells(7, 9)).Mergecells = True
-        scheda6.Range(scheda6.Cells(7, 2), scheda6.Cells(7, 9)).Font.Color = Color.Black
-        scheda6.Range(scheda6.Cells(7, 2), scheda6.Cells(7, 9)).Font.Bold = True
-        scheda6.Range(scheda6.Cells(7, 2), scheda6.Cells(7, 9)).Font.Size = 10
-        scheda6.Range(scheda6.Cells(7, 2), scheda6.Cells(7, 9)).value = "S O L L E C I T A Z I O N I    E    V E R I F I C H E"
-        scheda6.Range(scheda6.Cells(7, 2), scheda6.Cells(7, 9)).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Range(Scheda.Cells(7, 2), Scheda.Cells(7, 9)).Mergecells = True
+        Scheda.Range(Scheda.Cells(7, 2), Scheda.Cells(7, 9)).Font.Color = Color.Black
+        Scheda.Range(Scheda.Cells(7, 2), Scheda.Cells(7, 9)).Font.Bold = True
+        Scheda.Range(Scheda.Cells(7, 2), Scheda.Cells(7, 9)).Font.Size = 10
+        Scheda.Range(Scheda.Cells(7, 2), Scheda.Cells(7, 9)).value = "S O L L E C I T A Z I O N I    E    V E R I F I C H E"
+        Scheda.Range(Scheda.Cells(7, 2), Scheda.Cells(7, 9)).HorizontalAlignment = Excel.Constants.xlCenter
 
 #End Region
 
         ' The title of each section is merged across B:D so that the text can run past one column
         ' width.
-        scheda6.Range(scheda6.Cells(9, 2), scheda6.Cells(9, 4)).Mergecells = True
-        scheda6.Range(scheda6.Cells(9, 2), scheda6.Cells(9, 4)).value = "Sezione Originaria:"
-        scheda6.Range(scheda6.Cells(9, 2), scheda6.Cells(9, 4)).Font.Bold = True
-        scheda6.Range(scheda6.Cells(9, 2), scheda6.Cells(9, 4)).HorizontalAlignment = Excel.Constants.xlLeft
+        Scheda.Range(Scheda.Cells(9, 2), Scheda.Cells(9, 4)).Mergecells = True
+        Scheda.Range(Scheda.Cells(9, 2), Scheda.Cells(9, 4)).value = "Sezione Originaria:"
+        Scheda.Range(Scheda.Cells(9, 2), Scheda.Cells(9, 4)).Font.Bold = True
+        Scheda.Range(Scheda.Cells(9, 2), Scheda.Cells(9, 4)).HorizontalAlignment = Excel.Constants.xlLeft
         ' The gray fill marks the two header rows (label and unit), not the data rows.
-        scheda6.Range(scheda6.Cells(10, 2), scheda6.Cells(11, 10)).Interior.Color = Color.LightGray
+        Scheda.Range(Scheda.Cells(10, 2), Scheda.Cells(11, 10)).Interior.Color = Color.LightGray
 
         ' Each column has its symbol on the label row and its unit on the row below. Forces are in
         ' kN, moments in kNm, and alpha and the check have no unit.
-        scheda6.Cells(10, 2).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(10, 2).Font.Bold = True
-        scheda6.Cells(10, 2).value = "Nsd"
-        scheda6.Cells(11, 2).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(11, 2).Font.Bold = True
-        scheda6.Cells(11, 2).value = "[ kN ]"
+        Scheda.Cells(10, 2).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(10, 2).Font.Bold = True
+        Scheda.Cells(10, 2).value = "Nsd"
+        Scheda.Cells(11, 2).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(11, 2).Font.Bold = True
+        Scheda.Cells(11, 2).value = "[ kN ]"
 
-        scheda6.Cells(10, 3).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(10, 3).Font.Bold = True
-        scheda6.Cells(10, 3).value = "MXsd"
-        scheda6.Cells(11, 3).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(11, 3).Font.Bold = True
-        scheda6.Cells(11, 3).value = "[ kNm ]"
+        Scheda.Cells(10, 3).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(10, 3).Font.Bold = True
+        Scheda.Cells(10, 3).value = "MXsd"
+        Scheda.Cells(11, 3).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(11, 3).Font.Bold = True
+        Scheda.Cells(11, 3).value = "[ kNm ]"
 
-        scheda6.Cells(10, 4).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(10, 4).Font.Bold = True
-        scheda6.Cells(10, 4).value = "MXrd,S"
-        scheda6.Cells(11, 4).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(11, 4).Font.Bold = True
-        scheda6.Cells(11, 4).value = "[ kNm ]"
+        Scheda.Cells(10, 4).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(10, 4).Font.Bold = True
+        Scheda.Cells(10, 4).value = "MXrd,S"
+        Scheda.Cells(11, 4).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(11, 4).Font.Bold = True
+        Scheda.Cells(11, 4).value = "[ kNm ]"
 
-        scheda6.Cells(10, 5).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(10, 5).Font.Bold = True
-        scheda6.Cells(10, 5).value = "MXrd,I"
-        scheda6.Cells(11, 5).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(11, 5).Font.Bold = True
-        scheda6.Cells(11, 5).value = "[ kNm ]"
+        Scheda.Cells(10, 5).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(10, 5).Font.Bold = True
+        Scheda.Cells(10, 5).value = "MXrd,I"
+        Scheda.Cells(11, 5).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(11, 5).Font.Bold = True
+        Scheda.Cells(11, 5).value = "[ kNm ]"
 
-        scheda6.Cells(10, 6).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(10, 6).Font.Bold = True
-        scheda6.Cells(10, 6).value = "MYsd"
-        scheda6.Cells(11, 6).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(11, 6).Font.Bold = True
-        scheda6.Cells(11, 6).value = "[ kNm ]"
+        Scheda.Cells(10, 6).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(10, 6).Font.Bold = True
+        Scheda.Cells(10, 6).value = "MYsd"
+        Scheda.Cells(11, 6).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(11, 6).Font.Bold = True
+        Scheda.Cells(11, 6).value = "[ kNm ]"
 
-        scheda6.Cells(10, 7).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(10, 7).Font.Bold = True
-        scheda6.Cells(10, 7).value = "MYrd,S"
-        scheda6.Cells(11, 7).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(11, 7).Font.Bold = True
-        scheda6.Cells(11, 7).value = "[ kNm ]"
+        Scheda.Cells(10, 7).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(10, 7).Font.Bold = True
+        Scheda.Cells(10, 7).value = "MYrd,S"
+        Scheda.Cells(11, 7).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(11, 7).Font.Bold = True
+        Scheda.Cells(11, 7).value = "[ kNm ]"
 
-        scheda6.Cells(10, 8).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(10, 8).Font.Bold = True
-        scheda6.Cells(10, 8).value = "MYrd,I"
-        scheda6.Cells(11, 8).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(11, 8).Font.Bold = True
-        scheda6.Cells(11, 8).value = "[ kNm ]"
+        Scheda.Cells(10, 8).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(10, 8).Font.Bold = True
+        Scheda.Cells(10, 8).value = "MYrd,I"
+        Scheda.Cells(11, 8).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(11, 8).Font.Bold = True
+        Scheda.Cells(11, 8).value = "[ kNm ]"
 
-        scheda6.Cells(10, 9).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(10, 9).Font.Bold = True
-        scheda6.Cells(10, 9).value = "Alfa"
-        scheda6.Cells(11, 9).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(11, 9).Font.Bold = True
-        scheda6.Cells(11, 9).value = "[ - ]"
+        Scheda.Cells(10, 9).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(10, 9).Font.Bold = True
+        Scheda.Cells(10, 9).value = "Alfa"
+        Scheda.Cells(11, 9).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(11, 9).Font.Bold = True
+        Scheda.Cells(11, 9).value = "[ - ]"
 
-        scheda6.Cells(10, 10).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(10, 10).Font.Bold = True
-        scheda6.Cells(10, 10).value = "Verifica"
-        scheda6.Cells(11, 10).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(11, 10).Font.Bold = True
-        scheda6.Cells(11, 10).value = "[ - ]"
+        Scheda.Cells(10, 10).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(10, 10).Font.Bold = True
+        Scheda.Cells(10, 10).value = "Verifica"
+        Scheda.Cells(11, 10).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(11, 10).Font.Bold = True
+        Scheda.Cells(11, 10).value = "[ - ]"
 
         ' RigaAttuale is the unit row, so load case i goes on row 11 + i. With 3 load cases the
         ' data fills rows 12 to 14.
@@ -157,30 +157,30 @@ Partial Public Class frmEsportaExcel
         For i = 1 To NumeroSollecitazioni
             ' N, MX and MY come from the same SollecitazioniProgetto entry in all three tables.
             ' Only the resistance, alpha and check columns differ between sections.
-            scheda6.Cells(RigaAttuale + i, 2).value = SollecitazioniProgetto(i).N
-            scheda6.Cells(RigaAttuale + i, 3).value = SollecitazioniProgetto(i).MX
-            scheda6.Cells(RigaAttuale + i, 4).value = ORI_MXrdS(i)
-            scheda6.Cells(RigaAttuale + i, 5).value = ORI_MXrdI(i)
-            scheda6.Cells(RigaAttuale + i, 6).value = SollecitazioniProgetto(i).MY
-            scheda6.Cells(RigaAttuale + i, 7).value = ORI_MYrdS(i)
-            scheda6.Cells(RigaAttuale + i, 8).value = ORI_MYrdI(i)
-            scheda6.Cells(RigaAttuale + i, 9).value = Alfa_ORI(i)
+            Scheda.Cells(RigaAttuale + i, 2).value = SollecitazioniProgetto(i).N
+            Scheda.Cells(RigaAttuale + i, 3).value = SollecitazioniProgetto(i).MX
+            Scheda.Cells(RigaAttuale + i, 4).value = ORI_MXrdS(i)
+            Scheda.Cells(RigaAttuale + i, 5).value = ORI_MXrdI(i)
+            Scheda.Cells(RigaAttuale + i, 6).value = SollecitazioniProgetto(i).MY
+            Scheda.Cells(RigaAttuale + i, 7).value = ORI_MYrdS(i)
+            Scheda.Cells(RigaAttuale + i, 8).value = ORI_MYrdI(i)
+            Scheda.Cells(RigaAttuale + i, 9).value = Alfa_ORI(i)
             ' A check value above 1 fails. It is shown as the text "> 1" on salmon, not as a
             ' number. A value of exactly 1 passes and is written as a number on green.
             If ORI_Verifica(i) > 1 Then
-                scheda6.Cells(RigaAttuale + i, 10).value = "> 1"
-                scheda6.Cells(RigaAttuale + i, 10).Interior.Color = Color.LightSalmon
+                Scheda.Cells(RigaAttuale + i, 10).value = "> 1"
+                Scheda.Cells(RigaAttuale + i, 10).Interior.Color = Color.LightSalmon
             Else
-                scheda6.Cells(RigaAttuale + i, 10).value = ORI_Verifica(i)
-                scheda6.Cells(RigaAttuale + i, 10).Interior.Color = Color.LightGreen
+                Scheda.Cells(RigaAttuale + i, 10).value = ORI_Verifica(i)
+                Scheda.Cells(RigaAttuale + i, 10).Interior.Color = Color.LightGreen
             End If
             ' Centring is applied after both branches, so pass and fail cells align the same way.
-            scheda6.Cells(RigaAttuale + i, 10).HorizontalAlignment = Excel.Constants.xlCenter
+            Scheda.Cells(RigaAttuale + i, 10).HorizontalAlignment = Excel.Constants.xlCenter
         Next
 
         ' The border spans the label row down to the last data row. With 3 load cases this is
         ' B10:J14. With zero load cases it is only B10:J11.
-        With scheda6.Range(scheda6.Cells(10, 2), scheda6.Cells(11 + NumeroSollecitazioni, 10)).Borders
+        With Scheda.Range(Scheda.Cells(10, 2), Scheda.Cells(11 + NumeroSollecitazioni, 10)).Borders
             .LineStyle = Excel.XlLineStyle.xlContinuous
         End With
 
@@ -189,76 +189,76 @@ Partial Public Class frmEsportaExcel
         RigaAttuale = 11 + NumeroSollecitazioni
         RigaAttuale += 2
 
-        scheda6.Range(scheda6.Cells(RigaAttuale, 2), scheda6.Cells(RigaAttuale, 4)).Mergecells = True
-        scheda6.Range(scheda6.Cells(RigaAttuale, 2), scheda6.Cells(RigaAttuale, 4)).value = "Sezione Degrado:"
-        scheda6.Range(scheda6.Cells(RigaAttuale, 2), scheda6.Cells(RigaAttuale, 4)).Font.Bold = True
-        scheda6.Range(scheda6.Cells(RigaAttuale, 2), scheda6.Cells(RigaAttuale, 4)).HorizontalAlignment = Excel.Constants.xlLeft
+        Scheda.Range(Scheda.Cells(RigaAttuale, 2), Scheda.Cells(RigaAttuale, 4)).Mergecells = True
+        Scheda.Range(Scheda.Cells(RigaAttuale, 2), Scheda.Cells(RigaAttuale, 4)).value = "Sezione Degrado:"
+        Scheda.Range(Scheda.Cells(RigaAttuale, 2), Scheda.Cells(RigaAttuale, 4)).Font.Bold = True
+        Scheda.Range(Scheda.Cells(RigaAttuale, 2), Scheda.Cells(RigaAttuale, 4)).HorizontalAlignment = Excel.Constants.xlLeft
         ' RigaAttuale now points at the label row. The gray fill covers it and the unit row below.
         RigaAttuale += 1
-        scheda6.Range(scheda6.Cells(RigaAttuale, 2), scheda6.Cells(RigaAttuale + 1, 10)).Interior.Color = Color.LightGray
+        Scheda.Range(Scheda.Cells(RigaAttuale, 2), Scheda.Cells(RigaAttuale + 1, 10)).Interior.Color = Color.LightGray
 
-        scheda6.Cells(RigaAttuale, 2).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 2).Font.Bold = True
-        scheda6.Cells(RigaAttuale, 2).value = "Nsd"
-        scheda6.Cells(RigaAttuale + 1, 2).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale + 1, 2).Font.Bold = True
-        scheda6.Cells(RigaAttuale + 1, 2).value = "[ kN ]"
+        Scheda.Cells(RigaAttuale, 2).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale, 2).Font.Bold = True
+        Scheda.Cells(RigaAttuale, 2).value = "Nsd"
+        Scheda.Cells(RigaAttuale + 1, 2).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale + 1, 2).Font.Bold = True
+        Scheda.Cells(RigaAttuale + 1, 2).value = "[ kN ]"
 
-        scheda6.Cells(RigaAttuale, 3).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 3).Font.Bold = True
-        scheda6.Cells(RigaAttuale, 3).value = "MXsd"
-        scheda6.Cells(RigaAttuale + 1, 3).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale + 1, 3).Font.Bold = True
-        scheda6.Cells(RigaAttuale + 1, 3).value = "[ kNm ]"
+        Scheda.Cells(RigaAttuale, 3).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale, 3).Font.Bold = True
+        Scheda.Cells(RigaAttuale, 3).value = "MXsd"
+        Scheda.Cells(RigaAttuale + 1, 3).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale + 1, 3).Font.Bold = True
+        Scheda.Cells(RigaAttuale + 1, 3).value = "[ kNm ]"
 
-        scheda6.Cells(RigaAttuale, 4).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 4).Font.Bold = True
-        scheda6.Cells(RigaAttuale, 4).value = "MXrd,S"
-        scheda6.Cells(RigaAttuale + 1, 4).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale + 1, 4).Font.Bold = True
-        scheda6.Cells(RigaAttuale + 1, 4).value = "[ kNm ]"
+        Scheda.Cells(RigaAttuale, 4).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale, 4).Font.Bold = True
+        Scheda.Cells(RigaAttuale, 4).value = "MXrd,S"
+        Scheda.Cells(RigaAttuale + 1, 4).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale + 1, 4).Font.Bold = True
+        Scheda.Cells(RigaAttuale + 1, 4).value = "[ kNm ]"
 
-        scheda6.Cells(RigaAttuale, 5).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 5).Font.Bold = True
-        scheda6.Cells(RigaAttuale, 5).value = "MXrd,I"
-        scheda6.Cells(RigaAttuale + 1, 5).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale + 1, 5).Font.Bold = True
-        scheda6.Cells(RigaAttuale + 1, 5).value = "[ kNm ]"
+        Scheda.Cells(RigaAttuale, 5).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale, 5).Font.Bold = True
+        Scheda.Cells(RigaAttuale, 5).value = "MXrd,I"
+        Scheda.Cells(RigaAttuale + 1, 5).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale + 1, 5).Font.Bold = True
+        Scheda.Cells(RigaAttuale + 1, 5).value = "[ kNm ]"
 
-        scheda6.Cells(RigaAttuale, 6).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 6).Font.Bold = True
-        scheda6.Cells(RigaAttuale, 6).value = "MYsd"
-        scheda6.Cells(RigaAttuale + 1, 6).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale + 1, 6).Font.Bold = True
-        scheda6.Cells(RigaAttuale + 1, 6).value = "[ kNm ]"
+        Scheda.Cells(RigaAttuale, 6).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale, 6).Font.Bold = True
+        Scheda.Cells(RigaAttuale, 6).value = "MYsd"
+        Scheda.Cells(RigaAttuale + 1, 6).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale + 1, 6).Font.Bold = True
+        Scheda.Cells(RigaAttuale + 1, 6).value = "[ kNm ]"
 
-        scheda6.Cells(RigaAttuale, 7).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 7).Font.Bold = True
-        scheda6.Cells(RigaAttuale, 7).value = "MYrd,S"
-        scheda6.Cells(RigaAttuale + 1, 7).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale + 1, 7).Font.Bold = True
-        scheda6.Cells(RigaAttuale + 1, 7).value = "[ kNm ]"
+        Scheda.Cells(RigaAttuale, 7).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale, 7).Font.Bold = True
+        Scheda.Cells(RigaAttuale, 7).value = "MYrd,S"
+        Scheda.Cells(RigaAttuale + 1, 7).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale + 1, 7).Font.Bold = True
+        Scheda.Cells(RigaAttuale + 1, 7).value = "[ kNm ]"
 
-        scheda6.Cells(RigaAttuale, 8).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 8).Font.Bold = True
-        scheda6.Cells(RigaAttuale, 8).value = "MYrd,I"
-        scheda6.Cells(RigaAttuale + 1, 8).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale + 1, 8).Font.Bold = True
-        scheda6.Cells(RigaAttuale + 1, 8).value = "[ kNm ]"
+        Scheda.Cells(RigaAttuale, 8).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale, 8).Font.Bold = True
+        Scheda.Cells(RigaAttuale, 8).value = "MYrd,I"
+        Scheda.Cells(RigaAttuale + 1, 8).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale + 1, 8).Font.Bold = True
+        Scheda.Cells(RigaAttuale + 1, 8).value = "[ kNm ]"
 
-        scheda6.Cells(RigaAttuale, 9).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 9).Font.Bold = True
-        scheda6.Cells(RigaAttuale, 9).value = "Alfa"
-        scheda6.Cells(RigaAttuale + 1, 9).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale + 1, 9).Font.Bold = True
-        scheda6.Cells(RigaAttuale + 1, 9).value = "[ - ]"
+        Scheda.Cells(RigaAttuale, 9).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale, 9).Font.Bold = True
+        Scheda.Cells(RigaAttuale, 9).value = "Alfa"
+        Scheda.Cells(RigaAttuale + 1, 9).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale + 1, 9).Font.Bold = True
+        Scheda.Cells(RigaAttuale + 1, 9).value = "[ - ]"
 
-        scheda6.Cells(RigaAttuale, 10).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 10).Font.Bold = True
-        scheda6.Cells(RigaAttuale, 10).value = "Verifica"
-        scheda6.Cells(RigaAttuale + 1, 10).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale + 1, 10).Font.Bold = True
-        scheda6.Cells(RigaAttuale + 1, 10).value = "[ - ]"
+        Scheda.Cells(RigaAttuale, 10).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale, 10).Font.Bold = True
+        Scheda.Cells(RigaAttuale, 10).value = "Verifica"
+        Scheda.Cells(RigaAttuale + 1, 10).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale + 1, 10).Font.Bold = True
+        Scheda.Cells(RigaAttuale + 1, 10).value = "[ - ]"
 
 
         ' This moves RigaAttuale onto the unit row so that data starts at RigaAttuale + 1. The
@@ -271,27 +271,27 @@ Partial Public Class frmEsportaExcel
         ' therefore lines up with the row of the same index above, while the resistances, alpha
         ' and check come from the DEG_ arrays.
         For i = 1 To NumeroSollecitazioni
-            scheda6.Cells(RigaAttuale + i, 2).value = SollecitazioniProgetto(i).N
-            scheda6.Cells(RigaAttuale + i, 3).value = SollecitazioniProgetto(i).MX
-            scheda6.Cells(RigaAttuale + i, 4).value = DEG_MXrdS(i)
-            scheda6.Cells(RigaAttuale + i, 5).value = DEG_MXrdI(i)
-            scheda6.Cells(RigaAttuale + i, 6).value = SollecitazioniProgetto(i).MY
-            scheda6.Cells(RigaAttuale + i, 7).value = DEG_MYrdS(i)
-            scheda6.Cells(RigaAttuale + i, 8).value = DEG_MYrdI(i)
-            scheda6.Cells(RigaAttuale + i, 9).value = Alfa_DEG(i)
-            scheda6.Cells(RigaAttuale + i, 10).value = DEG_Verifica(i)
+            Scheda.Cells(RigaAttuale + i, 2).value = SollecitazioniProgetto(i).N
+            Scheda.Cells(RigaAttuale + i, 3).value = SollecitazioniProgetto(i).MX
+            Scheda.Cells(RigaAttuale + i, 4).value = DEG_MXrdS(i)
+            Scheda.Cells(RigaAttuale + i, 5).value = DEG_MXrdI(i)
+            Scheda.Cells(RigaAttuale + i, 6).value = SollecitazioniProgetto(i).MY
+            Scheda.Cells(RigaAttuale + i, 7).value = DEG_MYrdS(i)
+            Scheda.Cells(RigaAttuale + i, 8).value = DEG_MYrdI(i)
+            Scheda.Cells(RigaAttuale + i, 9).value = Alfa_DEG(i)
+            Scheda.Cells(RigaAttuale + i, 10).value = DEG_Verifica(i)
             ' The same check threshold and colours as the original section apply here.
             If DEG_Verifica(i) > 1 Then
-                scheda6.Cells(RigaAttuale + i, 10).value = "> 1"
-                scheda6.Cells(RigaAttuale + i, 10).Interior.Color = Color.LightSalmon
+                Scheda.Cells(RigaAttuale + i, 10).value = "> 1"
+                Scheda.Cells(RigaAttuale + i, 10).Interior.Color = Color.LightSalmon
             Else
-                scheda6.Cells(RigaAttuale + i, 10).value = DEG_Verifica(i)
-                scheda6.Cells(RigaAttuale + i, 10).Interior.Color = Color.LightGreen
+                Scheda.Cells(RigaAttuale + i, 10).value = DEG_Verifica(i)
+                Scheda.Cells(RigaAttuale + i, 10).Interior.Color = Color.LightGreen
             End If
-            scheda6.Cells(RigaAttuale + i, 10).HorizontalAlignment = Excel.Constants.xlCenter
+            Scheda.Cells(RigaAttuale + i, 10).HorizontalAlignment = Excel.Constants.xlCenter
         Next
 
-        With scheda6.Range(scheda6.Cells(RigaAttuale - 1, 2), scheda6.Cells(RigaAttuale + NumeroSollecitazioni, 10)).Borders
+        With Scheda.Range(Scheda.Cells(RigaAttuale - 1, 2), Scheda.Cells(RigaAttuale + NumeroSollecitazioni, 10)).Borders
             .LineStyle = Excel.XlLineStyle.xlContinuous
         End With
 
@@ -301,78 +301,78 @@ Partial Public Class frmEsportaExcel
         RigaAttuale = RigaAttuale + NumeroSollecitazioni
         RigaAttuale += 2
 
-        scheda6.Range(scheda6.Cells(RigaAttuale, 2), scheda6.Cells(RigaAttuale, 4)).Mergecells = True
-        scheda6.Range(scheda6.Cells(RigaAttuale, 2), scheda6.Cells(RigaAttuale, 4)).value = "Sezione Intervento:"
-        scheda6.Range(scheda6.Cells(RigaAttuale, 2), scheda6.Cells(RigaAttuale, 4)).Font.Bold = True
-        scheda6.Range(scheda6.Cells(RigaAttuale, 2), scheda6.Cells(RigaAttuale, 4)).HorizontalAlignment = Excel.Constants.xlLeft
+        Scheda.Range(Scheda.Cells(RigaAttuale, 2), Scheda.Cells(RigaAttuale, 4)).Mergecells = True
+        Scheda.Range(Scheda.Cells(RigaAttuale, 2), Scheda.Cells(RigaAttuale, 4)).value = "Sezione Intervento:"
+        Scheda.Range(Scheda.Cells(RigaAttuale, 2), Scheda.Cells(RigaAttuale, 4)).Font.Bold = True
+        Scheda.Range(Scheda.Cells(RigaAttuale, 2), Scheda.Cells(RigaAttuale, 4)).HorizontalAlignment = Excel.Constants.xlLeft
         RigaAttuale += 1
         ' The header layout repeats the two tables above column for column. A column added or
         ' moved here must change in all three tables and in their loops, or labels and values will
         ' no longer match.
-        scheda6.Range(scheda6.Cells(RigaAttuale, 2), scheda6.Cells(RigaAttuale + 1, 10)).Interior.Color = Color.LightGray
+        Scheda.Range(Scheda.Cells(RigaAttuale, 2), Scheda.Cells(RigaAttuale + 1, 10)).Interior.Color = Color.LightGray
 
-        scheda6.Cells(RigaAttuale, 2).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 2).Font.Bold = True
-        scheda6.Cells(RigaAttuale, 2).value = "Nsd"
-        scheda6.Cells(RigaAttuale + 1, 2).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale + 1, 2).Font.Bold = True
-        scheda6.Cells(RigaAttuale + 1, 2).value = "[ kN ]"
+        Scheda.Cells(RigaAttuale, 2).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale, 2).Font.Bold = True
+        Scheda.Cells(RigaAttuale, 2).value = "Nsd"
+        Scheda.Cells(RigaAttuale + 1, 2).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale + 1, 2).Font.Bold = True
+        Scheda.Cells(RigaAttuale + 1, 2).value = "[ kN ]"
 
-        scheda6.Cells(RigaAttuale, 3).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 3).Font.Bold = True
-        scheda6.Cells(RigaAttuale, 3).value = "MXsd"
-        scheda6.Cells(RigaAttuale + 1, 3).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale + 1, 3).Font.Bold = True
-        scheda6.Cells(RigaAttuale + 1, 3).value = "[ kNm ]"
+        Scheda.Cells(RigaAttuale, 3).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale, 3).Font.Bold = True
+        Scheda.Cells(RigaAttuale, 3).value = "MXsd"
+        Scheda.Cells(RigaAttuale + 1, 3).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale + 1, 3).Font.Bold = True
+        Scheda.Cells(RigaAttuale + 1, 3).value = "[ kNm ]"
 
-        scheda6.Cells(RigaAttuale, 4).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 4).Font.Bold = True
-        scheda6.Cells(RigaAttuale, 4).value = "MXrd,S"
-        scheda6.Cells(RigaAttuale + 1, 4).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale + 1, 4).Font.Bold = True
-        scheda6.Cells(RigaAttuale + 1, 4).value = "[ kNm ]"
+        Scheda.Cells(RigaAttuale, 4).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale, 4).Font.Bold = True
+        Scheda.Cells(RigaAttuale, 4).value = "MXrd,S"
+        Scheda.Cells(RigaAttuale + 1, 4).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale + 1, 4).Font.Bold = True
+        Scheda.Cells(RigaAttuale + 1, 4).value = "[ kNm ]"
 
-        scheda6.Cells(RigaAttuale, 5).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 5).Font.Bold = True
-        scheda6.Cells(RigaAttuale, 5).value = "MXrd,I"
-        scheda6.Cells(RigaAttuale + 1, 5).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale + 1, 5).Font.Bold = True
-        scheda6.Cells(RigaAttuale + 1, 5).value = "[ kNm ]"
+        Scheda.Cells(RigaAttuale, 5).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale, 5).Font.Bold = True
+        Scheda.Cells(RigaAttuale, 5).value = "MXrd,I"
+        Scheda.Cells(RigaAttuale + 1, 5).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale + 1, 5).Font.Bold = True
+        Scheda.Cells(RigaAttuale + 1, 5).value = "[ kNm ]"
 
-        scheda6.Cells(RigaAttuale, 6).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 6).Font.Bold = True
-        scheda6.Cells(RigaAttuale, 6).value = "MYsd"
-        scheda6.Cells(RigaAttuale + 1, 6).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale + 1, 6).Font.Bold = True
-        scheda6.Cells(RigaAttuale + 1, 6).value = "[ kNm ]"
+        Scheda.Cells(RigaAttuale, 6).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale, 6).Font.Bold = True
+        Scheda.Cells(RigaAttuale, 6).value = "MYsd"
+        Scheda.Cells(RigaAttuale + 1, 6).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale + 1, 6).Font.Bold = True
+        Scheda.Cells(RigaAttuale + 1, 6).value = "[ kNm ]"
 
-        scheda6.Cells(RigaAttuale, 7).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 7).Font.Bold = True
-        scheda6.Cells(RigaAttuale, 7).value = "MYrd,S"
-        scheda6.Cells(RigaAttuale + 1, 7).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale + 1, 7).Font.Bold = True
-        scheda6.Cells(RigaAttuale + 1, 7).value = "[ kNm ]"
+        Scheda.Cells(RigaAttuale, 7).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale, 7).Font.Bold = True
+        Scheda.Cells(RigaAttuale, 7).value = "MYrd,S"
+        Scheda.Cells(RigaAttuale + 1, 7).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale + 1, 7).Font.Bold = True
+        Scheda.Cells(RigaAttuale + 1, 7).value = "[ kNm ]"
 
-        scheda6.Cells(RigaAttuale, 8).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 8).Font.Bold = True
-        scheda6.Cells(RigaAttuale, 8).value = "MYrd,I"
-        scheda6.Cells(RigaAttuale + 1, 8).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale + 1, 8).Font.Bold = True
-        scheda6.Cells(RigaAttuale + 1, 8).value = "[ kNm ]"
+        Scheda.Cells(RigaAttuale, 8).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale, 8).Font.Bold = True
+        Scheda.Cells(RigaAttuale, 8).value = "MYrd,I"
+        Scheda.Cells(RigaAttuale + 1, 8).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale + 1, 8).Font.Bold = True
+        Scheda.Cells(RigaAttuale + 1, 8).value = "[ kNm ]"
 
-        scheda6.Cells(RigaAttuale, 9).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 9).Font.Bold = True
-        scheda6.Cells(RigaAttuale, 9).value = "Alfa"
-        scheda6.Cells(RigaAttuale + 1, 9).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale + 1, 9).Font.Bold = True
-        scheda6.Cells(RigaAttuale + 1, 9).value = "[ - ]"
+        Scheda.Cells(RigaAttuale, 9).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale, 9).Font.Bold = True
+        Scheda.Cells(RigaAttuale, 9).value = "Alfa"
+        Scheda.Cells(RigaAttuale + 1, 9).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale + 1, 9).Font.Bold = True
+        Scheda.Cells(RigaAttuale + 1, 9).value = "[ - ]"
 
-        scheda6.Cells(RigaAttuale, 10).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale, 10).Font.Bold = True
-        scheda6.Cells(RigaAttuale, 10).value = "Verifica"
-        scheda6.Cells(RigaAttuale + 1, 10).HorizontalAlignment = Excel.Constants.xlCenter
-        scheda6.Cells(RigaAttuale + 1, 10).Font.Bold = True
-        scheda6.Cells(RigaAttuale + 1, 10).value = "[ - ]"
+        Scheda.Cells(RigaAttuale, 10).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale, 10).Font.Bold = True
+        Scheda.Cells(RigaAttuale, 10).value = "Verifica"
+        Scheda.Cells(RigaAttuale + 1, 10).HorizontalAlignment = Excel.Constants.xlCenter
+        Scheda.Cells(RigaAttuale + 1, 10).Font.Bold = True
+        Scheda.Cells(RigaAttuale + 1, 10).value = "[ - ]"
 
 
         ' Like the degraded table, this puts RigaAttuale on the unit row so that RigaAttuale + i
@@ -380,30 +380,30 @@ Partial Public Class frmEsportaExcel
         RigaAttuale += 1
 
         For i = 1 To NumeroSollecitazioni
-            scheda6.Cells(RigaAttuale + i, 2).value = SollecitazioniProgetto(i).N
-            scheda6.Cells(RigaAttuale + i, 3).value = SollecitazioniProgetto(i).MX
-            scheda6.Cells(RigaAttuale + i, 4).value = INT_MXrdS(i)
-            scheda6.Cells(RigaAttuale + i, 5).value = INT_MXrdI(i)
-            scheda6.Cells(RigaAttuale + i, 6).value = SollecitazioniProgetto(i).MY
-            scheda6.Cells(RigaAttuale + i, 7).value = INT_MYrdS(i)
-            scheda6.Cells(RigaAttuale + i, 8).value = INT_MYrdI(i)
-            scheda6.Cells(RigaAttuale + i, 9).value = Alfa_INT(i)
-            scheda6.Cells(RigaAttuale + i, 10).value = INT_Verifica(i)
+            Scheda.Cells(RigaAttuale + i, 2).value = SollecitazioniProgetto(i).N
+            Scheda.Cells(RigaAttuale + i, 3).value = SollecitazioniProgetto(i).MX
+            Scheda.Cells(RigaAttuale + i, 4).value = INT_MXrdS(i)
+            Scheda.Cells(RigaAttuale + i, 5).value = INT_MXrdI(i)
+            Scheda.Cells(RigaAttuale + i, 6).value = SollecitazioniProgetto(i).MY
+            Scheda.Cells(RigaAttuale + i, 7).value = INT_MYrdS(i)
+            Scheda.Cells(RigaAttuale + i, 8).value = INT_MYrdI(i)
+            Scheda.Cells(RigaAttuale + i, 9).value = Alfa_INT(i)
+            Scheda.Cells(RigaAttuale + i, 10).value = INT_Verifica(i)
             ' The same check threshold and colours as the other two tables apply to the repaired
             ' section.
             If INT_Verifica(i) > 1 Then
-                scheda6.Cells(RigaAttuale + i, 10).value = "> 1"
-                scheda6.Cells(RigaAttuale + i, 10).Interior.Color = Color.LightSalmon
+                Scheda.Cells(RigaAttuale + i, 10).value = "> 1"
+                Scheda.Cells(RigaAttuale + i, 10).Interior.Color = Color.LightSalmon
             Else
-                scheda6.Cells(RigaAttuale + i, 10).value = INT_Verifica(i)
-                scheda6.Cells(RigaAttuale + i, 10).Interior.Color = Color.LightGreen
+                Scheda.Cells(RigaAttuale + i, 10).value = INT_Verifica(i)
+                Scheda.Cells(RigaAttuale + i, 10).Interior.Color = Color.LightGreen
             End If
-            scheda6.Cells(RigaAttuale + i, 10).HorizontalAlignment = Excel.Constants.xlCenter
+            Scheda.Cells(RigaAttuale + i, 10).HorizontalAlignment = Excel.Constants.xlCenter
         Next
 
         ' This border starts at the label row (RigaAttuale - 1) and ends at the last load case, as
         ' in the degraded table.
-        With scheda6.Range(scheda6.Cells(RigaAttuale - 1, 2), scheda6.Cells(RigaAttuale + NumeroSollecitazioni, 10)).Borders
+        With Scheda.Range(Scheda.Cells(RigaAttuale - 1, 2), Scheda.Cells(RigaAttuale + NumeroSollecitazioni, 10)).Borders
             .LineStyle = Excel.XlLineStyle.xlContinuous
         End With
 
