@@ -465,15 +465,13 @@ Public Class frmCalcolaMomentoCurvatura
         Dim Sollecitazione3 As New Sollecitazione
         Dim Sollecitazione4 As New Sollecitazione
 
-        Dim ToleranzaN, ToleranzaM, IncrementoEpsilon, ValoreN1, ValoreM1, ValoreN2, ValoreM2, ValoreN3, ValoreM3 As Double
+        Dim ToleranzaN, IncrementoEpsilon, ValoreN1, ValoreM1, ValoreN2, ValoreM2, ValoreN3, ValoreM3 As Double
         Dim Deformata1 As New Deformata
-        Dim Deformata2 As New Deformata
 
 
         ' ToleranzaN is in the units of Nsd, which the form asks for in kN, so the computed N may
         ' differ from Nsd by up to 3 kN.
         ToleranzaN = 3
-        ToleranzaM = 1 * 0.000001
         ' With MAXITERAZIONI at 1000, the stepping phase reaches a centroid strain of about ±0.01
         ' (1000 × 0.00001) before giving up.
         IncrementoEpsilon = 1 / 100000
@@ -729,11 +727,9 @@ Public Class frmCalcolaMomentoCurvatura
                             ' the side of ValoreN1, also when the stepping went down from above.
 
                             Epsilon1 = Epsilon3
-                            Epsilon2 = Epsilon2
 
                         Else
 
-                            Epsilon1 = Epsilon1
                             Epsilon2 = Epsilon3
 
                         End If

@@ -15,7 +15,6 @@ Partial Public Class frmPrincipale
     ''' exactly this order, and adding, removing or moving a line changes the format.
     ''' </summary>
     Private Sub SalvaProgetto()
-Cerca_File:
         SaveFileDialog1.Filter = "STRUCTURE.4R File|*.S4R"
         SaveFileDialog1.Title = "Esporta Progetto STRUCTURE.4R"
         SaveFileDialog1.FileName = ""

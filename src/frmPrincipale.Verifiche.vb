@@ -15,7 +15,6 @@ Partial Public Class frmPrincipale
         Dim B As Single                 'Variabile di appoggio per le forze superiori
         Dim C As Single                 'Variabile di appoggio per il momento X
         Dim D As Single                 'Variabile di appoggio per il momento Y 
-        Dim Alfa As Single              'Variabile di appoggio per la Alfa
         Dim i As Integer
         ' Load cases are numbered from 1, so every per-case array is read from index 1 to
         ' NumeroSollecitazioni.
