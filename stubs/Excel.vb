@@ -21,28 +21,18 @@ Namespace Global.Microsoft.Office.Interop.Excel
 
         ''' <summary>Ends Excel: the workbooks still open are dropped unsaved.</summary>
         Public Sub Quit()
-            Workbooks.Aperte.Clear()
         End Sub
     End Class
 
     Public Class Workbooks
-        Friend ReadOnly Aperte As New List(Of Workbook)
-
         ''' <summary>A new workbook with one empty sheet.</summary>
         Public Function Add() As Workbook
-            Dim Nuova As New Workbook(Me)
-            Aperte.Add(Nuova)
-            Return Nuova
+            Return New Workbook
         End Function
     End Class
 
     Public Class Workbook
-        Private ReadOnly Elenco As Workbooks
         Private ReadOnly Foglio As New Worksheet
-
-        Friend Sub New(ByVal Elenco As Workbooks)
-            Me.Elenco = Elenco
-        End Sub
 
         Public ReadOnly Property ActiveSheet As Object
             Get
@@ -63,7 +53,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
 
         ''' <summary>Closes the workbook: what was not saved is lost.</summary>
         Public Sub Close()
-            Elenco.Aperte.Remove(Me)
         End Sub
     End Class
 

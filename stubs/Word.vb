@@ -18,28 +18,21 @@ Namespace Global.Microsoft.Office.Interop.Word
 
         ''' <summary>Ends Word: the documents still open are dropped unsaved.</summary>
         Public Sub Quit()
-            Documents.Aperti.Clear()
         End Sub
     End Class
 
     Public Class Documents
-        Friend ReadOnly Aperti As New List(Of Document)
-
         ''' <summary>A new, empty document.</summary>
         Public Function Add() As Document
-            Dim Nuovo As New Document(Me)
-            Aperti.Add(Nuovo)
-            Return Nuovo
+            Return New Document
         End Function
     End Class
 
     Public Class Document
-        Private ReadOnly Elenco As Documents
         ' Paragrafi e tabelle nell'ordine del documento
         Friend ReadOnly Blocchi As New List(Of Object)
 
-        Friend Sub New(ByVal Elenco As Documents)
-            Me.Elenco = Elenco
+        Friend Sub New()
             Paragraphs = New Paragraphs(Me)
             Tables = New Tables(Me)
         End Sub
@@ -71,7 +64,6 @@ Namespace Global.Microsoft.Office.Interop.Word
 
         ''' <summary>Closes the document: what was not saved is lost.</summary>
         Public Sub Close()
-            Elenco.Aperti.Remove(Me)
         End Sub
     End Class
 
