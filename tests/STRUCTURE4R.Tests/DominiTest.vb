@@ -4,14 +4,6 @@
 ''' </summary>
 Public Class DominiTest
 
-    'Elabora e Domini di Resistenza dal menu, come li lancia l'utente
-    Private Shared Sub ElaboraDomini()
-        Ui.Esegui(Sub()
-                      Finestre.frmPrincipale.AnalizzaSezioneToolStripMenuItem.PerformClick()
-                      Finestre.frmPrincipale.DominiDiResistenzaToolStripMenuItem.PerformClick()
-                  End Sub)
-    End Sub
-
     'Quattro barre da 16 mm FeB44k a 40 mm dai lembi della sezione 300 x 300 di partenza
     Private Shared Sub QuattroBarre()
         Ui.Esegui(Sub()
@@ -68,7 +60,7 @@ Public Class DominiTest
     <Fact>
     Public Sub DominiDiResistenzaDannoIValoriCalcolatiAMano()
         Ui.NuovoProgetto()
-        ElaboraDomini()
+        Ui.ElaboraDomini()
         Assert.Equal("Elaborazione dei domini completata", Ui.Messaggi.Last())
         Assert.True(Finestre.frmPrincipale.DominiMNToolStripMenuItem.Enabled)
         ' 300 x 300 senza barre, trazione esclusa: fcd 14.17 su tutta l'area a ec2, nulla a trazione
@@ -80,7 +72,7 @@ Public Class DominiTest
 
         ' Quattro barre da 16 FeB44k (fyd 382.61): -4 x 201.06 x 382.61 / 1000 a trazione pura
         QuattroBarre()
-        ElaboraDomini()
+        Ui.ElaboraDomini()
         For Each Dom As DominioRetto In Domini
             Assert.Equal(-307.7, Dom.Nmin, 1)
             Assert.Equal(1275.3 + 307.7, Dom.Nmax, 1)
@@ -94,7 +86,7 @@ Public Class DominiTest
         Ui.NuovoProgetto()
         QuattroBarre()
         Sollecitazioni({300.0, 30.0, 0.0}, {300.0, 100.0, 0.0}, {300.0, -30.0, 0.0})
-        ElaboraDomini()
+        Ui.ElaboraDomini()
         For Each Risultato As Double()() In {
                 New Double()() {ORI_Verifica, ORI_MXrdS, ORI_MXrdI}, New Double()() {DEG_Verifica, DEG_MXrdS, DEG_MXrdI}, New Double()() {INT_Verifica, INT_MXrdS, INT_MXrdI}}
             Dim Verifica = Risultato(0), MXrdS = Risultato(1), MXrdI = Risultato(2)
@@ -107,19 +99,6 @@ Public Class DominiTest
             Assert.True(Verifica(3) > 0 And Verifica(3) <= 1)
         Next
     End Sub
-
-    'Pixel in cui prevale il canale del colore dato (0 rosso, 1 verde, 2 blu) nel disegno dei domini
-    Private Shared Function Pixel(ByVal Immagine As Bitmap, ByVal Canale As Integer) As Integer
-        Dim Conta As Integer = 0
-        For x As Integer = 0 To Immagine.Width - 1
-            For y As Integer = 0 To Immagine.Height - 1
-                Dim c As Color = Immagine.GetPixel(x, y)
-                Dim Valori As Integer() = {c.R, c.G, c.B}
-                If Valori(Canale) > 100 And Valori.Sum() - Valori(Canale) < 100 Then Conta += 1
-            Next
-        Next
-        Return Conta
-    End Function
 
     Private Shared Function Disegno() As Bitmap
         Dim Riquadro As PictureBox = Finestre.frmDominiMN.picDisegno
@@ -135,7 +114,7 @@ Public Class DominiTest
         Sollecitazioni({300.0, 30.0, 10.0})
         ' Degrado di 40 mm sul lato inferiore e ripristino di 60 mm: tre domini diversi
         Ui.Esegui(Sub() Ui.DegradoEIntervento("40", "60"))
-        ElaboraDomini()
+        Ui.ElaboraDomini()
         Dim Aperte As New List(Of String)
         Dim Colori As Integer() = {0, 1, 2}
         Dim Prima, Dopo As Integer()
@@ -149,12 +128,12 @@ Public Class DominiTest
                           Case "frmDominiMN"
                               Finestre.frmDominiMN.chkDimensioniAutomatiche.Checked = True
                               Using Immagine As Bitmap = Disegno()
-                                  Prima = Colori.Select(Function(c) Pixel(Immagine, c)).ToArray()
+                                  Prima = Colori.Select(Function(c) Ui.Pixel(Immagine, c)).ToArray()
                               End Using
                               Finestre.frmDominiMN.btnLimitiAssi.PerformClick()
                               Automatiche = Finestre.frmDominiMN.chkDimensioniAutomatiche.Checked
                               Using Immagine As Bitmap = Disegno()
-                                  Dopo = Colori.Select(Function(c) Pixel(Immagine, c)).ToArray()
+                                  Dopo = Colori.Select(Function(c) Ui.Pixel(Immagine, c)).ToArray()
                               End Using
                               Finestre.frmDominiMN.btnGriglia.PerformClick()
                               Finestre.frmDominiMN.btnEstremi.PerformClick()
@@ -189,7 +168,7 @@ Public Class DominiTest
     <Fact>
     Public Sub LimitiEGrigliaRifiutanoValoriNonValidi()
         Ui.NuovoProgetto()
-        ElaboraDomini()
+        Ui.ElaboraDomini()
         Dim Aperte As New List(Of String)
         Ui.Esegui(Sub() Finestre.frmPrincipale.DominiMNToolStripMenuItem.PerformClick(),
                   Sub(Finestra)

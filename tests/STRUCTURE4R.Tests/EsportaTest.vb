@@ -42,10 +42,7 @@ Public Class EsportaTest
                   End Sub)
         Ui.RispostaFile = Path.Combine(Cartella, "Trave.S4R")
         Ui.Esegui(Sub() Finestre.frmPrincipale.MnuSalva.PerformClick())
-        Ui.Esegui(Sub()
-                      Finestre.frmPrincipale.AnalizzaSezioneToolStripMenuItem.PerformClick()
-                      Finestre.frmPrincipale.DominiDiResistenzaToolStripMenuItem.PerformClick()
-                  End Sub)
+        Ui.ElaboraDomini()
         Assert.Equal({"Geometria elaborata correttamente", "Elaborazione dei domini completata"}, Ui.Messaggi)
         Assert.Equal(3, NumeroSollecitazioni)
         Return Cartella
@@ -112,10 +109,7 @@ Public Class EsportaTest
     <Fact>
     Public Sub RelazioneWordSenzaProgettoSalvatoNonScrive()
         Ui.NuovoProgetto()
-        Ui.Esegui(Sub()
-                      Finestre.frmPrincipale.AnalizzaSezioneToolStripMenuItem.PerformClick()
-                      Finestre.frmPrincipale.DominiDiResistenzaToolStripMenuItem.PerformClick()
-                  End Sub)
+        Ui.ElaboraDomini()
         Dim Relazione As String = NuovaCartella()
         Ui.RispostaFile = Relazione
         Ui.Esegui(Sub() Finestre.frmPrincipale.RelazioneWORDToolStripMenuItem.PerformClick())

@@ -30,7 +30,7 @@ Public Class FileTest
             .ArmatureIntegrativeToolStripMenuItem.PerformClick()
             With Finestre.frmInserisciArmatureIntegrative
                 For Each X As String In {"300", "400"}
-                    Scrivi({ .txtX, .txtY, .txtDiametro}, X & ",5,12")
+                    Ui.Spessori({ .txtX, .txtY, .txtDiametro}, X & ",5,12")
                     .btnAggiungi.PerformClick()
                 Next
                 .Close()
@@ -38,7 +38,7 @@ Public Class FileTest
             .SollecitazioniNMToolStripMenuItem.PerformClick()
             With Finestre.frmSollecitazioni
                 For Each Carico As String In {"500,120,30", "1000,-80,50", "200,60,-40"}
-                    Scrivi({ .txtNsd, .txtMsdX, .txtMsdY}, Carico)
+                    Ui.Spessori({ .txtNsd, .txtMsdX, .txtMsdY}, Carico)
                     .btnAggiungi.PerformClick()
                 Next
                 .Close()
@@ -46,18 +46,9 @@ Public Class FileTest
         End With
     End Sub
 
-    Private Shared Sub Scrivi(ByVal Caselle As TextBox(), ByVal Valori As String)
-        For i As Integer = 0 To Caselle.Length - 1
-            Caselle(i).Text = Valori.Split(","c)(i)
-        Next
-    End Sub
-
     ' Analisi > Elabora e Domini di Resistenza; le verifiche delle tre sollecitazioni.
     Private Shared Function Verifiche() As String
-        Ui.Esegui(Sub()
-                      Finestre.frmPrincipale.AnalizzaSezioneToolStripMenuItem.PerformClick()
-                      Finestre.frmPrincipale.DominiDiResistenzaToolStripMenuItem.PerformClick()
-                  End Sub)
+        Ui.ElaboraDomini()
         Assert.Equal({"Geometria elaborata correttamente", "Elaborazione dei domini completata"}, Ui.Messaggi)
         Return String.Join(";", Enumerable.Range(1, 3).Select(Function(i) String.Join(",", ORI_Verifica(i), DEG_Verifica(i), INT_Verifica(i),
                            ORI_MXrdS(i), DEG_MYrdI(i), INT_MXrdI(i), INT_MYrdS(i)))) & ";" & String.Join(",", Nrd_ORI, Nrd_DEG, Nrd_INT)

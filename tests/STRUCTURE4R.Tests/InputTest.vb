@@ -125,17 +125,8 @@ Public Class InputTest
             .B3 = 200
             .H1 = 500
             .H2 = 150
-            .NumeroArmatureEsistenti = 2
-            .X_ArmatureEsistenti(1) = 250
-            .Y_ArmatureEsistenti(1) = 40
-            .X_ArmatureEsistenti(2) = 450
-            .Y_ArmatureEsistenti(2) = 40
-            For i As Integer = 1 To 2
-                .Diametro_ArmatureEsistenti(i) = 16
-                .DiametroDegradato_ArmatureEsistenti(i) = 16
-                .Area_ArmatureEsistenti(i) = 201.06
-            Next
         End With
+        Ui.BarreEsistenti({{250, 40, 16}, {450, 40, 16}})
         SezioneBaseInput.DefinisciCoordinate()
         SezioneInterventoInput.InizializzaCome(SezioneBaseInput)
     End Sub

@@ -188,7 +188,7 @@ Public Class MomentoCurvaturaTest
         Assert.Equal({"frmMomentoCurvatura", "frmMomentoCurvaturaLimitiAssi", "-", "frmMomentoCurvaturaGriglia", "True", ChrW(Sep), "False", "frmMomentoCurvaturaValoriLimite"}, Aperte)
         Assert.Equal({"Limiti degli assi o intervalli della griglia non validi"}, Ui.Messaggi)
         ' Le tre curve: blu l'originaria, rossa la degradata, verde quella di intervento
-        Assert.All({0, 1, 2}, Sub(Canale) Assert.True(Pixel(Automatico, Canale) > 300))
+        Assert.All({0, 1, 2}, Sub(Canale) Assert.True(Ui.Pixel(Automatico, Canale) > 300))
         ' Curvatura x 10^7 su un asse di 2000 che parte a 75 px e lascia 25 px a destra
         Dim Atteso As Double = 75 + ORI_X0_ChiUlt * 10000000.0 / 2000 * (Limiti.Width - 100)
         Assert.InRange(UltimoBlu(Limiti), Atteso - 6, Atteso + 6)
@@ -197,19 +197,6 @@ Public Class MomentoCurvaturaTest
         Assert.True(Grigi(Griglia) > Grigi(Limiti) + 1000)
         Assert.Equal("Nsd = 300 kN 3 " & ORI_X0_ChiUlt.ToString("0.000000000") & " " & ORI_X0_M_Ult.ToString("0.00"), Valori)
     End Sub
-
-    'Pixel in cui prevale il canale dato (0 rosso, 1 verde, 2 blu)
-    Private Shared Function Pixel(ByVal Immagine As Bitmap, ByVal Canale As Integer) As Integer
-        Dim Conta As Integer = 0
-        For x As Integer = 0 To Immagine.Width - 1
-            For y As Integer = 0 To Immagine.Height - 1
-                Dim c As Color = Immagine.GetPixel(x, y)
-                Dim Valori As Integer() = {c.R, c.G, c.B}
-                If Valori(Canale) > 100 And Valori.Sum() - Valori(Canale) < 100 Then Conta += 1
-            Next
-        Next
-        Return Conta
-    End Function
 
     'Ascissa del pixel blu piu' a destra nella meta' alta del disegno (sopra la legenda)
     Private Shared Function UltimoBlu(ByVal Immagine As Bitmap) As Integer

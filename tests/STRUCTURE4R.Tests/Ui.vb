@@ -178,12 +178,34 @@ Public Module Ui
         End With
     End Sub
 
-    Private Sub Spessori(ByVal Caselle As TextBox(), ByVal Valori As String)
+    ''' <summary>Values separated by commas typed into the boxes in order; boxes left out get 0.</summary>
+    Public Sub Spessori(ByVal Caselle As TextBox(), ByVal Valori As String)
         Dim Valore() As String = Valori.Split(","c)
         For i As Integer = 0 To Caselle.Length - 1
             Caselle(i).Text = If(i < Valore.Length, Valore(i), "0")
         Next
     End Sub
+
+    ''' <summary>Analisi > Elabora, then Analisi > Domini di Resistenza, from the menu as a user runs them.</summary>
+    Public Sub ElaboraDomini()
+        Esegui(Sub()
+                   Finestre.frmPrincipale.AnalizzaSezioneToolStripMenuItem.PerformClick()
+                   Finestre.frmPrincipale.DominiDiResistenzaToolStripMenuItem.PerformClick()
+               End Sub)
+    End Sub
+
+    ''' <summary>The pixels of a picture where the given channel (0 red, 1 green, 2 blue) prevails.</summary>
+    Public Function Pixel(ByVal Immagine As Bitmap, ByVal Canale As Integer) As Integer
+        Dim Conta As Integer = 0
+        For x As Integer = 0 To Immagine.Width - 1
+            For y As Integer = 0 To Immagine.Height - 1
+                Dim c As Color = Immagine.GetPixel(x, y)
+                Dim Valori As Integer() = {c.R, c.G, c.B}
+                If Valori(Canale) > 100 And Valori.Sum() - Valori(Canale) < 100 Then Conta += 1
+            Next
+        Next
+        Return Conta
+    End Function
 
     ''' <summary>
     ''' A fresh main window behind the licence check, as after activation: Load sets the program's
