@@ -489,8 +489,6 @@ Public Class frmCalcolaMomentoCurvatura
         ' get y-axis bending by passing the _90 sections.
         Deformata1.ChiY = 0
 
-        Dim SoluzioneTrovata1, SoluzioneTrovata2 As Boolean
-
         Epsilon1 = 0.0#
         Deformata1.EpsilonG = Epsilon1
         Deformata1.ChiX = Chi
@@ -513,8 +511,6 @@ Public Class frmCalcolaMomentoCurvatura
                 Risposta = False
                 Exit Sub
             End If
-
-            SoluzioneTrovata1 = True
 
             'SO CHE ESISTE SOLUZIONE
 
@@ -588,11 +584,6 @@ Public Class frmCalcolaMomentoCurvatura
                     End If
                 End If
 
-
-                ' Epsilon2 now holds a computed N, so the halving can start from it also when this
-                ' first step already crosses Nsd and the stepping loop below does not run.
-                SoluzioneTrovata2 = True
-
                 ' Stepping continues while N at Epsilon1 and N at Epsilon2 lie on the same side of
                 ' Nsd. The step direction stays fixed by ValoreN1, which is not recomputed here.
                 Do While (ValoreN1 < Nsd And ValoreN2 < Nsd) Or (ValoreN1 > Nsd And ValoreN2 > Nsd)
@@ -603,9 +594,6 @@ Public Class frmCalcolaMomentoCurvatura
                         Risposta = False
                         Exit Sub
                     End If
-
-                    SoluzioneTrovata2 = True
-
 
                     If Math.Abs(ValoreN2 - Nsd) < ToleranzaN Then
 
@@ -683,56 +671,50 @@ Public Class frmCalcolaMomentoCurvatura
                         Exit Sub
                     End If
 
+                    Epsilon3 = (Epsilon1 + Epsilon2) / 2
 
-                    If SoluzioneTrovata1 = True And SoluzioneTrovata2 = True Then
+                    Deformata1.EpsilonG = Epsilon3
+                    Deformata1.ChiX = Chi
+                    Deformata1.ChiY = 0
 
+                    Sez.Calcola_Sollecitazione(Deformata1, Sollecitazione1, Sollecitazione2, Sollecitazione3, Sollecitazione4)
 
-                        Epsilon3 = (Epsilon1 + Epsilon2) / 2
+                    ValoreN3 = (Sollecitazione1.N + Sollecitazione2.N + Sollecitazione3.N + Sollecitazione4.N) / 1000
+                    ValoreM3 = (Sollecitazione1.MX + Sollecitazione2.MX + Sollecitazione3.MX + Sollecitazione4.MX) / 1000 ^ 2
 
-                        Deformata1.EpsilonG = Epsilon3
-                        Deformata1.ChiX = Chi
-                        Deformata1.ChiY = 0
+                    If Math.Abs(ValoreN3 - Nsd) < ToleranzaN Then
 
-                        Sez.Calcola_Sollecitazione(Deformata1, Sollecitazione1, Sollecitazione2, Sollecitazione3, Sollecitazione4)
+                        EpsilonS = Deformata1.EpsilonG + (Sez.AltezzaR - Sez.YGR) * Deformata1.ChiX
+                        EpsilonI = Deformata1.EpsilonG - Sez.YGR * Deformata1.ChiX
 
-                        ValoreN3 = (Sollecitazione1.N + Sollecitazione2.N + Sollecitazione3.N + Sollecitazione4.N) / 1000
-                        ValoreM3 = (Sollecitazione1.MX + Sollecitazione2.MX + Sollecitazione3.MX + Sollecitazione4.MX) / 1000 ^ 2
-
-                        If Math.Abs(ValoreN3 - Nsd) < ToleranzaN Then
-
-                            EpsilonS = Deformata1.EpsilonG + (Sez.AltezzaR - Sez.YGR) * Deformata1.ChiX
-                            EpsilonI = Deformata1.EpsilonG - Sez.YGR * Deformata1.ChiX
-
-                            ' As in the first check, a midpoint that meets Nsd but breaks the
-                            ' limits is retried unchanged until the iteration cap, so the call
-                            ' returns Risposta False.
-                            If EpsilonS <= Sez.ecu_limite_Compressione And EpsilonI >= Sez.etU_Limite Then
+                        ' As in the first check, a midpoint that meets Nsd but breaks the
+                        ' limits is retried unchanged until the iteration cap, so the call
+                        ' returns Risposta False.
+                        If EpsilonS <= Sez.ecu_limite_Compressione And EpsilonI >= Sez.etU_Limite Then
 
 
-                                P_Eps = Epsilon3
+                            P_Eps = Epsilon3
 
-                                P_EpsI = EpsilonI
-                                P_EpsS = EpsilonS
+                            P_EpsI = EpsilonI
+                            P_EpsS = EpsilonS
 
-                                P_M = ValoreM3
+                            P_M = ValoreM3
 
-                                Risposta = True
+                            Risposta = True
 
-                                Exit Sub
-
-                            End If
-
-                        ElseIf (ValoreN3 < Nsd) = (ValoreN1 < Nsd) Then
-                            ' The midpoint replaces the end on its own side of Nsd: Epsilon1 is
-                            ' the side of ValoreN1, also when the stepping went down from above.
-
-                            Epsilon1 = Epsilon3
-
-                        Else
-
-                            Epsilon2 = Epsilon3
+                            Exit Sub
 
                         End If
+
+                    ElseIf (ValoreN3 < Nsd) = (ValoreN1 < Nsd) Then
+                        ' The midpoint replaces the end on its own side of Nsd: Epsilon1 is
+                        ' the side of ValoreN1, also when the stepping went down from above.
+
+                        Epsilon1 = Epsilon3
+
+                    Else
+
+                        Epsilon2 = Epsilon3
 
                     End If
 
