@@ -93,10 +93,9 @@ Public Class frmAcciaio
     End Sub
 
     Private Sub btnConferma_Click(sender As Object, e As EventArgs) Handles btnConferma.Click
-        ' Everything is checked on a scratch material before either section is written.
-        If Not LeggiValori(New Acciaio, True) Then Exit Sub
+        ' A value that does not convert leaves both sections as they were.
+        If Not LeggiValori(SezioneBaseInput.AcciaioEsistente, True) Then Exit Sub
         ' The intervention section keeps its own copy, which the project file saves as well.
-        LeggiValori(SezioneBaseInput.AcciaioEsistente, False)
         LeggiValori(SezioneInterventoInput.AcciaioEsistente, False)
         AttivaMenuStepIniziale()
         ' Closing raises FormClosing, which re-enables the main window.
