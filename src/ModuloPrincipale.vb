@@ -107,6 +107,17 @@ Public Module ModuloPrincipale
     End Sub
 
     ''' <summary>
+    ''' After a change of the base input section: its outline is built again, and the intervention
+    ''' section is copied from it and gets its own outline and reference.
+    ''' </summary>
+    Public Sub RicostruisciSezioniInput()
+        SezioneBaseInput.DefinisciCoordinate()
+        SezioneInterventoInput.InizializzaCome(SezioneBaseInput)
+        SezioneInterventoInput.DefinisciCoordinate()
+        SezioneInterventoInput.ModificaRiferimento()
+    End Sub
+
+    ''' <summary>
     ''' Copy not activated: only Info > STRUCTURE.4R, Info > Attivazione Software and File > Chiudi
     ''' stay usable.
     ''' </summary>
@@ -157,6 +168,21 @@ Public Module ModuloPrincipale
         ElseIf Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 24) Then
             e.KeyChar = Chr(0)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Key filter of the whole-number boxes: digits, backspace (8) and Ctrl+X (24) pass, with no
+    ''' leading zero. Any other key is replaced by Chr(0).
+    ''' </summary>
+    Public Sub FiltraTastoIntero(ByVal Casella As TextBox, ByVal e As KeyPressEventArgs)
+        Dim c As Short = Asc(e.KeyChar)
+        If c < 48 And Not (c = 24 Or c = 8) Then
+            c = 0
+        ElseIf c > 57 Then
+            c = 0
+        End If
+        If e.KeyChar = "0" And Casella.TextLength = 0 Then c = 0
+        e.KeyChar = Chr(c)
     End Sub
 
     ''' <summary>

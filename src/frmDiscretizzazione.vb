@@ -20,16 +20,7 @@ Public Class frmDiscretizzazione
     ''' </summary>
     Private Sub txtNumero_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtNx.KeyPress, txtNy.KeyPress, txtN1.KeyPress,
         txtN2.KeyPress, txtN_Chi.KeyPress
-
-        Dim c As Short = Asc(e.KeyChar)
-        If c < 48 And Not (c = 24 Or c = 8) Then
-            c = 0
-        ElseIf c > 57 Then
-            c = 0
-        End If
-        If e.KeyChar = "0" And CType(sender, TextBox).TextLength = 0 Then c = 0
-        e.KeyChar = Chr(c)
-
+        FiltraTastoIntero(sender, e)
     End Sub
 
     ''' <summary>
@@ -81,10 +72,7 @@ Public Class frmDiscretizzazione
         N2 = Passi2
         N_Chi = PassiChi
 
-        SezioneBaseInput.DefinisciCoordinate()
-        SezioneInterventoInput.InizializzaCome(SezioneBaseInput)
-        SezioneInterventoInput.DefinisciCoordinate()
-        SezioneInterventoInput.ModificaRiferimento()
+        RicostruisciSezioniInput()
 
         ' Sections, domains and diagrams computed on the old grid are out of date.
         AttivaMenuStepIniziale()

@@ -26,10 +26,7 @@ Public Class frmInserisciArmatureEsistenti
     ''' analysis are out of date, and the grid shows the new list.
     ''' </summary>
     Private Sub AggiornaSezioni()
-        SezioneBaseInput.DefinisciCoordinate()
-        SezioneInterventoInput.InizializzaCome(SezioneBaseInput)
-        SezioneInterventoInput.DefinisciCoordinate()
-        SezioneInterventoInput.ModificaRiferimento()
+        RicostruisciSezioniInput()
         AttivaMenuStepIniziale()
         Aggiorna()
     End Sub

@@ -12,19 +12,9 @@ Public Class frmRidimensionaFinestre
         txtFattoreScala.Text = FattoreScalaPercentuale
     End Sub
 
+    ' Solo cifre, backspace (8) e Ctrl+X (24); niente zero iniziale
     Private Sub txtFattoreScala_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFattoreScala.KeyPress
-        Dim c As Short
-        c = Asc(e.KeyChar)
-        ' Solo cifre, backspace (8) e Ctrl+X (24); niente zero iniziale
-        If c < 48 And Not (c = 24 Or c = 8) Then
-            c = 0
-        ElseIf c > 57 Then
-            c = 0
-        End If
-        If e.KeyChar = "0" And txtFattoreScala.TextLength = 0 Then
-            c = 0
-        End If
-        e.KeyChar = Chr(c)
+        FiltraTastoIntero(txtFattoreScala, e)
     End Sub
 
     Private Sub btnConferma_Click(sender As Object, e As EventArgs) Handles btnConferma.Click

@@ -104,16 +104,7 @@ Public Class frmSezione
     ''' The vertex count takes digits only, with no leading zero, as frmDegrado's boxes.
     ''' </summary>
     Private Sub txtNumeroVertici_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtNumeroVertici.KeyPress
-
-        Dim c As Short = Asc(e.KeyChar)
-        If c < 48 And Not (c = 24 Or c = 8) Then
-            c = 0
-        ElseIf c > 57 Then
-            c = 0
-        End If
-        If e.KeyChar = "0" And txtNumeroVertici.TextLength = 0 Then c = 0
-        e.KeyChar = Chr(c)
-
+        FiltraTastoIntero(txtNumeroVertici, e)
     End Sub
 
     ''' <summary>
@@ -210,10 +201,7 @@ Public Class frmSezione
         ' Confirming an unchanged geometry keeps everything entered on it.
         If Cambiata Then CancellaDatiSezione()
 
-        SezioneBaseInput.DefinisciCoordinate()
-        SezioneInterventoInput.InizializzaCome(SezioneBaseInput)
-        SezioneInterventoInput.DefinisciCoordinate()
-        SezioneInterventoInput.ModificaRiferimento()
+        RicostruisciSezioniInput()
 
         AttivaMenuStepIniziale()
 
