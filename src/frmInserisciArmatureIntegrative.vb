@@ -1,8 +1,7 @@
 ''' <summary>
 ''' Added bars of the repair, numbered from 1; grid row i always shows bar i+1. They are written to
-''' SezioneBaseInput and to SezioneInterventoInput alike: save and open write and read both, and
-''' InizializzaCome copies the base ones to the intervention section. A bar is entered in the input
-''' frame of the section and must lie inside its repaired outline.
+''' SezioneBaseInput, and InizializzaCome copies them to the intervention section. A bar is entered
+''' in the input frame of the section and must lie inside its repaired outline.
 ''' </summary>
 Public Class frmInserisciArmatureIntegrative
 
@@ -26,10 +25,7 @@ Public Class frmInserisciArmatureIntegrative
     ''' analysis are out of date, and the grid shows the new list.
     ''' </summary>
     Private Sub AggiornaSezioni()
-        SezioneBaseInput.DefinisciCoordinate()
-        SezioneInterventoInput.InizializzaCome(SezioneBaseInput)
-        SezioneInterventoInput.DefinisciCoordinate()
-        SezioneInterventoInput.ModificaRiferimento()
+        RicostruisciSezioniInput()
         AttivaMenuStepIniziale()
         Aggiorna()
     End Sub
@@ -67,14 +63,12 @@ Public Class frmInserisciArmatureIntegrative
         End If
 
         Dim n As Integer = SezioneBaseInput.NumeroArmatureIntegrative + 1
-        For Each Sez As Sezione In {SezioneBaseInput, SezioneInterventoInput}
-            Sez.NumeroArmatureIntegrative = n
-            Sez.X_ArmatureIntegrative(n) = X
-            Sez.Y_ArmatureIntegrative(n) = Y
-            Sez.Diametro_ArmatureIntegrative(n) = Diametro
-            ' Area is π·d²/4 rounded to 2 decimals, as for the existing bars.
-            Sez.Area_ArmatureIntegrative(n) = Math.Round(Diametro * Diametro / 4 * Math.PI, 2)
-        Next
+        SezioneBaseInput.NumeroArmatureIntegrative = n
+        SezioneBaseInput.X_ArmatureIntegrative(n) = X
+        SezioneBaseInput.Y_ArmatureIntegrative(n) = Y
+        SezioneBaseInput.Diametro_ArmatureIntegrative(n) = Diametro
+        ' Area is π·d²/4 rounded to 2 decimals, as for the existing bars.
+        SezioneBaseInput.Area_ArmatureIntegrative(n) = Math.Round(Diametro * Diametro / 4 * Math.PI, 2)
 
         txtX.Text = ""
         txtY.Text = ""
@@ -94,23 +88,19 @@ Public Class frmInserisciArmatureIntegrative
             Exit Sub
         End If
 
-        ' Grid row r is bar r+1. In both sections the bars after it move down one slot and the last
-        ' slot is zeroed.
+        ' Grid row r is bar r+1. The bars after it move down one slot and the last slot is zeroed.
         Dim n As Integer = SezioneBaseInput.NumeroArmatureIntegrative
-        Dim Riga As Integer = dgvArmature.SelectedRows(0).Index
-        For Each Sez As Sezione In {SezioneBaseInput, SezioneInterventoInput}
-            For i As Integer = Riga + 1 To n - 1
-                Sez.X_ArmatureIntegrative(i) = Sez.X_ArmatureIntegrative(i + 1)
-                Sez.Y_ArmatureIntegrative(i) = Sez.Y_ArmatureIntegrative(i + 1)
-                Sez.Diametro_ArmatureIntegrative(i) = Sez.Diametro_ArmatureIntegrative(i + 1)
-                Sez.Area_ArmatureIntegrative(i) = Sez.Area_ArmatureIntegrative(i + 1)
-            Next
-            Sez.X_ArmatureIntegrative(n) = 0
-            Sez.Y_ArmatureIntegrative(n) = 0
-            Sez.Diametro_ArmatureIntegrative(n) = 0
-            Sez.Area_ArmatureIntegrative(n) = 0
-            Sez.NumeroArmatureIntegrative = n - 1
+        For i As Integer = dgvArmature.SelectedRows(0).Index + 1 To n - 1
+            SezioneBaseInput.X_ArmatureIntegrative(i) = SezioneBaseInput.X_ArmatureIntegrative(i + 1)
+            SezioneBaseInput.Y_ArmatureIntegrative(i) = SezioneBaseInput.Y_ArmatureIntegrative(i + 1)
+            SezioneBaseInput.Diametro_ArmatureIntegrative(i) = SezioneBaseInput.Diametro_ArmatureIntegrative(i + 1)
+            SezioneBaseInput.Area_ArmatureIntegrative(i) = SezioneBaseInput.Area_ArmatureIntegrative(i + 1)
         Next
+        SezioneBaseInput.X_ArmatureIntegrative(n) = 0
+        SezioneBaseInput.Y_ArmatureIntegrative(n) = 0
+        SezioneBaseInput.Diametro_ArmatureIntegrative(n) = 0
+        SezioneBaseInput.Area_ArmatureIntegrative(n) = 0
+        SezioneBaseInput.NumeroArmatureIntegrative = n - 1
 
         AggiornaSezioni()
 
