@@ -202,4 +202,20 @@ Public Module ModuloPrincipale
         Return True
     End Function
 
+    ''' <summary>
+    ''' Converts a box to a positive number. An empty, non-numeric or not positive value shows
+    ''' "Valore di Nome non valido", clears the box and returns False.
+    ''' </summary>
+    Public Function ConvertiPositivo(ByVal Casella As TextBox, ByVal Nome As String, ByRef Valore As Double) As Boolean
+        Try
+            Valore = CDbl(Casella.Text)
+        Catch ex As Exception
+            Valore = 0
+        End Try
+        If Valore > 0 Then Return True
+        MsgBox("Valore di " & Nome & " non valido")
+        Casella.Text = ""
+        Return False
+    End Function
+
 End Module

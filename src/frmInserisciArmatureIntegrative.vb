@@ -43,16 +43,7 @@ Public Class frmInserisciArmatureIntegrative
         If Not ConvertiValore(txtX, "X", X, True) Then Exit Sub
         If Not ConvertiValore(txtY, "Y", Y, True) Then Exit Sub
 
-        Try
-            Diametro = CDbl(txtDiametro.Text)
-        Catch ex As Exception
-            Diametro = 0
-        End Try
-        If Diametro <= 0 Then
-            MsgBox("Valore di Ø non valido")
-            txtDiametro.Text = ""
-            Exit Sub
-        End If
+        If Not ConvertiPositivo(txtDiametro, "Ø", Diametro) Then Exit Sub
 
         ' InPoly tests the rotated copy of the outer outline, the degraded one with the repair layer
         ' applied: a rotation by 0 makes it the outline as entered, in the frame of the bars.

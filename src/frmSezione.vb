@@ -109,24 +109,11 @@ Public Class frmSezione
 
     ''' <summary>
     ''' Converts an enabled box to a length in mm, which must be positive. A disabled box leaves
-    ''' Valore at 0. An empty, non-numeric or zero value shows "Valore di Nome non valido", clears
-    ''' the box and returns False.
+    ''' Valore at 0.
     ''' </summary>
     Private Function Converti(ByVal Casella As TextBox, ByVal Nome As String, ByRef Valore As Double) As Boolean
-
         If Not Casella.Enabled Then Return True
-
-        Try
-            Valore = CDbl(Casella.Text)
-        Catch ex As Exception
-            Valore = 0
-        End Try
-
-        If Valore > 0 Then Return True
-        MsgBox("Valore di " & Nome & " non valido")
-        Casella.Text = ""
-        Return False
-
+        Return ConvertiPositivo(Casella, Nome, Valore)
     End Function
 
     Private Sub btnConferma_Click(sender As Object, e As EventArgs) Handles btnConferma.Click
