@@ -78,7 +78,7 @@ Public Class frmRidimensionaFinestre
 
     ''' <summary>
     ''' The window held in slot n of DimensioniOriginarieForm, with the slots that frmPrincipale_Load
-    ''' fills; Nothing for the unused slots 3 and 19.
+    ''' fills; Nothing for the unused slots 3 and 19, and for slot 32, which repeats slot 6.
     ''' </summary>
     Private Function FinestraRegistrata(ByVal n As Integer) As Form
         Select Case n
@@ -86,7 +86,7 @@ Public Class frmRidimensionaFinestre
             Case 2 : Return frmAcciaioIntegrativo
             Case 4 : Return frmAttivazione
             Case 5 : Return frmCalcestruzzo
-            Case 6, 32 : Return frmCalcolaMomentoCurvatura
+            Case 6 : Return frmCalcolaMomentoCurvatura
             Case 7 : Return frmDegrado
             Case 8 : Return frmDegradoArmature
             Case 9 : Return frmDiscretizzazione
